@@ -1,0 +1,127 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class FrmAbout
+    Inherits System.Windows.Forms.Form
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        PictureBox1 = New PictureBox()
+        CmdHome = New Button()
+        CmdEnde = New Button()
+        PictureBox2 = New PictureBox()
+        Label1 = New Label()
+        Label2 = New Label()
+        CType(PictureBox1, ComponentModel.ISupportInitialize).BeginInit()
+        CType(PictureBox2, ComponentModel.ISupportInitialize).BeginInit()
+        SuspendLayout()
+        ' 
+        ' PictureBox1
+        ' 
+        PictureBox1.BackColor = Color.Blue
+        PictureBox1.Location = New Point(2, 180)
+        PictureBox1.Name = "PictureBox1"
+        PictureBox1.Size = New Size(386, 91)
+        PictureBox1.TabIndex = 0
+        PictureBox1.TabStop = False
+        ' 
+        ' CmdHome
+        ' 
+        CmdHome.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        CmdHome.Location = New Point(12, 190)
+        CmdHome.Name = "CmdHome"
+        CmdHome.Size = New Size(126, 56)
+        CmdHome.TabIndex = 1
+        CmdHome.Text = "CmdHome"
+        CmdHome.UseVisualStyleBackColor = True
+        ' 
+        ' CmdEnde
+        ' 
+        CmdEnde.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        CmdEnde.Location = New Point(161, 190)
+        CmdEnde.Name = "CmdEnde"
+        CmdEnde.Size = New Size(180, 56)
+        CmdEnde.TabIndex = 2
+        CmdEnde.Text = "CmdEnde"
+        CmdEnde.UseVisualStyleBackColor = True
+        ' 
+        ' PictureBox2
+        ' 
+        PictureBox2.Image = My.Resources.Resources.sky_oval_transparent
+        PictureBox2.Location = New Point(191, -3)
+        PictureBox2.Name = "PictureBox2"
+        PictureBox2.Size = New Size(174, 157)
+        PictureBox2.SizeMode = PictureBoxSizeMode.StretchImage
+        PictureBox2.TabIndex = 3
+        PictureBox2.TabStop = False
+        ' 
+        ' Label1
+        ' 
+        Label1.AutoSize = True
+        Label1.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        Label1.ForeColor = Color.Blue
+        Label1.Location = New Point(2, 98)
+        Label1.Name = "Label1"
+        Label1.Size = New Size(60, 19)
+        Label1.TabIndex = 4
+        Label1.Text = "Label1"
+        ' 
+        ' Label2
+        ' 
+        Label2.AutoSize = True
+        Label2.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        Label2.ForeColor = Color.Blue
+        Label2.Location = New Point(2, 22)
+        Label2.Name = "Label2"
+        Label2.Size = New Size(60, 19)
+        Label2.TabIndex = 5
+        Label2.Text = "Label2"
+        ' 
+        ' FrmAbout
+        ' 
+        AutoScaleDimensions = New SizeF(9F, 18F)
+        AutoScaleMode = AutoScaleMode.Font
+        BackColor = Color.FromArgb(CByte(255), CByte(255), CByte(128))
+        ClientSize = New Size(353, 258)
+        Controls.Add(Label2)
+        Controls.Add(Label1)
+        Controls.Add(PictureBox2)
+        Controls.Add(CmdEnde)
+        Controls.Add(CmdHome)
+        Controls.Add(PictureBox1)
+        Font = New Font("Arial", 12F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        FormBorderStyle = FormBorderStyle.FixedDialog
+        Margin = New Padding(4)
+        MaximizeBox = False
+        MinimizeBox = False
+        Name = "FrmAbout"
+        Text = "FrmAbout"
+        CType(PictureBox1, ComponentModel.ISupportInitialize).EndInit()
+        CType(PictureBox2, ComponentModel.ISupportInitialize).EndInit()
+        ResumeLayout(False)
+        PerformLayout()
+    End Sub
+
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents CmdHome As Button
+    Friend WithEvents CmdEnde As Button
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+End Class

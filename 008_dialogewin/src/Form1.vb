@@ -1,0 +1,91 @@
+Imports System.IO
+Public Class Form1
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LblInstallation.Text = strApplicatonPath
+        Me.Text = "Dialoge Windows"
+
+    End Sub
+    Private Sub CmdLaufwerke_Click(sender As Object, e As EventArgs) Handles CmdLaufwerke.Click
+
+        Dim strLaufwerke As DriveInfo() = DriveInfo.GetDrives()
+        ' Clearing first keeps repeated clicks from appending the same drives again; each ready
+        ' drive adds five lines.
+        LstLaufwerke.Items.Clear()
+
+        For Each str As DriveInfo In strLaufwerke
+            ' Only ready drives are read, because DriveFormat, TotalSize and AvailableFreeSpace
+            ' throw an IOException on a drive that is not ready, such as an empty optical drive.
+            If str.IsReady Then
+                LstLaufwerke.Items.Add("Name:  " & str.Name)
+                ' CInt shows the enum's number rather than its name, so a fixed disk appears as
+                ' "Type: 3".
+                LstLaufwerke.Items.Add("Type: " & CInt(str.DriveType))
+                LstLaufwerke.Items.Add("Dateiformat: " & str.DriveFormat)
+                LstLaufwerke.Items.Add("Gesamtgröße:" & str.TotalSize & " Bytes")
+                ' AvailableFreeSpace honours the user's disk quota, so it can be less than the
+                ' drive's total free space.
+                LstLaufwerke.Items.Add("Verfügbare Größe: " & str.AvailableFreeSpace & " Bytes")
+            End If
+
+        Next
+
+    End Sub
+    Private Sub CmdDrucker_Click(sender As Object, e As EventArgs) Handles CmdDrucker.Click
+
+        ModDialodeWindows.ZeigeDruckerDialog()
+
+    End Sub
+    Private Sub CmdFarbe_Click(sender As Object, e As EventArgs) Handles CmdFarbe.Click
+
+        ModDialodeWindows.ZeigeFarbdialog()
+
+    End Sub
+    Private Sub CmdSchrift_Click(sender As Object, e As EventArgs) Handles CmdSchrift.Click
+
+        ModDialodeWindows.ZeigeSchriftDialog()
+
+    End Sub
+    Private Sub CmdHintergrund_Click(sender As Object, e As EventArgs) Handles CmdHintergrund.Click
+        ModDialodeWindows.HintergrundFarbe()
+    End Sub
+    Private Sub CmdVorschau_Click(sender As Object, e As EventArgs) Handles CmdVorschau.Click
+
+        ModDialodeWindows.DruckerVorSchau()
+
+    End Sub
+    Private Sub CmdSeite_Click(sender As Object, e As EventArgs) Handles CmdSeite.Click
+        ModDialodeWindows.Seiteneinrichtung()
+    End Sub
+    Private Sub CmdExplorer_Click(sender As Object, e As EventArgs) Handles CmdExplorer.Click
+        ModDialodeWindows.Explorer()
+    End Sub
+    Private Sub CmdOpen1_Click(sender As Object, e As EventArgs) Handles CmdOpen1.Click
+        ModDialodeWindows.Oeffnen_1()
+    End Sub
+    Private Sub CmdOpen2_Click(sender As Object, e As EventArgs) Handles CmdOpen2.Click
+        ModDialodeWindows.Oeffnen_2()
+    End Sub
+    Private Sub CmdOpen3_Click(sender As Object, e As EventArgs) Handles CmdOpen3.Click
+        ModDialodeWindows.Oeffnen_3()
+
+    End Sub
+    Private Sub CmdBild_Click(sender As Object, e As EventArgs) Handles CmdBild.Click
+        ModDialodeWindows.OpenBild()
+
+    End Sub
+    Private Sub CmdEditor_Click(sender As Object, e As EventArgs) Handles CmdEditor.Click
+
+        Process.Start("notepad")
+    End Sub
+    Private Sub CmdPpeichern1_Click(sender As Object, e As EventArgs) Handles CmdPpeichern1.Click
+        ModDialodeWindows.Speichern_1()
+    End Sub
+    Private Sub CmdSpeichern2_Click(sender As Object, e As EventArgs) Handles CmdSpeichern2.Click
+
+        ModDialodeWindows.Speichern_2()
+    End Sub
+    Private Sub CmdEnde_Click(sender As Object, e As EventArgs) Handles CmdEnde.Click
+        Me.Close()
+
+    End Sub
+End Class
