@@ -27,7 +27,7 @@ Module ModEditor
     ''' </summary>
     Public Sub DatenLesen()
         'Speicher den Pfad + Dateiname in einer Variablen
-        Dim strPfadDatei As String = strApplicatonPath & "begriffe_1.beg"
+        Dim strPfadDatei As String = strApplicatonPath & "\begriffe_1.beg"
 
         If Not File.Exists(strPfadDatei) Then 'True, wenn Katalog nicht gefunden
             If HinweisListe() = 1 Then

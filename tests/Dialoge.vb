@@ -1,0 +1,65 @@
+' Test helper: answers the modal dialogs (MessageBox, file dialogs, FrmBeste ...) that a job opens,
+' so a test runs through the program's own code and still ends by itself.
+Imports System.Collections.Generic
+Imports System.Linq
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Dialoge
+    ''' <summary>Each dialog answered so far: its caption, then the texts of its controls.</summary>
+    Public Gesehen As New List(Of String)
+
+    ''' <summary>
+    ''' Answers the next modal dialogs one after another: each action gets the dialog form
+    ''' when it is the active modal form. Call it before the job that opens them.
+    ''' </summary>
+    Public Sub Antworte(ParamArray aktionen() As Action(Of Form))
+        Dim offen As New Queue(Of Action(Of Form))(aktionen)
+        Dim erledigt As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 30}
+        ' The timer keeps ticking after an answer: Mono's modal loop ends only on its next message.
+        AddHandler t.Tick, Sub()
+                               Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not erledigt.Contains(x))
+                               If f Is Nothing Then
+                                   If offen.Count = 0 AndAlso Not erledigt.Any(Function(x) x.Visible) Then t.Stop()
+                                   Return
+                               End If
+                               erledigt.Add(f)
+                               Gesehen.Add(f.Text & ": " & String.Join(" ", Alle(f).Select(Function(c) c.Text)))
+                               ' A dialog that the test did not expect is closed, so the test still ends.
+                               If offen.Count = 0 Then Mit(DialogResult.Cancel)(f) : Mit(DialogResult.OK)(f) : Return
+                               offen.Dequeue()(f)
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the dialog with the given result: presses the button of that name (the buttons of
+    ''' Mono's MessageBox carry no DialogResult), else sets the result and closes the form.
+    ''' </summary>
+    Public Function Mit(ergebnis As DialogResult) As Action(Of Form)
+        Return Sub(f)
+                   Dim knopf = Alle(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso (b.DialogResult = ergebnis OrElse b.Text.Replace("&", "") = ergebnis.ToString()))
+                   If knopf IsNot Nothing Then
+                       knopf.PerformClick()
+                   Else
+                       f.DialogResult = ergebnis
+                       f.Close()
+                   End If
+               End Sub
+    End Function
+
+    ''' <summary>Answers a file dialog: types the path into its name box and presses its OK button.</summary>
+    Public Function Datei(pfad As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim box = Alle(f).First(Function(c) TypeOf c Is ComboBox AndAlso c.Visible)
+                   box.Text = pfad
+                   Dim ok = Alle(f).OfType(Of Button)().First(Function(b) b.Visible AndAlso (b.Text.Contains("Open") OrElse b.Text.Contains("Save") OrElse b.Text.Contains("OK")))
+                   ok.PerformClick()
+               End Sub
+    End Function
+
+    Public Function Alle(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
+    End Function
+End Module
