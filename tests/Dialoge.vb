@@ -8,6 +8,7 @@ Imports System.Linq
 Public Module Dialoge
     ''' <summary>Each dialog answered so far: its caption, then the texts of its controls.</summary>
     Public Gesehen As New List(Of String)
+    Private laufend As Timer
 
     ''' <summary>
     ''' Answers the next modal dialogs one after another: each action gets the dialog form
@@ -16,14 +17,18 @@ Public Module Dialoge
     Public Sub Antworte(ParamArray aktionen() As Action(Of Form))
         Dim offen As New Queue(Of Action(Of Form))(aktionen)
         Dim erledigt As New HashSet(Of Form)
+        ' Only the newest call answers: an older one's timer must not take a later job's dialogs.
+        If laufend IsNot Nothing Then laufend.Stop()
         Dim t As New Timer With {.Interval = 30}
+        laufend = t
         ' The timer keeps ticking after an answer: Mono's modal loop ends only on its next message.
         AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not erledigt.Contains(x))
-                               If f Is Nothing Then
-                                   If offen.Count = 0 AndAlso Not erledigt.Any(Function(x) x.Visible) Then t.Stop()
+                               If offen.Count = 0 AndAlso erledigt.Count > 0 AndAlso Not erledigt.Any(Function(x) x.Visible) Then
+                                   t.Stop()
                                    Return
                                End If
+                               Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not erledigt.Contains(x))
+                               If f Is Nothing Then Return
                                erledigt.Add(f)
                                Gesehen.Add(f.Text & ": " & String.Join(" ", Alle(f).Select(Function(c) c.Text)))
                                ' A dialog that the test did not expect is closed, so the test still ends.
@@ -52,7 +57,7 @@ Public Module Dialoge
     ''' <summary>Answers a file dialog: types the path into its name box and presses its OK button.</summary>
     Public Function Datei(pfad As String) As Action(Of Form)
         Return Sub(f)
-                   Dim box = Alle(f).First(Function(c) TypeOf c Is ComboBox AndAlso c.Visible)
+                   Dim box = Alle(f).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
                    box.Text = pfad
                    Dim ok = Alle(f).OfType(Of Button)().First(Function(b) b.Visible AndAlso (b.Text.Contains("Open") OrElse b.Text.Contains("Save") OrElse b.Text.Contains("OK")))
                    ok.PerformClick()

@@ -2,20 +2,136 @@ Imports System.Linq
 Imports editor_begriffe
 
 Public Class Test004
+    Private f As Form1
+
     ' The program opens its catalogue from its own folder; in the test that is the test's folder.
-    Private Function NeuesFenster() As Form1
+    Public Sub New()
+        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
         ModWinDialoge.strApplicatonPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
-        Dim f = editor_begriffe.My.MyProject.Forms.Form1
+        editor_begriffe.My.MyProject.Forms.Form1 = Nothing
+        f = editor_begriffe.My.MyProject.Forms.Form1
         f.Show()
-        Return f
-    End Function
+    End Sub
+
+    ' Types into a text box through its own message handling (WM_CHAR, then WM_KEYUP), as a key press would.
+    Private Sub Tippe(box As TextBox, text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H101, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
+        Next
+    End Sub
 
     <Fact>
-    Sub OeffnetDenStandardKatalog()
-        Dim f = NeuesFenster()
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))   ' the code's own "Daten lesen aus Pfad" note
+    Sub NeuerKatalogGibtDieEingabeFrei()
+        f.CmdNeu.PerformClick()
+        Assert.True(f.TxtEingabe.Enabled)
+        Assert.False(f.CmdNeu.Enabled)
+        Assert.False(f.MnuDatei_open.Enabled)
+    End Sub
+
+    <Fact>
+    Sub EingabeNimmtNurGrossbuchstabenUndPrueftDieLaenge()
+        f.CmdNeu.PerformClick()
+        Tippe(f.TxtEingabe, "ab1c-defgh")
+        Assert.Equal("ABCDEFGH", f.TxtEingabe.Text)
+        Assert.Equal("Der Begriff hat 8 Buchstaben.", f.LblInfo.Text)
+        Assert.False(f.CmdOk.Enabled)
+        Tippe(f.TxtEingabe, "i")
+        Assert.True(f.CmdOk.Enabled)
+        Tippe(f.TxtEingabe, "JKLMNOP")
+        Assert.False(f.CmdOk.Enabled)
+    End Sub
+
+    Private Sub Uebernimm(begriff As String)
+        Tippe(f.TxtEingabe, begriff)
+        f.CmdOk.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub UebernehmenFuegtHinzuUndLehntDoppelteAb()
+        f.CmdNeu.PerformClick()
+        Uebernimm("LEUCHTTURM")
+        Assert.Equal({"LEUCHTTURM"}, f.ListBox1.Items.Cast(Of String)())
+        Assert.True(f.CmdSpiechern.Enabled)
+        Uebernimm("LEUCHTTURM")
+        Assert.Equal(1, f.ListBox1.Items.Count)
+        Assert.Contains("existiert bereits", f.LblInfo.Text)
+    End Sub
+
+    <Fact>
+    Sub LoeschenLeertNurDieEingabe()
+        f.CmdNeu.PerformClick()
+        Tippe(f.TxtEingabe, "SCHNEEMANN")
+        f.CmdAbbruch.PerformClick()
+        Assert.Equal("", f.TxtEingabe.Text)
+        Assert.False(f.CmdOk.Enabled)
+    End Sub
+
+    <Fact>
+    Sub BearbeitenHoltDenEintragZurueckInDieEingabe()
+        f.CmdNeu.PerformClick()
+        Uebernimm("SCHNEEMANN")
+        f.ListBox1.SelectedIndex = 0
+        f.CmdBearbeiten.PerformClick()
+        Assert.Equal("SCHNEEMANN", f.TxtEingabe.Text)
+        Assert.Equal(0, f.ListBox1.Items.Count)
+    End Sub
+
+    <Fact>
+    Sub EintragLoeschenEntferntDenGewaehlten()
+        f.CmdNeu.PerformClick()
+        Uebernimm("SCHNEEMANN")
+        Uebernimm("LEUCHTTURM")
+        f.ListBox1.SelectedItem = "SCHNEEMANN"
+        f.CmdLoeschen.PerformClick()
+        Assert.Equal({"LEUCHTTURM"}, f.ListBox1.Items.Cast(Of String)())
+        Assert.Equal("Die Liste hat noch 1 Einträge.", f.LblListe.Text)
+    End Sub
+
+    <Fact>
+    Sub SuchenUndWeiterSpringenZumNaechstenTreffer()
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         f.CmdAlt.PerformClick()
-        Assert.Equal(File.ReadAllLines("begriffe_1.beg").Length, f.ListBox1.Items.Count)
-        Assert.Contains("SCHMETTERLING", f.ListBox1.Items.Cast(Of String)())
+        Tippe(f.TextBox1, "SCH")
+        f.CmdSuchen.PerformClick()
+        Assert.Equal("SCHMETTERLING", f.ListBox1.SelectedItem)
+        f.CmdNext.PerformClick()
+        Assert.Equal("SCHNEEMANN", f.ListBox1.SelectedItem)
+        Tippe(f.TextBox1, "X")
+        f.CmdNext.PerformClick()
+        Assert.Equal("Es wurde kein Eintrag gefunden.", f.LblListe.Text)
+    End Sub
+
+    <Fact>
+    Sub KatalogSuchenOeffnetDieGewaehlteDatei()
+        Dim pfad = Path.GetFullPath("zwei.beg")
+        File.WriteAllLines(pfad, {"WASSERFALL", "EISENBAHN"})
+        Dialoge.Antworte(Dialoge.Datei(pfad), Dialoge.Mit(DialogResult.OK))
+        f.CmdKatalog.PerformClick()
+        Assert.Equal({"EISENBAHN", "WASSERFALL"}, f.ListBox1.Items.Cast(Of String)())
+        Assert.Equal("Die Listen hat 2 Einträge.", f.LblListe.Text)
+    End Sub
+
+    <Fact>
+    Sub SpeichernSchreibtJedenEintragInEineZeile()
+        Dim pfad = Path.GetFullPath("neu.beg")
+        File.Delete(pfad)
+        f.CmdNeu.PerformClick()
+        Uebernimm("SCHNEEMANN")
+        Uebernimm("LEUCHTTURM")
+        Dialoge.Antworte(Dialoge.Datei(pfad))
+        f.CmdSpiechern.PerformClick()
+        Assert.Equal({"LEUCHTTURM", "SCHNEEMANN"}, File.ReadAllLines(pfad))
+    End Sub
+
+    <Fact>
+    Sub BeendenSchliesstDasFensterAuchUeberDasMenue()
+        f.CmdEnde.PerformClick()
+        Assert.True(f.IsDisposed)
+        f = editor_begriffe.My.MyProject.Forms.Form1
+        f.Show()
+        f.MnuDatei_Ende.PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 End Class

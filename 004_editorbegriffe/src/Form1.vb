@@ -176,6 +176,10 @@ Public Class Form1
         Me.Close()
     End Sub
 
+    Private Sub MnuDatei_Ende_Click(sender As Object, e As EventArgs) Handles MnuDatei_Ende.Click
+        Me.Close()
+    End Sub
+
     Private Sub TxtEingabe_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtEingabe.KeyPress
         ' nur Buchstaben einlesen
         Call NurGrosse(e)
