@@ -132,11 +132,10 @@ Public Class Test009
     <Fact>
     Sub BeendenFragtErst()
         Dim f = NeuesSpiel()
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.No))
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.No), Dialoge.Mit(DialogResult.Yes))
         f.CmdEnde.PerformClick()
         Assert.StartsWith("Spiel beenden", Dialoge.Gesehen.Last())
         Assert.False(f.IsDisposed)
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes))
         f.MnuSpiel_beenden.PerformClick()
         Assert.True(f.IsDisposed)
         ' The program ends with its window; a later window registers its own fields again.
