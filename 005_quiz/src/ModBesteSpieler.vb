@@ -106,6 +106,8 @@ Module ModBesteSpieler
             If NameSpieler(i).Text = "" Then NameSpieler(i).Text = "Spieler"
             frm.LstName.Items.Add(NameSpieler(i).Text)
         Next
+        'Den geringsten Punktewert der neuen Liste fürs Eintragesverfahren merken
+        intKeinsterWert = Convert.ToInt32(frm.LstPunkte.Items(4))
         Try
             Dim fstr As New System.IO.FileStream(strDateiBeste, FileMode.Create)
             Dim strw As New System.IO.StreamWriter(fstr)
