@@ -565,6 +565,8 @@ Partial Class Form1
         ' 
         ' MnuSound_An
         ' 
+        MnuSound_An.Checked = True
+        MnuSound_An.CheckState = CheckState.Checked
         MnuSound_An.Name = "MnuSound_An"
         MnuSound_An.Size = New Size(150, 22)
         MnuSound_An.Text = "Sound &an"

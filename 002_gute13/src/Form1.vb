@@ -293,6 +293,23 @@ Public Class Form1
         SpielBeenden()
     End Sub 'MnuSpiel_Ende_Click
 
+    Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
+        SoundEinstellungen()
+    End Sub
+    Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
+        SoundEinstellungen()
+    End Sub
+    Private Sub SoundEinstellungen()
+        ' Genau einer der beiden Menüpunkte ist angehakt.
+        If MnuSound_An.Checked Then
+            MnuSound_An.Checked = False
+            MnuSound_Aus.Checked = True
+        Else
+            MnuSound_An.Checked = True
+            MnuSound_Aus.Checked = False
+        End If
+    End Sub
+
     Private Sub MnuInfo_allgemein_Click(sender As Object, e As EventArgs) Handles MnuInfo_allgemein.Click
         FrmAbout.ShowDialog()
     End Sub 'MnuInfo_allgemein_Click
