@@ -507,7 +507,6 @@ Partial Class Form1
         LstTalon.Location = New Point(837, 52)
         LstTalon.Name = "LstTalon"
         LstTalon.Size = New Size(50, 472)
-        LstTalon.Sorted = True
         LstTalon.TabIndex = 24
         ' 
         ' RadioButton1

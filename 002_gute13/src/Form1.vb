@@ -128,10 +128,10 @@ Public Class Form1
 
     Private Sub EineKarteAblegen(intPos As Integer)
 
-        ' With no stock left, this falls back to removing all marked cards without replacing them.
+        ' With no stock left, this card is discarded without a replacement.
         If LstTalon.Items.Count = 0 Then
-            'Kann wohl nicht passieren. Ist aber zur  Sicherheit mit eingebaut.
-            AblegenOhneTalon()
+            ZeichneKarte(11).Image = KartenNr(Convert.ToInt32(LstOffen.Items(intPos))).Image
+            LstOffen.Items.RemoveAt(intPos)
             Exit Sub
         End If
         ' Ausgewählte Karte ziehen
@@ -211,6 +211,8 @@ Public Class Form1
             LblInfo.Text = CStr(intAnzahl) + " Karten wurden erfolgreich abgelegt."
         End If
         LstAblegen.Items.Clear()
+        ' Karten ohne Ersatz hinterlassen Lücken: Spielfeld neu zeichnen.
+        If LstOffen.Items.Count < 10 Then SpielfeldNeueZeichung()
         SpieleSound_Blip()
 
         ' TALON

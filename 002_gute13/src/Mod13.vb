@@ -214,8 +214,6 @@ Module Mod13
         With Form1
 
             intZwischen = 0
-            ' Requires LstOffen to hold at least one item. Reading item 0 of an empty list throws.
-            intPos = Convert.ToInt32(.LstOffen.Items.Item(0))
             intZwischen = .LstOffen.Items.Count
 
             'Alle Karten verschwinden
@@ -264,20 +262,20 @@ Module Mod13
 
             If intFreiKarten <= 5 Then
 
-                ' Walking downward keeps the lower indices valid after RemoveAt(i).
                 For i = intFreiKarten - 1 To 0 Step -1
                     intPos = Convert.ToInt32(.LstOffen.Items.Item(i))
                     intPiWert = SpielKarten(intPos).intWert
                     If intPiWert = 13 Then
                         .LstOffen.Items.RemoveAt(i)
                         .LstOffen.Refresh()
-                        SpielfeldNeueZeichung()
                         .LblInfo.Text = "Ein König wurde abgelegt."
+                        ' Der verschachtelte Aufruf prüft die übrigen Karten und das Ende.
+                        SpielfeldNeueZeichung()
+                        Exit Sub
                     End If
                 Next i
 
             End If
-            ' Counted again because king removals have shrunk the table.
             intFreiKarten = FreiKarten()
             'Test:  Sind auf dem Spielfeld nur noch Karten <= 4 ?:
             If intFreiKarten <= 4 Then 'Ist die Summe 13 oder 26 (je einer ablegen), dann aufgegangen:
