@@ -507,7 +507,6 @@ Partial Class Form1
         LstTalon.Location = New Point(837, 52)
         LstTalon.Name = "LstTalon"
         LstTalon.Size = New Size(50, 472)
-        LstTalon.Sorted = True
         LstTalon.TabIndex = 24
         ' 
         ' RadioButton1
@@ -565,6 +564,8 @@ Partial Class Form1
         ' 
         ' MnuSound_An
         ' 
+        MnuSound_An.Checked = True
+        MnuSound_An.CheckState = CheckState.Checked
         MnuSound_An.Name = "MnuSound_An"
         MnuSound_An.Size = New Size(150, 22)
         MnuSound_An.Text = "Sound &an"

@@ -128,10 +128,10 @@ Public Class Form1
 
     Private Sub EineKarteAblegen(intPos As Integer)
 
-        ' With no stock left, this falls back to removing all marked cards without replacing them.
+        ' With no stock left, this card is discarded without a replacement.
         If LstTalon.Items.Count = 0 Then
-            'Kann wohl nicht passieren. Ist aber zur  Sicherheit mit eingebaut.
-            AblegenOhneTalon()
+            ZeichneKarte(11).Image = KartenNr(Convert.ToInt32(LstOffen.Items(intPos))).Image
+            LstOffen.Items.RemoveAt(intPos)
             Exit Sub
         End If
         ' Ausgewählte Karte ziehen
@@ -211,6 +211,8 @@ Public Class Form1
             LblInfo.Text = CStr(intAnzahl) + " Karten wurden erfolgreich abgelegt."
         End If
         LstAblegen.Items.Clear()
+        ' Karten ohne Ersatz hinterlassen Lücken: Spielfeld neu zeichnen.
+        If LstOffen.Items.Count < 10 Then SpielfeldNeueZeichung()
         SpieleSound_Blip()
 
         ' TALON
@@ -292,6 +294,23 @@ Public Class Form1
     Private Sub MnuSpiel_Ende_Click(sender As Object, e As EventArgs) Handles MnuSpiel_Ende.Click
         SpielBeenden()
     End Sub 'MnuSpiel_Ende_Click
+
+    Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
+        SoundEinstellungen()
+    End Sub
+    Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
+        SoundEinstellungen()
+    End Sub
+    Private Sub SoundEinstellungen()
+        ' Genau einer der beiden Menüpunkte ist angehakt.
+        If MnuSound_An.Checked Then
+            MnuSound_An.Checked = False
+            MnuSound_Aus.Checked = True
+        Else
+            MnuSound_An.Checked = True
+            MnuSound_Aus.Checked = False
+        End If
+    End Sub
 
     Private Sub MnuInfo_allgemein_Click(sender As Object, e As EventArgs) Handles MnuInfo_allgemein.Click
         FrmAbout.ShowDialog()
