@@ -96,7 +96,8 @@ Module ModEinsiedler
     End Sub
 
     ''' <summary>
-    ''' Starts a game: fills all 33 holes with pegs, then empties one hole at random.
+    ''' Starts a game: fills all 33 holes with pegs, then empties one hole at random, and drops
+    ''' the targets and the text of the last pick.
     ''' </summary>
     Public Sub ZeichneDasSpielfeld()
         Dim intNr As Integer
@@ -108,6 +109,13 @@ Module ModEinsiedler
 
         ' Must come after the fill loop, or the loop would overwrite the empty start hole.
         StartPunkt()
+
+        AuswahlAufheben()
+        With Form1
+            .LblInfo.ForeColor = Drawing.Color.Blue
+            .LblInfo.Text = "Klicke auf den Spielstein," & vbNewLine &
+                            "den du bewegen möchtest."
+        End With
 
     End Sub
 
