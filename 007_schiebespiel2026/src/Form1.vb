@@ -52,8 +52,8 @@ Public Class Form1
     End Sub
 
     Private Sub StarteSpiel()
-        ' This resets only the stored move count. LblA is not reset here.
         intVersuche = 0
+        Me.LblA.Text = "0"
 
         booGesperrt = False
 

@@ -36,6 +36,18 @@ Module ModSchieben
                     intI += 1
                 End If
             Loop Until intI >= 8
+            ' Nur eine gerade Anzahl vertauschter Paare ist lösbar: sonst die ersten zwei Steine tauschen.
+            Dim intPaare As Integer = 0
+            For intA As Integer = 0 To 6
+                For intB As Integer = intA + 1 To 7
+                    If CInt(.LstPositionen.Items(intA)) > CInt(.LstPositionen.Items(intB)) Then intPaare += 1
+                Next
+            Next
+            If intPaare Mod 2 = 1 Then
+                intTmp = CInt(.LstPositionen.Items(0))
+                .LstPositionen.Items(0) = .LstPositionen.Items(1)
+                .LstPositionen.Items(1) = intTmp.ToString
+            End If
             Dim intZ As Integer
             Dim intSteinnummer As Integer
             ' Square z lies at x = 25 + 105 * column, y = 40 + 105 * row. For example, square 5
