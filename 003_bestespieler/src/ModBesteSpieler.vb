@@ -138,6 +138,7 @@ Module ModBesteSpieler
                            "Eintrag möglich", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             If dlgAnfrage = Windows.Forms.DialogResult.Yes Then
+                booNurAnsehen = False
                 'Punkte einsortieren
                 Call BestenSpielerEinsortieren()
 
@@ -233,6 +234,8 @@ Module ModBesteSpieler
                     objTextfileNeu.WriteLine(.LstPunkte.Items.Item(intZaehler))
                 Next
                 objTextfileNeu.Close()
+                ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
+                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(4))
 
             Catch exp As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.", _
