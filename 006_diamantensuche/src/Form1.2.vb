@@ -188,7 +188,7 @@ Partial Public Class Form1
         SoundEinstellungen()
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then
             ZeigeSpielanleitung()
         End If
@@ -200,6 +200,7 @@ Partial Public Class Form1
     ''' items. The dialog is view-only: name fields and the delete button are disabled.
     ''' </summary>
     Public Sub ZeigeBesteSpielerDialog()
+        booNurAnsehen = True
         With FrmBeste
             Dim inC As Integer = 0
 
@@ -261,6 +262,7 @@ Partial Public Class Form1
         inResult = MessageBox.Show(strText, strTitel, inButtons, inIcon, inDefaultButton)
 
         If inResult = DialogResult.Yes Then
+            booNurAnsehen = False
             BestenSpielerEinsortieren()
         End If
     End Sub

@@ -17,7 +17,7 @@ Partial Public Class Form1
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PicSave As System.Windows.Forms.PictureBox
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "Diamantensuche"
         CmdOK.Text = "Spiel beginnen"
