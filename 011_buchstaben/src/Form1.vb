@@ -309,6 +309,25 @@ Public Class Form1
         DasSpielBeenden()
     End Sub
 
+    Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
+        SoundEinstellungen()
+    End Sub
+
+    Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
+        SoundEinstellungen()
+    End Sub
+
+    Private Sub SoundEinstellungen()
+        ' Keeps exactly one of the two sound items checked. Both menu items call this same toggle.
+        If MnuSound_An.Checked Then
+            MnuSound_An.Checked = False
+            MnuSound_Aus.Checked = True
+        Else
+            MnuSound_An.Checked = True
+            MnuSound_Aus.Checked = False
+        End If
+    End Sub
+
     Private Sub MnuInfo_Allgemeines_Click(sender As Object, e As EventArgs) Handles MnuInfo_Allgemeines.Click
         FrmAbout.Show()
     End Sub
