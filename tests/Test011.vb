@@ -3,6 +3,7 @@ Imports System.Reflection
 Imports buchstaben
 
 Public Class Test011
+    Implements IDisposable
     ' The best list lives where the program puts it: <drive of the start folder>:\klausspiele.
     Private ReadOnly strBeste As String = Left(Application.StartupPath, 1) & ":\klausspiele\buchstaben.bst"
 
@@ -13,6 +14,7 @@ Public Class Test011
     ' Every test starts as the program does: fresh forms, the module state of a fresh start,
     ' and the best list as given (Nothing = the program writes its default list).
     Private Function NeuesSpiel(Optional besteListe As String() = Nothing) As Form1
+        TimerAuslaufen()
         ModBuchstaben.AlleBuchstaben.Clear()
         ModBuchstaben.AlleEingabeFelder.Clear()
         ModBuchstaben.intSpielRunde = 0
@@ -27,6 +29,18 @@ Public Class Test011
         f.Show()
         Return f
     End Function
+
+    ' An answering timer stops only on its next tick; let it, so it answers nothing in the next test.
+    Private Sub TimerAuslaufen()
+        For i = 1 To 5
+            Threading.Thread.Sleep(40)
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TimerAuslaufen()
+    End Sub
 
     Private Function Feld(f As Form1, n As Integer) As TextBox
         Return CType(f.GroupBox2.Controls("TextBox" & n), TextBox)
@@ -158,7 +172,7 @@ Public Class Test011
     Sub BesteListeZuruecksetzen()
         Dim f = NeuesSpiel({"A", "B", "C", "D", "E", "500", "400", "300", "200", "100"})
         Spiel(f, Dialoge.Mit(DialogResult.Yes),
-              Sub(d) CType(d, FrmBeste).CmdLoeschen.PerformClick(),
+              Sub(d) d.BeginInvoke(Sub() CType(d, FrmBeste).CmdLoeschen.PerformClick()),   ' outside the answering tick, so its question gets answered
               Dialoge.Mit(DialogResult.Yes))
         Assert.Equal({"Mira", "Bodo", "Lena", "Timo", "Nora", "900", "800", "700", "650", "600"}, File.ReadAllLines(strBeste))
     End Sub
@@ -219,6 +233,7 @@ Public Class Test011
     Sub NachEinemEintragGiltDerNeueFuenftePlatz()
         Dim f = NeuesSpiel()
         Spiel(f, Dialoge.Mit(DialogResult.Yes), Eintragen("Tester"))     ' list now ends with 650
+        TimerAuslaufen()
         Dialoge.Gesehen.Clear()
         Dialoge.Antworte(Sub(d) Dialoge.Mit(If(Dialoge.Alle(d).Any(Function(c) c.Text.Replace("&", "") = "No"), DialogResult.No, DialogResult.OK))(d))
         ' 3 x 180 for eight typed letters, 16 wrong terms, 80 for six typed letters: 620

@@ -74,6 +74,7 @@ Public Class Form1
 
     Private Sub StarteNeuesSpiel()
 
+        intSpielRunde = 0
         For intLoop = 0 To 14
             AlleEingabeFelder(intLoop).Text = ""
             AlleBuchstaben(intLoop).Text = ""

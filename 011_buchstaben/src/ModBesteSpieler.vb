@@ -164,6 +164,7 @@ Module ModBesteSpieler
                 Next
 
                 sw.Close()
+                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
 
 
             Catch ex As Exception
@@ -208,6 +209,7 @@ Module ModBesteSpieler
 
             Dim Ergebnis As DialogResult
             Ergebnis = MessageBox.Show("Möchtest Du Dich in die Liste der Besten Spieler eintragen?", "Eintrag möglich", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            booNurAnsehen = False
             If Ergebnis = DialogResult.Yes Then
 
                 '  eintragen in die Besten-Liste

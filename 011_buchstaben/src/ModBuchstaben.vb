@@ -77,7 +77,7 @@ Module ModBuchstaben
             intLang = .TxtBegriff.Text.Length
             .LblInfo.Text = "Der gesucht Begriff hat " & intLang & " Buchstaben."
 
-            .LstAlle.Items.Remove(intGesucht)        ' aktuellen Begriff löschen
+            .LstAlle.Items.RemoveAt(intGesucht)        ' aktuellen Begriff löschen
         End With
     End Sub
 
