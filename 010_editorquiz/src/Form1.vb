@@ -66,7 +66,7 @@ Public Class Form1
     End Sub
 
     Private Sub ZeigeAnzahl()
-        Dim intI As Integer = LstAlleFragen.Items.Count - 1
+        Dim intI As Integer = LstAlleFragen.Items.Count
 
         Dim strAnzahl As String
         Select Case intI
@@ -92,7 +92,7 @@ Public Class Form1
         EinenKatagogOeffnen(0)
     End Sub
 
-    Private Sub CmdEnde_Click(sender As Object, e As EventArgs) Handles CmdEnde.Click
+    Private Sub CmdEnde_Click(sender As Object, e As EventArgs) Handles CmdEnde.Click, MnuDatei_Beenden.Click
         Me.Close()
     End Sub
 
@@ -130,7 +130,7 @@ Public Class Form1
         MnuDatei_neu.Enabled = False
     End Sub
 
-    Private Sub CmdSpeichern_Click(sender As Object, e As EventArgs) Handles CmdSpeichern.Click
+    Private Sub CmdSpeichern_Click(sender As Object, e As EventArgs) Handles CmdSpeichern.Click, MnuDatei_Speichern.Click
         SpeichereFragenKatalog()
     End Sub
 
