@@ -1,11 +1,165 @@
+Imports System.Linq
 Imports dialoge_win
 
 Public Class Test008
+    Private f As Form1
+
+    Public Sub New()
+        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        dialoge_win.My.MyProject.Forms.Form1 = Nothing
+        f = dialoge_win.My.MyProject.Forms.Form1
+        f.Show()
+        Dialoge.Gesehen.Clear()
+    End Sub
+
+    ' Answers a message box with OK and keeps its text (Mono's message box holds it in msgbox_text).
+    Private Meldungen As New System.Collections.Generic.List(Of String)
+    Private Function Meldung() As Action(Of Form)
+        Return Sub(m)
+                   Meldungen.Add(CStr(m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
+                   Dialoge.Mit(DialogResult.OK)(m)
+               End Sub
+    End Function
+
+    Private Function Textdatei(name As String, inhalt As String) As String
+        Dim pfad = Path.GetFullPath(name)
+        File.WriteAllText(pfad, inhalt)
+        Return pfad
+    End Function
+
+    <Fact>
+    Sub Oeffnen1ZeigtDenInhaltDerDatei()
+        Dim pfad = Textdatei("eins.txt", "Hallo Welt")
+        Dialoge.Antworte(Dialoge.Datei(pfad))
+        f.CmdOpen1.PerformClick()
+        Assert.Equal("Hallo Welt", f.TxtInhalt.Text)
+        Assert.Equal(pfad, f.LblName.Text)
+    End Sub
+
+    <Fact>
+    Sub Oeffnen2ZeigtDenNamenDerDatei()
+        Dim pfad = Textdatei("zwei.txt", "x")
+        Dialoge.Antworte(Dialoge.Datei(pfad), Meldung())
+        f.CmdOpen2.PerformClick()
+        Assert.Equal(pfad, f.LblName.Text)
+        Assert.Equal({"Daten lesen"}, Meldungen)
+    End Sub
+
+    <Fact>
+    Sub Oeffnen3ZeigtNameGroesseUndErstellzeit()
+        Dim pfad = Textdatei("drei.txt", "12345")
+        Dialoge.Antworte(Dialoge.Datei(pfad), Meldung())
+        f.CmdOpen3.PerformClick()
+        Assert.Equal(pfad, f.TxtInhalt.Text)
+        Assert.StartsWith("Dateiname: drei.txt" & vbCrLf & "Größe: 5 Bytes" & vbCrLf & "Erstellt am: ", Meldungen.Single())
+    End Sub
+
+    <Fact>
+    Sub Speichern1ZeigtDenGewaehltenNamen()
+        Dim pfad = Path.GetFullPath("speichern1.txt")
+        File.Delete(pfad)
+        Dialoge.Antworte(Dialoge.Datei(pfad), Meldung())
+        f.CmdPpeichern1.PerformClick()
+        Assert.Equal(pfad, f.LblName.Text)
+        Assert.Equal({"Datei erfolgreich gespeichert."}, Meldungen)
+    End Sub
+
+    <Fact>
+    Sub Speichern2SchreibtDieTestzeile()
+        Dim pfad = Path.GetFullPath("speichern2.txt")
+        File.Delete(pfad)
+        Dialoge.Antworte(Dialoge.Datei(pfad), Dialoge.Mit(DialogResult.OK))
+        f.CmdSpeichern2.PerformClick()
+        Assert.Equal("Test des Datei Speichern Dialog.", File.ReadAllText(pfad))
+        Assert.Equal(pfad, f.LblName.Text)
+    End Sub
+
+    <Fact>
+    Sub FarbeFaerbtDieSchrift()
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        f.CmdFarbe.PerformClick()
+        Assert.Equal(Color.Black.ToArgb(), f.LblFarbe.ForeColor.ToArgb())
+    End Sub
+
+    <Fact>
+    Sub SchriftSetztDieGewaehlteSchrift()
+        Dim vorher = f.LblFarbe.Font
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        f.CmdSchrift.PerformClick()
+        Assert.NotSame(vorher, f.LblFarbe.Font)
+        Assert.Empty(Dialoge.Gesehen.Where(Function(g) g.Contains("abgedrochen")))
+    End Sub
+
+    <Fact>
+    Sub HintergrundfarbeFaerbtDasFenster()
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        f.CmdHintergrund.PerformClick()
+        Assert.Equal(Color.Black.ToArgb(), f.BackColor.ToArgb())
+    End Sub
+
+    <Fact>
+    Sub HintergrundbildWirdGesetzt()
+        Dim pfad = Path.GetFullPath("bild.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(pfad, Imaging.ImageFormat.Png)
+        End Using
+        Dialoge.Antworte(Dialoge.Datei(pfad))
+        f.CmdBild.PerformClick()
+        Assert.Equal(New Size(4, 4), f.BackgroundImage.Size)
+    End Sub
+
+    <Fact>
+    Sub LaufwerkeFuellenDieListe()
+        f.CmdLaufwerke.PerformClick()
+        f.CmdLaufwerke.PerformClick()
+        Assert.Contains("Name:  /", f.LstLaufwerke.Items.Cast(Of String)())
+        Assert.Single(f.LstLaufwerke.Items.Cast(Of String)().Where(Function(s) s = "Name:  /"))
+    End Sub
+
+    <Fact>
+    Sub DruckerOhneDruckerZeigtDenFehler()
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK), Meldung())
+        f.CmdDrucker.PerformClick()
+        Assert.StartsWith("Print:", Dialoge.Gesehen(0))
+        Assert.StartsWith("Drucker Fehler: ", Meldungen.Single())
+    End Sub
+
+    <Fact>
+    Sub VorschauOhneDruckerZeigtDenFehler()
+        Dialoge.Antworte(Meldung(), Dialoge.Mit(DialogResult.OK))
+        f.CmdVorschau.PerformClick()
+        Assert.Equal(2, Dialoge.Gesehen.Count)
+        Assert.Equal("No printers are installed.", Meldungen.Single())
+        Assert.Contains("Page 1", Dialoge.Gesehen(1))
+    End Sub
+
+    <Fact>
+    Sub SeiteneinrichtungOhneDruckerZeigtDenFehler()
+        Dialoge.Antworte(Meldung(), Meldung())
+        f.CmdSeite.PerformClick()
+        Assert.Equal({"No printers are installed.", "Seiteneinrichtung abgebrochen."}, Meldungen)
+    End Sub
+
+    <Fact>
+    Sub ExplorerZeigtDenGewaehltenOrdner()
+        Dialoge.Antworte(Sub(d)
+                             Dim baum = Dialoge.Alle(d).OfType(Of TreeView)().First()
+                             baum.SelectedNode = baum.Nodes(0)
+                             Dialoge.Mit(DialogResult.OK)(d)
+                         End Sub)
+        f.CmdExplorer.PerformClick()
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), f.LblPfad.Text)
+    End Sub
+
     <Fact>
     Sub NotePadStartetDenEditor()
         Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs")) & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Dim f = dialoge_win.My.MyProject.Forms.Form1
-        f.Show()
         f.CmdEditor.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub FensterSchliessen()
+        f.CmdEnde.PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 End Class
