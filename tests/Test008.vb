@@ -21,6 +21,24 @@ Public Class Test008
                End Sub
     End Function
 
+    ' Types into a text box through its own message handling (WM_CHAR, then WM_KEYUP), as a key press would.
+    Private Sub Tippe(box As TextBox, text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        box.SelectAll()
+        For Each c As Char In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H101, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ' Answers the colour dialog: types a value into one of its boxes (3 = red, 5 = blue), then OK.
+    Private Function Farbwahl(box As Integer, wert As String) As Action(Of Form)
+        Return Sub(d)
+                   Tippe(Dialoge.Alle(d).OfType(Of TextBox)().ElementAt(box), wert)
+                   Dialoge.Mit(DialogResult.OK)(d)
+               End Sub
+    End Function
+
     Private Function Textdatei(name As String, inhalt As String) As String
         Dim pfad = Path.GetFullPath(name)
         File.WriteAllText(pfad, inhalt)
@@ -76,25 +94,33 @@ Public Class Test008
 
     <Fact>
     Sub FarbeFaerbtDieSchrift()
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        Dialoge.Antworte(Farbwahl(3, "200"))
         f.CmdFarbe.PerformClick()
-        Assert.Equal(Color.Black.ToArgb(), f.LblFarbe.ForeColor.ToArgb())
+        Assert.Equal(Color.FromArgb(200, 0, 0).ToArgb(), f.LblFarbe.ForeColor.ToArgb())
     End Sub
 
     <Fact>
     Sub SchriftSetztDieGewaehlteSchrift()
-        Dim vorher = f.LblFarbe.Font
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        ' The size list offers 8 to 20 only (MinSize, MaxSize); 14 and Bold are chosen.
+        Dim groessen = ""
+        Dialoge.Antworte(Sub(d)
+                             Dim listen = Dialoge.Alle(d).OfType(Of ListBox)().ToList()
+                             groessen = String.Join(" ", listen(0).Items.Cast(Of Object)())
+                             listen(0).SelectedIndex = 5
+                             listen(1).SelectedIndex = 1
+                             Dialoge.Mit(DialogResult.OK)(d)
+                         End Sub)
         f.CmdSchrift.PerformClick()
-        Assert.NotSame(vorher, f.LblFarbe.Font)
-        Assert.Empty(Dialoge.Gesehen.Where(Function(g) g.Contains("abgedrochen")))
+        Assert.Equal("8 9 10 11 12 14 16 18 20", groessen)
+        Assert.Equal(14, f.LblFarbe.Font.Size)
+        Assert.True(f.LblFarbe.Font.Bold)
     End Sub
 
     <Fact>
     Sub HintergrundfarbeFaerbtDasFenster()
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        Dialoge.Antworte(Farbwahl(5, "200"))
         f.CmdHintergrund.PerformClick()
-        Assert.Equal(Color.Black.ToArgb(), f.BackColor.ToArgb())
+        Assert.Equal(Color.FromArgb(0, 0, 200).ToArgb(), f.BackColor.ToArgb())
     End Sub
 
     <Fact>
