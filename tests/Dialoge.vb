@@ -2,6 +2,7 @@
 ' so a test runs through the program's own code and still ends by itself.
 Imports System.Collections.Generic
 Imports System.Linq
+Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -62,6 +63,25 @@ Public Module Dialoge
                    Dim ok = Alle(f).OfType(Of Button)().First(Function(b) b.Visible AndAlso (b.Text.Contains("Open") OrElse b.Text.Contains("Save") OrElse b.Text.Contains("OK")))
                    ok.PerformClick()
                End Sub
+    End Function
+
+    ''' <summary>Raises a control's Click as a mouse click does (a PictureBox or Label has no PerformClick).</summary>
+    Public Sub Klick(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types into a text box through its own message handling (WM_CHAR, then WM_KEYUP), as a key press would.</summary>
+    Public Sub Tippe(box As TextBox, text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each c As Char In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H101, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>The text of a message box: Mono's draws it itself, so no control holds it.</summary>
+    Public Function MeldungsText(m As Form) As String
+        Return CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
     End Function
 
     Public Function Alle(c As Control) As IEnumerable(Of Control)

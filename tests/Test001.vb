@@ -36,20 +36,6 @@ Public Class Test001
         Return f
     End Function
 
-    ' A PictureBox has no PerformClick: OnClick raises its Click event as a mouse click does.
-    Private Sub Klick(pic As PictureBox)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pic, {EventArgs.Empty})
-    End Sub
-
-    ' Mono's file dialog lists its file-type box before its name box, so Dialoge.Datei would type
-    ' into the wrong one: type into the editable box and press Open/Save.
-    Private Function DateiWaehlen(pfad As String) As Action(Of Form)
-        Return Sub(d)
-                   Dialoge.Alle(d).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = pfad
-                   Dialoge.Alle(d).OfType(Of Button)().First(Function(b) b.Visible AndAlso (b.Text = "Open" OrElse b.Text = "Save")).PerformClick()
-               End Sub
-    End Function
-
     Private Function Tafel(f As Form1) As List(Of String)
         Return Enumerable.Range(0, 20).Select(Function(i) f.GroupBox2.Controls("Label" & i).Text).Where(Function(t) t <> "").ToList()
     End Function
@@ -228,7 +214,7 @@ Public Class Test001
         Dim datei = Path.Combine(Path.GetTempPath(), "test001.rec")
         File.Delete(datei)
         Fehlwurf(f)
-        Dialoge.Antworte(DateiWaehlen(datei))
+        Dialoge.Antworte(Dialoge.Datei(datei))
         f.MnuSpiel_Speichern.PerformClick()
         Assert.Equal({"kunst", "1", "0"}, File.ReadAllLines(datei))
     End Sub
@@ -238,7 +224,7 @@ Public Class Test001
         Dim f = NeuesFenster()
         Dim datei = Path.Combine(Path.GetTempPath(), "test001.rec")
         File.WriteAllLines(datei, {"kunst", "5", "40"})
-        Dialoge.Antworte(DateiWaehlen(datei), Dialoge.Mit(DialogResult.OK))   ' then the code's "ansehen" note
+        Dialoge.Antworte(Dialoge.Datei(datei), Dialoge.Mit(DialogResult.OK))   ' then the code's "ansehen" note
         f.MnuSpiel_Laden.PerformClick()
         Assert.Equal("5", f.LblRu.Text)
         Assert.Equal("40", f.LblAlle.Text)

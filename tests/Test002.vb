@@ -31,10 +31,10 @@ Public Class Test002
         Return f
     End Function
 
-    ' A PictureBox has no public click path: raise its Click through OnClick.
+    ' Clicks the cards at these places of the table.
     Private Sub Klick(ParamArray pos() As Integer)
         For Each i In pos
-            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ZeichneKarte(i), {EventArgs.Empty})
+            Dialoge.Klick(ZeichneKarte(i))
         Next
     End Sub
 

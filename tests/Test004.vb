@@ -13,15 +13,6 @@ Public Class Test004
         f.Show()
     End Sub
 
-    ' Types into a text box through its own message handling (WM_CHAR, then WM_KEYUP), as a key press would.
-    Private Sub Tippe(box As TextBox, text As String)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each c As Char In text
-            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-            wndProc.Invoke(box, {Message.Create(box.Handle, &H101, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
-        Next
-    End Sub
-
     <Fact>
     Sub NeuerKatalogGibtDieEingabeFrei()
         f.CmdNeu.PerformClick()

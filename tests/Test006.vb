@@ -46,14 +46,6 @@ Public Class Test006
         Ereignis(f.Controls("PictureBox" & i), "OnMouseClick", New MouseEventArgs(knopf, 1, 1, 1, 0))
     End Sub
 
-    ' Wie Dialoge.Datei, aber in das Namensfeld: das erste Kombifeld ist hier der Dateityp-Filter.
-    Private Function Datei() As Action(Of Form)
-        Return Sub(d)
-                   Dialoge.Alle(d).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*.")).Text = Spielstand
-                   Dialoge.Alle(d).OfType(Of Button)().First(Function(b) b.Visible AndAlso (b.Text = "Save" OrElse b.Text = "Open")).PerformClick()
-               End Sub
-    End Function
-
     Private Function Suche(diamant As Boolean) As Integer
         Return Enumerable.Range(0, 64).First(Function(i) booEinDiamant(i) = diamant AndAlso Not booGefunden(i) AndAlso Not booFehler(i))
     End Function
@@ -159,7 +151,7 @@ Public Class Test006
         Dim f = Start()
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
-        Dialoge.Antworte(Datei())
+        Dialoge.Antworte(Dialoge.Datei(Spielstand))
         f.MnuSpiel_Save.PerformClick()
         Assert.Equal({"diamanten", "2400", "1"}, File.ReadAllLines(Spielstand))
         Assert.True(f.PicSave.Visible)
@@ -170,12 +162,12 @@ Public Class Test006
         Dim f = Start()
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
-        Dialoge.Antworte(Datei())
+        Dialoge.Antworte(Dialoge.Datei(Spielstand))
         f.MnuSpiel_Save.PerformClick()
         Ruhe()
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
-        Ereignis(f.PicSave, "OnClick", EventArgs.Empty)
+        Klick(f.PicSave)
         Assert.Equal({"diamanten", "2500", "2"}, File.ReadAllLines(Spielstand))
     End Sub
 
@@ -185,7 +177,7 @@ Public Class Test006
         Dim f = Start()
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Datei())
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Dialoge.Datei(Spielstand))
         f.MnuSpiel_open.PerformClick()
         Assert.StartsWith("Spielstand laden", Dialoge.Gesehen(Dialoge.Gesehen.Count - 2))
         Assert.Equal("999", f.LblPu.Text)
@@ -204,7 +196,7 @@ Public Class Test006
                                                             Beste().TxtSpieler0.Text = "Ada"
                                                             Beste().CmdOK.PerformClick()
                                                         End Sub)
-        Ereignis(f.PicBest, "OnClick", EventArgs.Empty)
+        Klick(f.PicBest)
         Assert.Equal({"Ada", "Mia", "Zenvobex", "Lea", "Jonas"}, File.ReadAllLines(strDateiBeste).Take(5))
         Assert.Equal("2400", File.ReadAllLines(strDateiBeste)(5))
     End Sub
@@ -235,7 +227,7 @@ Public Class Test006
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
         Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Sub(d) d.BeginInvoke(Sub() Beste().CmdLoeschen.PerformClick()), Dialoge.Mit(DialogResult.Yes))
-        Ereignis(f.PicBest, "OnClick", EventArgs.Empty)
+        Klick(f.PicBest)
         Assert.Equal("Mia", File.ReadAllLines(strDateiBeste)(0))
         Assert.Equal("Mia", Beste().LstName.Items(0))
     End Sub

@@ -26,16 +26,11 @@ Public Class Test007
         Return f
     End Function
 
-    ' A PictureBox has no public click path.
-    Private Sub Klick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ' Mono's MessageBox draws its text itself: read it, then answer.
+    ' Reads a message box's text, then answers.
     Private Texte As New List(Of String)
     Private Function Lies(ergebnis As DialogResult) As Action(Of Form)
         Return Sub(d)
-                   Texte.Add(d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d))
+                   Texte.Add(Dialoge.MeldungsText(d))
                    Dialoge.Mit(ergebnis)(d)
                End Sub
     End Function

@@ -12,29 +12,21 @@ Public Class Test008
         Dialoge.Gesehen.Clear()
     End Sub
 
-    ' Answers a message box with OK and keeps its text (Mono's message box holds it in msgbox_text).
+    ' Answers a message box with OK and keeps its text.
     Private Meldungen As New System.Collections.Generic.List(Of String)
     Private Function Meldung() As Action(Of Form)
         Return Sub(m)
-                   Meldungen.Add(CStr(m.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
+                   Meldungen.Add(Dialoge.MeldungsText(m))
                    Dialoge.Mit(DialogResult.OK)(m)
                End Sub
     End Function
 
-    ' Types into a text box through its own message handling (WM_CHAR, then WM_KEYUP), as a key press would.
-    Private Sub Tippe(box As TextBox, text As String)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        box.SelectAll()
-        For Each c As Char In text
-            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-            wndProc.Invoke(box, {Message.Create(box.Handle, &H101, New IntPtr(AscW(c)), IntPtr.Zero)})
-        Next
-    End Sub
-
     ' Answers the colour dialog: types a value into one of its boxes (3 = red, 5 = blue), then OK.
     Private Function Farbwahl(box As Integer, wert As String) As Action(Of Form)
         Return Sub(d)
-                   Tippe(Dialoge.Alle(d).OfType(Of TextBox)().ElementAt(box), wert)
+                   Dim feld = Dialoge.Alle(d).OfType(Of TextBox)().ElementAt(box)
+                   feld.SelectAll()
+                   Tippe(feld, wert)
                    Dialoge.Mit(DialogResult.OK)(d)
                End Sub
     End Function

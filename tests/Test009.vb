@@ -21,7 +21,7 @@ Public Class Test009
 
     ' A PictureBox has no public click: raise its Click event as the mouse would.
     Private Sub Klicke(f As Form1, n As Integer)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Feld(f, n), {EventArgs.Empty})
+        Klick(Feld(f, n))
     End Sub
 
     Private Sub WarteAufTimer(f As Form1)

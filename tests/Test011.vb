@@ -100,11 +100,7 @@ Public Class Test011
         Dim f = NeuesSpiel()
         Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "test011.beg")
         File.WriteAllLines(katalog, {"APFEL", "BIRNE"})
-        ' Dialoge.Datei would type into the filter box (the first ComboBox); the name box is the last one.
-        Dialoge.Antworte(Sub(d)
-                             Dialoge.Alle(d).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = katalog
-                             Dialoge.Alle(d).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                         End Sub, Dialoge.Mit(DialogResult.OK))   ' then the code's "Daten lesen aus Pfad" note
+        Dialoge.Antworte(Dialoge.Datei(katalog), Dialoge.Mit(DialogResult.OK))   ' then the code's "Daten lesen aus Pfad" note
         f.MnuSpiel_Katalog.PerformClick()
         Assert.Equal({"APFEL", "BIRNE"}, f.LstAlle.Items.Cast(Of String)().ToArray())
     End Sub

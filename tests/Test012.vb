@@ -31,11 +31,6 @@ Public Class Test012
         Return f
     End Function
 
-    ' A PictureBox has no public click: raise its Click event as the control itself does.
-    Private Sub Klicke(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Sub Wuerfle(f As Form1, ParamArray augen() As Integer)
         w.Augen = augen
         f.CmdWuerfeln.PerformClick()
@@ -80,15 +75,15 @@ Public Class Test012
     <Fact>
     Sub AbgelegterWuerfelBehaeltSeineAugen()
         Dim f = NeuesFenster()
-        Klicke(f.PicWuerfel1)                 ' before the first roll the dice are locked
+        Klick(f.PicWuerfel1)                 ' before the first roll the dice are locked
         Assert.True(f.PicWuerfel1.Visible)
         Wuerfle(f, 4, 1, 1, 1, 1)
-        Klicke(f.PicWuerfel1)
+        Klick(f.PicWuerfel1)
         Assert.False(f.PicWuerfel1.Visible)
         Assert.True(f.PicWuerfel6.Visible)
         Wuerfle(f, 2)
         Assert.Equal({"4", "2", "2", "2", "2"}, f.LstZahlen.Items.Cast(Of String)())
-        Klicke(f.PicWuerfel6)
+        Klick(f.PicWuerfel6)
         Assert.True(f.PicWuerfel1.Visible)
         Assert.False(f.PicWuerfel6.Visible)
     End Sub
@@ -112,7 +107,7 @@ Public Class Test012
         Assert.Equal("9", f.LblSumme.Text)
         Assert.StartsWith("Du hast die 3'er gewählt.", f.LblInfo.Text)
         Assert.False(f.CmdSumme1.Enabled)
-        Klicke(f.PicZurueck3)
+        Klick(f.PicZurueck3)
         Assert.False(f.PicZurueck3.Visible)
         Assert.Equal("0", f.LblSumme.Text)
         Assert.True(f.CmdSumme3.Enabled)
@@ -140,7 +135,7 @@ Public Class Test012
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         Wuerfle(f, 5)
         For Each p In {f.PicWuerfel1, f.PicWuerfel2, f.PicWuerfel3, f.PicWuerfel4, f.PicWuerfel5}
-            Klicke(p)
+            Klick(p)
         Next
         Dialoge.Antworte()
         Wuerfle(f, 5)

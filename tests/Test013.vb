@@ -14,11 +14,6 @@ Public Class Test013
         f.Show()
     End Sub
 
-    ' A label has no public click; this raises its Click event as a mouse click does.
-    Private Sub Klick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Function Feld(n As Integer) As Label
         Return CType(f.Controls("Label" & n), Label)
     End Function

@@ -25,11 +25,6 @@ Public Class Test014
         ZeichneAuswahlAufheben()
     End Sub
 
-    ' A PictureBox has no public click path: raise its Click through the protected Control.OnClick.
-    Private Sub Klick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' The hidden picture holder the board draws with.
     Private ReadOnly Property Bilder As FrmEinsiedler
         Get

@@ -30,7 +30,7 @@ Public Class Test015
 
     ' A PictureBox has no public click path.
     Private Sub Klick(f As Form1, platz As Integer)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Controls.Find("PictureBox" & platz, True)(0), {EventArgs.Empty})
+        Dialoge.Klick(f.Controls.Find("PictureBox" & platz, True)(0))
     End Sub
 
     Private Function Platz(bild As Integer) As Integer
@@ -72,7 +72,7 @@ Public Class Test015
         Dim f = NeuesFenster()
         Dim texte As New List(Of String)
         Dialoge.Antworte(Sub(d)
-                             texte.Add(d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d))
+                             texte.Add(Dialoge.MeldungsText(d))
                              Dialoge.Mit(DialogResult.OK)(d)
                          End Sub)
         For p = 0 To 5
