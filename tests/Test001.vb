@@ -3,7 +3,6 @@ Imports System.Reflection
 Imports rechenkunst
 
 Public Class Test001
-    Implements IDisposable
     ' The best list lies on "<drive>:\cylafen": under Mono with MONO_IOMAP the drive of "/..." is "/:".
     Private Const Beste As String = "/:/cylafen/rechenkunst.bst"
 
@@ -11,22 +10,9 @@ Public Class Test001
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
     End Sub
 
-    ' Dialog answers (Dialoge.Antworte) stop at their next tick with no dialog open: let them tick,
-    ' before and after each test, so none answers another test's dialog.
-    Private Sub Ruhe()
-        For i = 1 To 10
-            Application.DoEvents() : Threading.Thread.Sleep(30)
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ruhe()
-    End Sub
-
     ' A fresh window, loaded as at program start. The modules keep the old window's controls in
     ' their lists (filled once per start), so those are emptied first.
     Private Function NeuesFenster(ParamArray bestenListe() As String) As Form1
-        Ruhe()
         Directory.CreateDirectory("/:/cylafen")
         If bestenListe.Length = 0 Then File.Delete(Beste) Else File.WriteAllLines(Beste, bestenListe)
         AlleZahlen.Clear() : ZeichneWuerfel.Clear() : RechenZeichen.Clear() : BildNr.Clear()

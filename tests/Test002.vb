@@ -10,9 +10,6 @@ Public Class Test002
 
     ' A fresh Form1 deals anew in its Load; IniArray appends, so the lists start empty.
     Private Function NeuesFenster() As Form1
-        ' Lets the answer timers of earlier tests run out, so they don't take this test's dialogs.
-        Dim bis = Now.AddMilliseconds(150)
-        Do While Now < bis : Application.DoEvents() : Loop
         gute_13.My.MyProject.Forms.Form1 = Nothing
         ZeichneKarte.Clear() : MarkierteKarte.Clear() : KartenNr.Clear()
         Dim f = gute_13.My.MyProject.Forms.Form1

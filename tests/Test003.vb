@@ -20,7 +20,6 @@ Public Class Test003
 
     ' Start mit der Standardliste.
     Private Function Start() As Form1
-        Ruhe()
         Dim f = Neu()
         ErzeugeNeueDateiBesteSpieler() : LeseDatenBesterSpieler()
         Return f
@@ -41,15 +40,8 @@ Public Class Test003
                                                             Beste().CmdOk.PerformClick()
                                                         End Sub)
         f.CmdEintragen.PerformClick()
-        Ruhe()
     End Sub
 
-    ' Lässt Monos Dialogschleife und die Antwort-Timer auslaufen.
-    Private Sub Ruhe()
-        For i = 1 To 10
-            Application.DoEvents() : Threading.Thread.Sleep(30)
-        Next
-    End Sub
 
     <Fact>
     Sub LaedtDieListeBeimStart()

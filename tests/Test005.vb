@@ -12,8 +12,6 @@ Public Class Test005
     ' A fresh main window as at program start, with the given best list (none: the default one).
     ' The modules hold the controls of the forms and the counters, so they start empty, too.
     Private Function Fenster(Optional bst As String = Nothing) As quiz.Form1
-        ' Lets the answer timers of an earlier test see that their dialogs are gone and stop.
-        For n = 1 To 3 : Threading.Thread.Sleep(40) : Application.DoEvents() : Next
         If bst Is Nothing Then File.Delete(strBst) Else File.WriteAllText(strBst, bst.Replace(" ", vbCrLf) & vbCrLf)
         Antworten.Clear() : Auswahl.Clear() : NameSpieler.Clear() : BesteWerte.Clear()
         intAnzahlFragen = 0 : intAllePunkte = 0 : booNurAnsehen = True

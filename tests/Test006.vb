@@ -12,7 +12,6 @@ Public Class Test006
 
     ' Frischer Programmstart mit der Standard-Bestenliste.
     Private Function Start() As Form1
-        Ruhe()
         diamantensuche.My.MyProject.Forms.Form1 = Nothing
         NameSpieler.Clear() : BesteWerte.Clear()
         booNurAnsehen = True : intSpeichernWiederholen = 0
@@ -29,13 +28,6 @@ Public Class Test006
     Private Function Dia() As FrmDiamanten
         Return diamantensuche.My.MyProject.Forms.FrmDiamanten
     End Function
-
-    ' Lässt Monos Dialogschleife und die Antwort-Timer auslaufen.
-    Private Sub Ruhe()
-        For i = 1 To 10
-            Application.DoEvents() : Threading.Thread.Sleep(30)
-        Next
-    End Sub
 
     ' Ein Klick wie mit der Maus (PictureBox und Form haben keinen öffentlichen Weg).
     Private Sub Ereignis(c As Control, name As String, e As EventArgs)
@@ -164,7 +156,6 @@ Public Class Test006
         SpieleRundeZuEnde(f)
         Dialoge.Antworte(Dialoge.Datei(Spielstand))
         f.MnuSpiel_Save.PerformClick()
-        Ruhe()
         f.CmdOK.PerformClick()
         SpieleRundeZuEnde(f)
         Klick(f.PicSave)
@@ -212,7 +203,6 @@ Public Class Test006
         f.MnuInfo_Beste.PerformClick()
         Assert.Equal("MiaFalse", gesehen)
         ' ein zweites Ansehen schreibt die Datei nicht neu
-        Ruhe()
         File.SetLastWriteTime(strDateiBeste, New Date(2000, 1, 1))
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         f.MnuInfo_Beste.PerformClick()
@@ -249,7 +239,6 @@ Public Class Test006
         Dialoge.Gesehen.Clear()
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         f.MnuInfo_Anleitung.PerformClick()
-        Ruhe()
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         Ereignis(f, "OnKeyDown", New KeyEventArgs(Keys.F1))
         ' Mono kann hier kein Dokument an den Desktop geben: der Fehlerweg des Codes zeigt eine Meldung
@@ -270,7 +259,6 @@ Public Class Test006
         Dialoge.Antworte(Dialoge.Mit(DialogResult.No))
         f.CmdEnde.PerformClick()
         Assert.True(f.Visible)
-        Ruhe()
         Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes))
         f.MnuSpiel_beenden.PerformClick()
         Assert.False(f.Visible)

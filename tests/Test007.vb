@@ -4,17 +4,9 @@ Imports System.Reflection
 Imports schiebespiel_2026
 
 Public Class Test007
-    Implements IDisposable
 
     Public Sub New()
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        Dispose()
-    End Sub
-
-    ' A Dialoge.Antworte timer stops only on a tick with nothing left to answer: give it a message loop,
-    ' so it cannot answer the next test's dialog.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For i = 1 To 3 : Threading.Thread.Sleep(50) : Application.DoEvents() : Next
     End Sub
 
     ' A fresh window: Form1_Load fills AlleSteine again, so the old tiles go first.

@@ -3,7 +3,6 @@ Imports System.Reflection
 Imports buchstaben
 
 Public Class Test011
-    Implements IDisposable
     ' The best list lives where the program puts it: <drive of the start folder>:\klausspiele.
     Private ReadOnly strBeste As String = Left(Application.StartupPath, 1) & ":\klausspiele\buchstaben.bst"
 
@@ -14,7 +13,6 @@ Public Class Test011
     ' Every test starts as the program does: fresh forms, the module state of a fresh start,
     ' and the best list as given (Nothing = the program writes its default list).
     Private Function NeuesSpiel(Optional besteListe As String() = Nothing) As Form1
-        TimerAuslaufen()
         ModBuchstaben.AlleBuchstaben.Clear()
         ModBuchstaben.AlleEingabeFelder.Clear()
         ModBuchstaben.intSpielRunde = 0
@@ -29,18 +27,6 @@ Public Class Test011
         f.Show()
         Return f
     End Function
-
-    ' An answering timer stops only on its next tick; let it, so it answers nothing in the next test.
-    Private Sub TimerAuslaufen()
-        For i = 1 To 5
-            Threading.Thread.Sleep(40)
-            Application.DoEvents()
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TimerAuslaufen()
-    End Sub
 
     Private Function Feld(f As Form1, n As Integer) As TextBox
         Return CType(f.GroupBox2.Controls("TextBox" & n), TextBox)
@@ -229,7 +215,6 @@ Public Class Test011
     Sub NachEinemEintragGiltDerNeueFuenftePlatz()
         Dim f = NeuesSpiel()
         Spiel(f, Dialoge.Mit(DialogResult.Yes), Eintragen("Tester"))     ' list now ends with 650
-        TimerAuslaufen()
         Dialoge.Gesehen.Clear()
         Dialoge.Antworte(Sub(d) Dialoge.Mit(If(Dialoge.Alle(d).Any(Function(c) c.Text.Replace("&", "") = "No"), DialogResult.No, DialogResult.OK))(d))
         ' 3 x 180 for eight typed letters, 16 wrong terms, 80 for six typed letters: 620
