@@ -205,16 +205,48 @@ Public Class Test001
         Assert.Equal({"kunst", "1", "0"}, File.ReadAllLines(datei))
     End Sub
 
+    Private Sub LadeSpielstand(f As Form1, runde As String, punkte As String)
+        Dim datei = Path.Combine(Path.GetTempPath(), "test001.rec")
+        File.WriteAllLines(datei, {"kunst", runde, punkte})
+        Dialoge.Antworte(Dialoge.Datei(datei), Dialoge.Mit(DialogResult.OK))   ' then the code's "ansehen" note
+        f.MnuSpiel_Laden.PerformClick()
+    End Sub
+
     <Fact>
     Sub SpielstandLaden()
         Dim f = NeuesFenster()
-        Dim datei = Path.Combine(Path.GetTempPath(), "test001.rec")
-        File.WriteAllLines(datei, {"kunst", "5", "40"})
-        Dialoge.Antworte(Dialoge.Datei(datei), Dialoge.Mit(DialogResult.OK))   ' then the code's "ansehen" note
-        f.MnuSpiel_Laden.PerformClick()
+        LadeSpielstand(f, "5", "40")
         Assert.Equal("5", f.LblRu.Text)
         Assert.Equal("40", f.LblAlle.Text)
         Assert.Equal(15, Tafel(f).Count)
+    End Sub
+
+    <Fact>
+    Sub SpielstandLadenNachDemSpielende()
+        Dim f = NeuesFenster()
+        LadeSpielstand(f, "19", "0")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))   ' the note that 0 points make no entry
+        Fehlwurf(f)
+        Assert.Equal("&Neues Spiel", f.CmdWuerfeln.Text)
+        LadeSpielstand(f, "5", "40")
+        f.CmdWuerfeln.PerformClick()
+        Assert.Equal("6", f.LblRu.Text)
+        Assert.Equal("40", f.LblAlle.Text)
+    End Sub
+
+    <Fact>
+    Sub NachDemEintragGiltDerNeueFuenftePlatz()
+        Dim f = NeuesFenster("A", "B", "C", "D", "E", "50", "40", "30", "20", "0")
+        LadeSpielstand(f, "19", "25")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Sub(d) CType(d, FrmBeste).CmdOK.PerformClick())
+        Fehlwurf(f)
+        f.CmdWuerfeln.PerformClick()   ' > Neues Spiel <
+        LadeSpielstand(f, "19", "15")
+        ' 15 is not above the new fifth place (20): the note, not the question (its first button, then the entry dialog).
+        Dialoge.Antworte(Sub(d) Dialoge.Alle(d).OfType(Of Button)().First(Function(b) b.Visible).PerformClick(), Dialoge.Mit(DialogResult.Cancel))
+        Fehlwurf(f)
+        Assert.Equal("Rechenkünstler: OK", Dialoge.Gesehen.Last())
+        Assert.Equal({"A", "B", "C", "Spieler", "D", "50", "40", "30", "25", "20"}, File.ReadAllLines(Beste))
     End Sub
 
     <Fact>

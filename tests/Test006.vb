@@ -64,6 +64,9 @@ Public Class Test006
         SpieleRundeZuEnde(f)
         Assert.Equal("0", f.LblDi.Text)
         Assert.Equal("2400", f.LblPu.Text)
+        Feld(f, Array.IndexOf(booEinDiamant, False))    ' nach dem Gewinn zählt kein Klick mehr
+        Assert.Equal("2400", f.LblPu.Text)
+        Assert.Equal("0", f.LblDi.Text)
         Assert.True(f.CmdOK.Enabled And f.MnuSpiel_Weiter.Enabled And f.MnuSpiel_Save.Enabled)
         f.MnuSpiel_Weiter.PerformClick()
         Assert.Equal("2", f.LblRu.Text)
@@ -190,6 +193,7 @@ Public Class Test006
         Klick(f.PicBest)
         Assert.Equal({"Ada", "Mia", "Zenvobex", "Lea", "Jonas"}, File.ReadAllLines(strDateiBeste).Take(5))
         Assert.Equal("2400", File.ReadAllLines(strDateiBeste)(5))
+        Assert.Equal(CInt(File.ReadAllLines(strDateiBeste)(9)), intKeinsterWert)   ' der neue 5. Platz
     End Sub
 
     <Fact>

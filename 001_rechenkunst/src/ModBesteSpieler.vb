@@ -160,6 +160,8 @@ Module ModBesteSpieler
                     ndatStreamWriter.WriteLine(.LstPunkte.Items(count))
                 Next
                 ndatStreamWriter.Close()
+                ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
+                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
 
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.",

@@ -175,7 +175,8 @@ Module ModDateiZugriff
             'Übergabe an die Form
             .LblRu.Text = CStr(intSpielRunde)
             .LblAlle.Text = CStr(intGesamtergebnis)
-            ' Enabling and focusing the dice button lets the player continue straight away.
+            ' Naming, enabling and focusing the dice button lets the player continue straight away.
+            .CmdWuerfeln.Text = "&Würfeln"
             .CmdWuerfeln.Enabled = True
             .CmdWuerfeln.Select()
             'Freigeben des benötigten Würfels

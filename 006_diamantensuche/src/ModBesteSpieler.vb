@@ -125,6 +125,8 @@ Module ModBesteSpieler
 
                 'Dateistream schließen
                 flWrite.Close()
+                ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
+                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.", "Beste Spieler",
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)

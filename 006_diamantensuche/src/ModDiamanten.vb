@@ -132,7 +132,10 @@ Module ModDiamanten
         With Form1
             .LblDi.Text = intNoch
             If intNoch = 0 Then
-                'Runde gewonnen: 100 Punkte minus 10 je Fehlversuch
+                'Runde gewonnen: 100 Punkte minus 10 je Fehlversuch; weitere Klicks werden ignoriert
+                For i As Integer = 0 To 63
+                    booGefunden(i) = True
+                Next
                 .LblPu.Text = CInt(.LblPu.Text) + intPunkteProRunde - 10 * intFehlVersuche
                 .LblInfo.ForeColor = Color.DarkGreen
                 .LblInfo.Text = "Alle Diamanten gefunden!" & vbCrLf & "Klicke auf > Weiter <."
