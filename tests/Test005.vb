@@ -151,13 +151,18 @@ Public Class Test005
 
     <Fact>
     Sub SpielanleitungOeffnen()
-        ' Mono here cannot hand a document to the desktop: the code shows the error in a MessageBox.
+        ' Mono here cannot hand a document to the desktop: it tries to run the file it found, and
+        ' the code shows that error in a MessageBox without caption.
         Dim f = Fenster()
-        Dim vorher = Dialoge.Gesehen.Count
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        Dim text = ""
+        Dialoge.Gesehen.Clear()
+        Dialoge.Antworte(Sub(m)
+                             text = Dialoge.MeldungsText(m)
+                             Dialoge.Mit(DialogResult.OK)(m)
+                         End Sub)
         f.MnuInfo_Anleitung.PerformClick()
-        Assert.True(File.Exists("quiz_2026.xps"))
-        Assert.True(Dialoge.Gesehen.Count <= vorher + 1)
+        Assert.Equal(": OK", Dialoge.Gesehen.Single())
+        Assert.Equal("Access denied", text)
     End Sub
 
     <Fact>

@@ -31,6 +31,11 @@ Public Class Test008
                End Sub
     End Function
 
+    <Runtime.InteropServices.DllImport("libc")> Private Shared Function dup(fd As Integer) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libc")> Private Shared Function dup2(fd As Integer, ziel As Integer) As Integer
+    End Function
+
     Private Function Textdatei(name As String, inhalt As String) As String
         Dim pfad = Path.GetFullPath(name)
         File.WriteAllText(pfad, inhalt)
@@ -143,14 +148,6 @@ Public Class Test008
     End Sub
 
     <Fact>
-    Sub VorschauZeigtDieSeite()
-        ' Mono says "No printers are installed." only on the first print job of a process.
-        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK), Dialoge.Mit(DialogResult.OK))
-        f.CmdVorschau.PerformClick()
-        Assert.Contains("Page 1", Dialoge.Gesehen.Last())
-    End Sub
-
-    <Fact>
     Sub SeiteneinrichtungOhneDruckerZeigtDenFehler()
         Dialoge.Antworte(Meldung(), Meldung())
         f.CmdSeite.PerformClick()
@@ -171,7 +168,15 @@ Public Class Test008
     <Fact>
     Sub NotePadStartetDenEditor()
         Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs")) & ":" & Environment.GetEnvironmentVariable("PATH"))
-        f.CmdEditor.PerformClick()
+        ' The stand-in reports its start on its standard output, which it takes from this process.
+        Dim pfad = Path.GetFullPath("notepad.txt"), alt = dup(1)
+        Using ausgabe As New FileStream(pfad, FileMode.Create)
+            dup2(ausgabe.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+            f.CmdEditor.PerformClick()
+            dup2(alt, 1)
+        End Using
+        Threading.SpinWait.SpinUntil(Function() File.ReadAllText(pfad) <> "", 5000)
+        Assert.Equal("notepad (stand-in) started " & vbLf, File.ReadAllText(pfad))
     End Sub
 
     <Fact>

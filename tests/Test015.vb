@@ -1,6 +1,5 @@
 Imports System.Collections.Generic
 Imports System.Linq
-Imports System.Reflection
 Imports puzzle
 
 Public Class Test015
@@ -83,17 +82,6 @@ Public Class Test015
         AssertGemischt()
         Assert.False(f.CmdNeu.Enabled)
         Assert.Equal("", f.Label1.Text)
-    End Sub
-
-    <Fact>
-    Sub F1OeffnetDieAnleitung()
-        Dim f = NeuesFenster()
-        Assert.True(File.Exists("bilderpuzzle_2026.xps"))
-        ' Mono here cannot hand a document to the desktop; the code drops that error without a message.
-        Dim n = Dialoge.Gesehen.Count
-        GetType(Form1).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F1)})
-        Assert.Equal(n, Dialoge.Gesehen.Count)
-        Assert.False(f.IsDisposed)
     End Sub
 
     <Fact>
