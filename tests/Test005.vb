@@ -52,6 +52,7 @@ Public Class Test005
         f.CmdFrage.PerformClick()
         Assert.Contains(String.Join(";", f.TxtA0.Text, f.TxtA1.Text, f.TxtA2.Text, f.TxtA3.Text, f.TxtA4.Text, f.TxtA5.Text), File.ReadAllLines("fragen.qui"))
         Assert.Equal("1", f.LblNr.Text)
+        f.CmdA1.PerformClick()
         f.MnuSpiel_Frage.PerformClick()
         Assert.Equal("2", f.LblNr.Text)
     End Sub
@@ -103,6 +104,28 @@ Public Class Test005
         f.CmdFrage.PerformClick()
         Assert.Equal("0", f.LblPunkte.Text)
         Assert.Equal("1", f.LblNr.Text)
+    End Sub
+
+    <Fact>
+    Sub MenueFrageNurZwischenDenFragen()
+        Dim f = Fenster()
+        f.CmdFrage.PerformClick()
+        Assert.False(f.MnuSpiel_Frage.Enabled)
+        f.CmdA1.PerformClick()
+        Assert.True(f.MnuSpiel_Frage.Enabled)
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        For n = 2 To 20 : Frage(f, False) : Next
+        Assert.False(f.MnuSpiel_Frage.Enabled)
+    End Sub
+
+    <Fact>
+    Sub KatalogReichtFuerVierSpiele()
+        Dim f = Fenster()
+        For s = 1 To 4
+            Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))   ' 0 points: no place in the list
+            For n = 1 To 20 : Frage(f, False) : Next
+            Assert.StartsWith("Das Spiel ist beendet", f.LblInfo.Text)
+        Next
     End Sub
 
     <Fact>
@@ -177,7 +200,6 @@ Public Class Test005
         Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Eintragen("Tester"),
                          Sub(d) Dialoge.Mit(If(d.Text = "Eintrag möglich", DialogResult.No, DialogResult.OK))(d))
         For n = 1 To 20 : Frage(f, True) : Next   ' 800: the fifth place is now 320
-        LeseDatenAusDatei()   ' the catalogue once more, so that a second game ends with the list check
         ' 300 points: below the fifth place. Pressing "No" keeps the list if a place is offered anyway.
         f.CmdFrage.PerformClick()
         f.CmdAusblenden.PerformClick()

@@ -44,7 +44,7 @@ Module ModQuiz
             For i = 0 To intGesuchteAnzahlListinhalte
                 Antworten(i).Text = [string](i)
             Next
-            .CmdFrage.Enabled = False
+            .CmdFrage.Enabled = False : .MnuSpiel_Frage.Enabled = False
             .CmdAusblenden.Enabled = True
             .LblInfo.Text = "Klicken Sie auf >A<, >B<, >C< oder >D<wenn Sie meinen die richtige Antwort zu wissen." & vbNewLine &
                                 "Sie können auch eine falsche Antwort ausblenden."
@@ -121,6 +121,7 @@ Module ModQuiz
         Dim frm As Form1 = Form1
         '-------------------------------
         If intAnzahlFragen >= intMAXFRAGEN Then
+            frm.MnuSpiel_Frage.Enabled = False
             ' With fewer than 20 questions left in the list, the question button is only disabled.
             ' The game end and the high-score check run only in the other branch.
             If frm.LstAlleFragen.Items.Count < intMAXFRAGEN Then
