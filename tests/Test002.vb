@@ -186,10 +186,13 @@ Public Class Test002
     <Fact>
     Sub LegtAlleRestlichenKartenAb()
         Dim f = Tisch({"13", "26", "39", "52", "8"}, {})
+        StatistikNull()
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
         Klick(0, 1, 2, 3, 4)
         f.CmdAblegen.PerformClick()
         Assert.Equal(0, FreiKarten())
         Assert.True(f.CmdNeu.Enabled)
+        Assert.StartsWith("Glückwusch!", f.LblInfo.Text)
+        Assert.Equal({"1", "0"}, gute_13.My.MyProject.Forms.FrmStatistik.ListBox1.Items.Cast(Of String)().ToArray())
     End Sub
 End Class

@@ -286,8 +286,8 @@ Module Mod13
                 strOutput = "Klicke auf > Karten geben < oder > Beenden <"
 
                 ' Example: Sechs, Sieben, Dame and As sum to 26 and win. Zwei, Drei and Vier sum
-                ' to 9 and lose.
-                If intWert = 13 Or intWert = 26 Then
+                ' to 9 and lose. A cleared table sums to 0 and wins.
+                If intWert = 13 Or intWert = 26 Or intWert = 0 Then
                     SpieleSound_Tada()
                     strMelde = "Glückwusch!  Die Patience ist aufgegangen."
                     .LblInfo.ForeColor = Color.DarkGreen
