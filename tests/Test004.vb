@@ -105,6 +105,16 @@ Public Class Test004
     End Sub
 
     <Fact>
+    Sub OhneKatalogLaesstNeinDenEditorLaufen()
+        ModWinDialoge.strApplicatonPath = Directory.CreateDirectory("ohne").FullName
+        ' The OK answers the read that used to follow the No, so the test ends without the mend too.
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.No), Dialoge.Mit(DialogResult.OK))
+        f.CmdAlt.PerformClick()
+        Assert.StartsWith("Katalog nicht gefunden", Dialoge.Gesehen.Last())
+        Assert.Equal(0, f.ListBox1.Items.Count)
+    End Sub
+
+    <Fact>
     Sub SpeichernSchreibtJedenEintragInEineZeile()
         Dim pfad = Path.GetFullPath("neu.beg")
         File.Delete(pfad)

@@ -32,10 +32,10 @@ Module ModEditor
         If Not File.Exists(strPfadDatei) Then 'True, wenn Katalog nicht gefunden
             If HinweisListe() = 1 Then
                 OeffneKatalogBegriffe()
-                ' The dialog has already loaded the chosen catalog, so the missing default path
-                ' must not be read afterwards.
-                Exit Sub
             End If
+            ' The dialog has already loaded the chosen catalog, or the user declined: either way
+            ' the missing default path must not be read afterwards.
+            Exit Sub
         End If
 
         LeseDatenAusKatalog(strPfadDatei)
