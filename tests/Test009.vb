@@ -60,12 +60,14 @@ Public Class Test009
     <Fact>
     Sub VorschauZeigtAlleFlaggenUndDecktSieWiederZu()
         Dim f = NeuesSpiel()
+        Klicke(f, 5)                            ' a begun turn is dropped by the preview
         f.CmdVorschau.PerformClick()
         Assert.All(Enumerable.Range(0, 16), Sub(i) Assert.True(Flagge(f, i)))
         Klicke(f, 0) : Klicke(f, 1)             ' locked while the preview runs
         Assert.Equal("0", f.LblVersuch.Text)
         WarteAufTimer(f)
         Assert.All(Enumerable.Range(0, 16), Sub(i) Assert.True(Gruen(f, i)))
+        Assert.Equal("Klicke auf ein grünes Feld," & vbCrLf & "oder auf > Vorschau <.", f.LblInfo.Text)
         Klicke(f, 0)
         Assert.True(Flagge(f, 0))
     End Sub

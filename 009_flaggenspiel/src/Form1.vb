@@ -57,8 +57,8 @@ Public Class Form1
             ZeichneBilder(intErstesFeld).Image = BildNr(0).Image
             ZeichneBilder(intZweitesFeld).Image = BildNr(0).Image
             intErstesFeld = -1
-            LblInfo.Text = "Klicke auf ein grünes Feld," & vbCrLf & "oder auf > Vorschau <."
         End If
+        LblInfo.Text = "Klicke auf ein grünes Feld," & vbCrLf & "oder auf > Vorschau <."
         GibKlicksFrei()
     End Sub
 
