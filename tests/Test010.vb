@@ -35,8 +35,11 @@ Public Class Test010
     End Sub
 
     <Fact>
-    Sub KatalogOeffnenLiestFragenQui()
+    Sub KatalogOeffnenErsetztDieListeDurchFragenQui()
+        Uebernimm("Eins?", "a", "b", "c", "d")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes))
         f.CmdAlt.PerformClick()
+        Assert.StartsWith("Inhalt der Liste löschen", Dialoge.Gesehen.Last())
         Assert.Equal(File.ReadAllLines("fragen.qui"), f.LstAlleFragen.Items.Cast(Of String)())
         Assert.Equal("Die List enthält " & f.LstAlleFragen.Items.Count & " Einträge.", f.LblList.Text)
     End Sub

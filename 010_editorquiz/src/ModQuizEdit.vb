@@ -18,13 +18,13 @@ Module ModQuizEdit
 
     Public Sub LeseDatenAusDatei()
         Dim strPfadDateiMitVollemNamen As String, streamReader As IO.StreamReader, strLine As String
-        ' Reads from the program folder, not the catalogue folder, and appends without clearing
-        ' the list.
+        ' Reads from the program folder, not the catalogue folder, and replaces the list.
         strPfadDateiMitVollemNamen = IO.Path.Combine(strApplicatonPath, "fragen.qui")
 
         Try
             Dim stream As New IO.FileStream(strPfadDateiMitVollemNamen, IO.FileMode.Open)
             streamReader = New IO.StreamReader(stream)
+            Form1.LstAlleFragen.Items.Clear()
 
             Do Until streamReader.Peek() = -1
                 strLine = streamReader.ReadLine()
