@@ -132,10 +132,7 @@ Module ModDiamanten
         With Form1
             .LblDi.Text = intNoch
             If intNoch = 0 Then
-                'Runde gewonnen: 100 Punkte minus 10 je Fehlversuch; weitere Klicks werden ignoriert
-                For i As Integer = 0 To 63
-                    booGefunden(i) = True
-                Next
+                'Runde gewonnen: 100 Punkte minus 10 je Fehlversuch
                 .LblPu.Text = CInt(.LblPu.Text) + intPunkteProRunde - 10 * intFehlVersuche
                 .LblInfo.ForeColor = Color.DarkGreen
                 .LblInfo.Text = "Alle Diamanten gefunden!" & vbCrLf & "Klicke auf > Weiter <."
@@ -148,18 +145,21 @@ Module ModDiamanten
                 .PicSave.Enabled = True
                 ProbeEintragAlsBesterSpieler()
             ElseIf intFehlVersuche >= intMaxFehlVersuche Then
-                'Runde verloren: alle Felder gelten als gefunden, weitere Klicks werden ignoriert
-                For i As Integer = 0 To 63
-                    booGefunden(i) = True
-                Next
+                'Runde verloren
                 .LblInfo.ForeColor = Color.DarkRed
                 .LblInfo.Text = "Zu viele Fehlversuche." & vbCrLf & "Klicke auf > Wiederholen <."
                 .CmdOK.Text = "Wiederholen"
                 .CmdOK.Enabled = True
                 .MnuSpiel_Weiter.Text = "Spiel wiederholen"
                 .MnuSpiel_Weiter.Enabled = True
+            Else
+                Exit Sub
             End If
         End With
+        'Runde beendet: alle Felder gelten als gefunden, weitere Klicks werden ignoriert
+        For i As Integer = 0 To 63
+            booGefunden(i) = True
+        Next
     End Sub
 
     ''' ---------------------------------------------------------------------
