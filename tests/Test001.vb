@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports rechenkunst
 
 Public Class Test001

@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports gute_13
 
 Public Class Test002

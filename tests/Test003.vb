@@ -42,7 +42,6 @@ Public Class Test003
         f.CmdEintragen.PerformClick()
     End Sub
 
-
     <Fact>
     Sub LaedtDieListeBeimStart()
         Start()

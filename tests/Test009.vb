@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports flaggen_spiel
 
 Public Class Test009

@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports code_knacken
 
 Public Class Test013
