@@ -233,6 +233,21 @@ Public Class Test001
         Assert.Equal("40", f.LblAlle.Text)
     End Sub
 
+    ' An empty file, and one whose round is no number, are refused with a message; the game goes on.
+    <Fact>
+    Sub SpielstandLadenLehntKaputteDateienAb()
+        Dim f = NeuesFenster()
+        Dim datei = Path.Combine(Path.GetTempPath(), "test001.rec")
+        For Each zeilen In {New String() {}, New String() {"kunst", "fünf", "40"}}
+            File.WriteAllLines(datei, zeilen)
+            Dim vorher = Dialoge.Gesehen.Count
+            Dialoge.Antworte(Dialoge.Datei(datei), Dialoge.Mit(DialogResult.OK))
+            f.MnuSpiel_Laden.PerformClick()
+            Assert.StartsWith("Rechenk", Dialoge.Gesehen(vorher + 1))
+            Assert.Equal("0", f.LblAlle.Text)
+        Next
+    End Sub
+
     <Fact>
     Sub NachDemEintragGiltDerNeueFuenftePlatz()
         Dim f = NeuesFenster("A", "B", "C", "D", "E", "50", "40", "30", "20", "0")

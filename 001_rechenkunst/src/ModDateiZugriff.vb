@@ -138,9 +138,8 @@ Module ModDateiZugriff
         With Form1
             'Wenn der Header nicht verändert wurde, dann kann es ein gültiger Spielstand sein
             'Laden des alten Spielstandes
-            If .LstSpiel.Items.Count = 9 Then
-                ' A list of exactly nine lines is rejected. Any other count goes on to the header
-                ' check.
+            If .LstSpiel.Items.Count < 3 Then
+                ' A list of fewer than three lines (header, round, total) is rejected.
                 MessageBox.Show("Fehler:" & vbCrLf & _
                 "Die Datei konnte nicht geladen werden.", _
                 "Rechenkünstler", _
@@ -160,14 +159,14 @@ Module ModDateiZugriff
                                 MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' Items 1 and 2 are converted to numbers on assignment. Only IOException is caught
-            ' here.
+            ' Items 1 and 2 are converted to numbers on assignment. A line that is no number stops
+            ' the loading.
             Try
                 'Übergabe der Runde
                 intSpielRunde = .LstSpiel.Items.Item(1)
                 'Übergabe des Gesamtergebnisses der abgeschlossenen Spiele
                 intGesamtergebnis = .LstSpiel.Items.Item(2)
-            Catch Err As IOException
+            Catch Err As Exception
                 MessageBox.Show("Fehler beim Lesen der Datei", "Rechenkunst")
                 'Laden abbrechen
                 Exit Sub
