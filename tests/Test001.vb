@@ -278,6 +278,16 @@ Public Class Test001
         Assert.False(loeschen)
     End Sub
 
+    ' A best list cut short after the names: the program starts and shows the names with empty scores.
+    <Fact>
+    Sub BestenlisteAusKurzerDatei()
+        Dim f = NeuesFenster("A", "B", "C", "D", "E")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))
+        f.MnuInfo_Beste.PerformClick()
+        Dim beste = rechenkunst.My.MyProject.Forms.FrmBeste
+        Assert.Equal({"A", "E", "0"}, {beste.TxtSpieler0.Text, beste.TxtSpieler4.Text, beste.Lbl4.Text})
+    End Sub
+
     <Fact>
     Sub EintraegeLoeschenSetztDieBestenlisteZurueck()
         Dim f = NeuesFenster("A", "B", "C", "D", "E", "50", "40", "30", "20", "0")

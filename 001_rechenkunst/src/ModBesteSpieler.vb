@@ -123,8 +123,14 @@ Module ModBesteSpieler
                                 "Rechenkünstler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
-            ' The last entry is the smallest because the list is descending. With no score lines
-            ' the index is -1 and this throws.
+            ' A file that is cut short or could not be read gets empty rows, so all five are there.
+            While .LstNamen.Items.Count < 5
+                .LstNamen.Items.Add("Spieler")
+            End While
+            While .LstPunkte.Items.Count < 5
+                .LstPunkte.Items.Add("0")
+            End While
+            ' The last entry is the smallest because the list is descending.
             intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With
 
@@ -166,9 +172,10 @@ Module ModBesteSpieler
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.",
                                 "Beste Spieler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' On failure the defaults are rewritten and reloaded, so the current entries are
-                ' lost.
-                ErzeugeNeueDateiBesteSpieler()
+                ' On failure the file is reloaded as it is; defaults are written only when it is gone.
+                If File.Exists(strDateiBeste) = False Then
+                    ErzeugeNeueDateiBesteSpieler()
+                End If
                 LeseDatenBesterSpieler()
             End Try
 
