@@ -118,14 +118,20 @@ Public Class Test005
         Assert.False(f.MnuSpiel_Frage.Enabled)
     End Sub
 
+    ' Slip: the fifth game, which leaves fewer than 20 questions, never came to its end; a sixth
+    ' game from the menu ran out of questions.
     <Fact>
-    Sub KatalogReichtFuerVierSpiele()
+    Sub KatalogReichtFuerFuenfSpiele()
         Dim f = Fenster()
-        For s = 1 To 4
+        For s = 1 To 5
             Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))   ' 0 points: no place in the list
             For n = 1 To 20 : Frage(f, False) : Next
             Assert.StartsWith("Das Spiel ist beendet", f.LblInfo.Text)
         Next
+        Assert.False(f.CmdFrage.Enabled)
+        f.MnuSpiel_Neu.PerformClick()
+        For n = 1 To 6 : Frage(f, False) : Next
+        Assert.Equal("20", f.LblNr.Text)
     End Sub
 
     <Fact>

@@ -52,6 +52,8 @@ Public Class Form1
 
 #Region "Neues Spiel"
     Private Sub EinNeuesSpiel()
+        ' With fewer than 20 questions left, a new game would run out of questions before its end.
+        If LstAlleFragen.Items.Count < intMAXFRAGEN Then Exit Sub
 
         intAllePunkte = 0
         LblPunkte.Text = intAllePunkte

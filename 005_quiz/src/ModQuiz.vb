@@ -122,18 +122,17 @@ Module ModQuiz
         '-------------------------------
         If intAnzahlFragen >= intMAXFRAGEN Then
             frm.MnuSpiel_Frage.Enabled = False
-            ' With fewer than 20 questions left in the list, the question button is only disabled.
-            ' The game end and the high-score check run only in the other branch.
+            ' With fewer than 20 questions left in the list, no further game can be played, so the
+            ' question button is disabled. The game end and the high-score check run either way.
             If frm.LstAlleFragen.Items.Count < intMAXFRAGEN Then
                 frm.CmdFrage.Enabled = False
-            Else
-                'Spiel ist beendet.
-                booNurAnsehen = False
-                frm.CmdFrage.Text = "&Neues Spiel"
-                ProbeEintragAlsBesterSpieler()
-                frm.LblInfo.Text = "Das Spiel ist beendet" & vbNewLine &
-                    "Klicken Sie auf" & vbNewLine & ">Neus Spiel< um ein neues Spiel zu beginnen."
             End If
+            'Spiel ist beendet.
+            booNurAnsehen = False
+            frm.CmdFrage.Text = "&Neues Spiel"
+            ProbeEintragAlsBesterSpieler()
+            frm.LblInfo.Text = "Das Spiel ist beendet" & vbNewLine &
+                "Klicken Sie auf" & vbNewLine & ">Neus Spiel< um ein neues Spiel zu beginnen."
         End If
         frm = Nothing
 
