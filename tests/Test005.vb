@@ -46,6 +46,22 @@ Public Class Test005
         Assert.NotNull(f.PictureBox1.Image)
     End Sub
 
+    ' Slip: the catalogue was opened for writing, too, so a read-only one counted as missing.
+    <Fact>
+    Sub SchreibgeschuetzterKatalogWirdGelesen()
+        Dim pfad = Path.GetFullPath("schutz/fragen.qui")
+        Directory.CreateDirectory("schutz")
+        If Not File.Exists(pfad) Then File.WriteAllLines(pfad, {"Eins?;a;b;c;d;1", "Zwei?;a;b;c;d;2"})
+        Directory.SetCurrentDirectory("schutz")
+        Dialoge.Schreibschutz(pfad, True)
+        Try
+            Dialoge.Antworte()
+            Assert.Equal(2, Fenster().LstAlleFragen.Items.Count)
+        Finally
+            Dialoge.Schreibschutz(pfad, False)
+        End Try
+    End Sub
+
     <Fact>
     Sub FrageStellenZeigtEineZeileDesKatalogs()
         Dim f = Fenster()

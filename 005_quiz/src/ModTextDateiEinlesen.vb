@@ -9,7 +9,7 @@ Module ModTextDateiEinlesen
         ' The file name is relative, so it resolves against the current working directory.
         If File.Exists(strDateiname) = False Then FehlerHinweis() : Exit Sub
         Try
-            Dim fstr As New FileStream(strDateiname, FileMode.Open)
+            Dim fstr As New FileStream(strDateiname, FileMode.Open, FileAccess.Read)
             Dim strr As New StreamReader(fstr)
             Do Until strr.Peek = True
                 str = strr.ReadLine

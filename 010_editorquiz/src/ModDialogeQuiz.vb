@@ -58,7 +58,7 @@ Module ModDialogeQuiz
         Dim streamReader As IO.StreamReader, strLine As String
         ' This opens outside the Try below, so a missing file raises FileNotFoundException, an
         ' IOException, to the caller.
-        Dim stream As New IO.FileStream(strPfadKatalog, IO.FileMode.Open)
+        Dim stream As New IO.FileStream(strPfadKatalog, IO.FileMode.Open, IO.FileAccess.Read)
         streamReader = New IO.StreamReader(stream)
 
         With Form1

@@ -22,7 +22,7 @@ Module ModQuizEdit
         strPfadDateiMitVollemNamen = IO.Path.Combine(strApplicatonPath, "fragen.qui")
 
         Try
-            Dim stream As New IO.FileStream(strPfadDateiMitVollemNamen, IO.FileMode.Open)
+            Dim stream As New IO.FileStream(strPfadDateiMitVollemNamen, IO.FileMode.Open, IO.FileAccess.Read)
             streamReader = New IO.StreamReader(stream)
             Form1.LstAlleFragen.Items.Clear()
 
