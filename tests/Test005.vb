@@ -184,6 +184,8 @@ Public Class Test005
         f.MnuSound_An.PerformClick()
         Assert.True(f.MnuSound_An.Checked)
         Assert.False(f.MnuSound_Aus.Checked)
+        f.MnuSound_An.PerformClick()   ' Ton ist schon an: bleibt an
+        Assert.True(f.MnuSound_An.Checked)
     End Sub
 
     <Fact>

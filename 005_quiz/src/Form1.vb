@@ -190,7 +190,8 @@ Public Class Form1
 
 #Region "Sound"
     Private Sub SoundEinstellungen()
-        ' Keeps exactly one of the two sound items checked. Both menu items call this same toggle.
+        ' Keeps exactly one of the two sound items checked. Each menu item calls this toggle only
+        ' when it is not checked yet, so choosing the state that is on keeps it.
         If MnuSound_An.Checked Then
             MnuSound_An.Checked = False
             MnuSound_Aus.Checked = True
@@ -230,10 +231,10 @@ Public Class Form1
     End Sub
 
     Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
-        SoundEinstellungen()
+        If Not MnuSound_An.Checked Then SoundEinstellungen()
     End Sub
     Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
-        SoundEinstellungen()
+        If Not MnuSound_Aus.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuInfo_Allgemein_Click(sender As Object, e As EventArgs) Handles MnuInfo_Allgemein.Click
