@@ -171,7 +171,11 @@ Public Class Form1
         '3. Alle Text-Boxen auf leere Texte zurücksetzen.
         For intI = 0 To 4
             Antworten(intI).Text = ""
+            Auswahl(intI).Checked = False
         Next
+        ' Cleared after the radio buttons, whose unchecking writes their number again: the next
+        ' entry needs a correct answer of its own.
+        Antworten(5).Text = ""
 
         'Zeige die aktuelle Anzahl der Listeneinträge.
         ZeigeAnzahl()
