@@ -73,10 +73,10 @@ Module ModDialogeQuiz
                     .LstAlleFragen.Items.Add(strLine)
                 Loop
 
-                streamReader.Close()
-
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+            Finally
+                streamReader.Close()
             End Try
         End With
 
@@ -94,13 +94,13 @@ Module ModDialogeQuiz
                 Try
                     ' FileMode.Create overwrites an existing file of the same name.
                     Dim stream As New IO.FileStream(QuizKatalogDialoge.FileName, IO.FileMode.Create)
-                    Dim streamWriter As New IO.StreamWriter(stream)
-                    ' Writes one line per list item, matching the line-per-entry format that is
-                    ' read back.
-                    For i As Integer = 0 To Form1.LstAlleFragen.Items.Count - 1
-                        streamWriter.WriteLine(Form1.LstAlleFragen.Items(i))
-                    Next
-                    streamWriter.Close()
+                    Using streamWriter As New IO.StreamWriter(stream)
+                        ' Writes one line per list item, matching the line-per-entry format that is
+                        ' read back.
+                        For i As Integer = 0 To Form1.LstAlleFragen.Items.Count - 1
+                            streamWriter.WriteLine(Form1.LstAlleFragen.Items(i))
+                        Next
+                    End Using
                 Catch ex As IO.IOException
                     MessageBox.Show("Fehler beim Speichern der Datei")
                 Catch ex As UnauthorizedAccessException

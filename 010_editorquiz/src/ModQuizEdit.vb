@@ -17,7 +17,7 @@ Module ModQuizEdit
     End Sub
 
     Public Sub LeseDatenAusDatei()
-        Dim strPfadDateiMitVollemNamen As String, streamReader As IO.StreamReader, strLine As String
+        Dim strPfadDateiMitVollemNamen As String, streamReader As IO.StreamReader = Nothing, strLine As String
         ' Reads from the program folder, not the catalogue folder, and replaces the list.
         strPfadDateiMitVollemNamen = IO.Path.Combine(strApplicatonPath, "fragen.qui")
 
@@ -30,10 +30,10 @@ Module ModQuizEdit
                 strLine = streamReader.ReadLine()
                 Form1.LstAlleFragen.Items.Add(strLine)
             Loop
-
-            streamReader.Close()
         Catch ex As Exception
             MessageBox.Show("Fehler beim Lesen der Datei", "Quiz-Editor")
+        Finally
+            If streamReader IsNot Nothing Then streamReader.Close()
         End Try
     End Sub
 
