@@ -46,6 +46,22 @@ Public Class Test005
         Assert.NotNull(f.PictureBox1.Image)
     End Sub
 
+    ' Slip: the catalogue was opened for writing, too, so a read-only one counted as missing.
+    <Fact>
+    Sub SchreibgeschuetzterKatalogWirdGelesen()
+        Dim pfad = Path.GetFullPath("schutz/fragen.qui")
+        Directory.CreateDirectory("schutz")
+        If Not File.Exists(pfad) Then File.WriteAllLines(pfad, {"Eins?;a;b;c;d;1", "Zwei?;a;b;c;d;2"})
+        Directory.SetCurrentDirectory("schutz")
+        Dialoge.Schreibschutz(pfad, True)
+        Try
+            Dialoge.Antworte()
+            Assert.Equal(2, Fenster().LstAlleFragen.Items.Count)
+        Finally
+            Dialoge.Schreibschutz(pfad, False)
+        End Try
+    End Sub
+
     <Fact>
     Sub FrageStellenZeigtEineZeileDesKatalogs()
         Dim f = Fenster()
@@ -118,14 +134,20 @@ Public Class Test005
         Assert.False(f.MnuSpiel_Frage.Enabled)
     End Sub
 
+    ' Slip: the fifth game, which leaves fewer than 20 questions, never came to its end; a sixth
+    ' game from the menu ran out of questions.
     <Fact>
-    Sub KatalogReichtFuerVierSpiele()
+    Sub KatalogReichtFuerFuenfSpiele()
         Dim f = Fenster()
-        For s = 1 To 4
+        For s = 1 To 5
             Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))   ' 0 points: no place in the list
             For n = 1 To 20 : Frage(f, False) : Next
             Assert.StartsWith("Das Spiel ist beendet", f.LblInfo.Text)
         Next
+        Assert.False(f.CmdFrage.Enabled)
+        f.MnuSpiel_Neu.PerformClick()
+        For n = 1 To 6 : Frage(f, False) : Next
+        Assert.Equal("20", f.LblNr.Text)
     End Sub
 
     <Fact>
@@ -162,6 +184,8 @@ Public Class Test005
         f.MnuSound_An.PerformClick()
         Assert.True(f.MnuSound_An.Checked)
         Assert.False(f.MnuSound_Aus.Checked)
+        f.MnuSound_An.PerformClick()   ' Ton ist schon an: bleibt an
+        Assert.True(f.MnuSound_An.Checked)
     End Sub
 
     <Fact>
