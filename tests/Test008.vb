@@ -35,6 +35,10 @@ Public Class Test008
     End Function
     <Runtime.InteropServices.DllImport("libc")> Private Shared Function dup2(fd As Integer, ziel As Integer) As Integer
     End Function
+    <Runtime.InteropServices.DllImport("libc")> Private Shared Function seteuid(uid As Integer) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libc")> Private Shared Function chmod(pfad As String, modus As Integer) As Integer
+    End Function
 
     Private Function Textdatei(name As String, inhalt As String) As String
         Dim pfad = Path.GetFullPath(name)
@@ -47,6 +51,22 @@ Public Class Test008
         Dim pfad = Textdatei("eins.txt", "Hallo Welt")
         Dialoge.Antworte(Dialoge.Datei(pfad))
         f.CmdOpen1.PerformClick()
+        Assert.Equal("Hallo Welt", f.TxtInhalt.Text)
+        Assert.Equal(pfad, f.LblName.Text)
+        ' A file the user may not read (the test runs as root, so as user "nobody") shows the
+        ' error and leaves text and name as they were.
+        Dim gesperrt = Textdatei("gesperrt.txt", "geheim")
+        chmod(gesperrt, 0)
+        Dialoge.Antworte(Sub(d)
+                             seteuid(65534)
+                             Dialoge.Datei(gesperrt)(d)
+                         End Sub, Meldung())
+        Try
+            f.CmdOpen1.PerformClick()
+        Finally
+            seteuid(0)
+        End Try
+        Assert.Equal({"Fehler beim Lesen der Datei"}, Meldungen)
         Assert.Equal("Hallo Welt", f.TxtInhalt.Text)
         Assert.Equal(pfad, f.LblName.Text)
     End Sub

@@ -146,12 +146,12 @@ Module ModDialodeWindows
         ' Results other than OK or Cancel produce no message.
         If dialogResult = Windows.Forms.DialogResult.OK Then
             Try
-                ' Every file is read as text, including images and Word files. Only IOException is
-                ' handled; in that case the text box and label keep their old values.
+                ' Every file is read as text, including images and Word files. When the file
+                ' cannot be read, the text box and label keep their old values.
                 Dim fileContent As String = System.IO.File.ReadAllText(openFile.FileName)
                 Form1.TxtInhalt.Text = fileContent
                 Form1.LblName.Text = openFile.FileName
-            Catch ex As System.IO.IOException
+            Catch ex As Exception
                 MessageBox.Show("Fehler beim Lesen der Datei")
             End Try
 
