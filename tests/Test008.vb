@@ -149,6 +149,12 @@ Public Class Test008
         Dialoge.Antworte(Dialoge.Datei(pfad))
         f.CmdBild.PerformClick()
         Assert.Equal(New Size(4, 4), f.BackgroundImage.Size)
+        ' A file with a picture's name but no picture in it shows the error and keeps the picture.
+        Dim kaputt = Textdatei("kaputt.png", "kein Bild")
+        Dialoge.Antworte(Dialoge.Datei(kaputt), Meldung())
+        f.CmdBild.PerformClick()
+        Assert.Equal({"Das Bild konnte nicht angezeigt werden."}, Meldungen)
+        Assert.Equal(New Size(4, 4), f.BackgroundImage.Size)
     End Sub
 
     <Fact>

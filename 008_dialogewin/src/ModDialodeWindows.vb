@@ -284,7 +284,7 @@ Module ModDialodeWindows
                 ' Image.FromFile keeps the file open for as long as the image is in use.
                 Form1.BackgroundImage = Image.FromFile(openFileDialog.FileName)
 
-            Catch Ex As System.IO.IOException
+            Catch Ex As Exception
                 MessageBox.Show("Das Bild konnte nicht angezeigt werden.")
 
             End Try
