@@ -281,8 +281,11 @@ Module ModDialodeWindows
         Dim dialogResult As DialogResult = openFileDialog.ShowDialog()
         If dialogResult = Windows.Forms.DialogResult.OK Then
             Try
-                ' Image.FromFile keeps the file open for as long as the image is in use.
+                ' Image.FromFile keeps the file open for as long as the image is in use, so the
+                ' previous picture is released once the new one is shown.
+                Dim oldImage As Image = Form1.BackgroundImage
                 Form1.BackgroundImage = Image.FromFile(openFileDialog.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Catch Ex As Exception
                 MessageBox.Show("Das Bild konnte nicht angezeigt werden.")
