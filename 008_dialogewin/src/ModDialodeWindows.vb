@@ -95,6 +95,8 @@ Module ModDialodeWindows
         ' Text is drawn at 100,100 in the page's default units, measured from the top-left of the
         ' page.
         e.Graphics.DrawString("Dies ist ein Test für die Druckervorschau!", font, brush, 100, 100)
+        font.Dispose()
+        brush.Dispose()
         ' The document always ends after one page, so print and preview show exactly one page.
         e.HasMorePages = False
     End Sub
