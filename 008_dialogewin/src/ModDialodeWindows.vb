@@ -95,6 +95,8 @@ Module ModDialodeWindows
         ' Text is drawn at 100,100 in the page's default units, measured from the top-left of the
         ' page.
         e.Graphics.DrawString("Dies ist ein Test für die Druckervorschau!", font, brush, 100, 100)
+        font.Dispose()
+        brush.Dispose()
         ' The document always ends after one page, so print and preview show exactly one page.
         e.HasMorePages = False
     End Sub
@@ -146,12 +148,12 @@ Module ModDialodeWindows
         ' Results other than OK or Cancel produce no message.
         If dialogResult = Windows.Forms.DialogResult.OK Then
             Try
-                ' Every file is read as text, including images and Word files. Only IOException is
-                ' handled; in that case the text box and label keep their old values.
+                ' Every file is read as text, including images and Word files. When the file
+                ' cannot be read, the text box and label keep their old values.
                 Dim fileContent As String = System.IO.File.ReadAllText(openFile.FileName)
                 Form1.TxtInhalt.Text = fileContent
                 Form1.LblName.Text = openFile.FileName
-            Catch ex As System.IO.IOException
+            Catch ex As Exception
                 MessageBox.Show("Fehler beim Lesen der Datei")
             End Try
 
@@ -281,10 +283,13 @@ Module ModDialodeWindows
         Dim dialogResult As DialogResult = openFileDialog.ShowDialog()
         If dialogResult = Windows.Forms.DialogResult.OK Then
             Try
-                ' Image.FromFile keeps the file open for as long as the image is in use.
+                ' Image.FromFile keeps the file open for as long as the image is in use, so the
+                ' previous picture is released once the new one is shown.
+                Dim oldImage As Image = Form1.BackgroundImage
                 Form1.BackgroundImage = Image.FromFile(openFileDialog.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
-            Catch Ex As System.IO.IOException
+            Catch Ex As Exception
                 MessageBox.Show("Das Bild konnte nicht angezeigt werden.")
 
             End Try
