@@ -103,6 +103,19 @@ Public Class Test011
         Assert.Equal(wort.Length - 3, f.LstBuch.Items.Count)
     End Sub
 
+    ' Slip: the three-letter button still read a letter once none was left, and crashed.
+    <Fact>
+    Sub DreiBuchstabenBeiEinemKurzenBegriff()
+        Dim f = NeuesSpiel()
+        f.LstAlle.Items.Add("JA")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))      ' "Alle Buchstaben wurden über Schaltflächen eingesetzt."
+        f.CmdBegriff.PerformClick()
+        f.CmdBuch3.PerformClick()
+        f.CmdBuch3.PerformClick()
+        Assert.Equal("JA", Feld(f, 0).Text & Feld(f, 1).Text)
+        Assert.Empty(f.LstBuch.Items)
+    End Sub
+
     <Fact>
     Sub EingabeMachtGrossbuchstabenUndSpringtWeiter()
         Dim f = NeuesSpiel()

@@ -212,8 +212,9 @@ Public Class Form1
 
 
         Dim charZufallsbuchstabe As Char
-        ' The upper bound of Next is exclusive, so any remaining letter can be picked. The list
-        ' must not be empty here.
+        ' A button that places more letters than remain stops when none is left. The upper bound
+        ' of Next is exclusive, so any remaining letter can be picked.
+        If LstBuch.Items.Count = 0 Then Exit Sub
         intZahl = zufall.Next(0, LstBuch.Items.Count)
         charZufallsbuchstabe = LstBuch.Items(intZahl)
 
