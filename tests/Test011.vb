@@ -163,6 +163,20 @@ Public Class Test011
         Assert.Equal("Mira 900 False False", gesehen)
     End Sub
 
+    ' Slip: a list file of fewer than six lines left the lists short, and reading them crashed.
+    <Fact>
+    Sub KurzeBesteListeHatLeerePlaetze()
+        Dim f = NeuesSpiel({"A", "B", "C"})
+        Dim gesehen As String = ""
+        Dialoge.Antworte(Sub(d)
+                             Dim b = CType(d, FrmBeste)
+                             gesehen = b.TxtSpieler0.Text & "|" & b.TxtSpieler4.Text & "|" & b.Lbl4.Text
+                             b.CmdOk.PerformClick()
+                         End Sub)
+        f.MnuInfo_Beste.PerformClick()
+        Assert.Equal("A||0", gesehen)
+    End Sub
+
     <Fact>
     Sub BesteListeZuruecksetzen()
         Dim f = NeuesSpiel({"A", "B", "C", "D", "E", "500", "400", "300", "200", "100"})

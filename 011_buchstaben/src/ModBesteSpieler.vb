@@ -125,6 +125,13 @@ Module ModBesteSpieler
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
+            ' Places that the file did not hold stay empty with 0 points, so there are always five.
+            While .LstNamen.Items.Count < 5
+                .LstNamen.Items.Add("")
+            End While
+            While .LstPunkte.Items.Count < 5
+                .LstPunkte.Items.Add("0")
+            End While
             ' The last score line is the threshold. With the default file this is 600.
             intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
 
