@@ -104,6 +104,17 @@ Public Class Test004
         Assert.Equal("Die Listen hat 2 Einträge.", f.LblListe.Text)
     End Sub
 
+    ' Slip: the catalogue was opened for writing too, so a file that may only be read (here one that
+    ' a reader holds open for reading only) stopped the editor.
+    <Fact>
+    Sub KatalogDerNurGelesenWerdenDarf()
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))      ' the code's "Daten lesen aus Pfad" note
+        Using leser As New FileStream("begriffe_1.beg", FileMode.Open, FileAccess.Read, FileShare.Read)
+            f.CmdAlt.PerformClick()
+        End Using
+        Assert.Equal(File.ReadAllLines("begriffe_1.beg").Length, f.ListBox1.Items.Count)
+    End Sub
+
     <Fact>
     Sub OhneKatalogLaesstNeinDenEditorLaufen()
         ModWinDialoge.strApplicatonPath = Directory.CreateDirectory("ohne").FullName

@@ -91,6 +91,26 @@ Public Class Test011
         Assert.Equal({"APFEL", "BIRNE"}, f.LstAlle.Items.Cast(Of String)().ToArray())
     End Sub
 
+    ' Slip: both catalogues were opened for writing too, so a file that may only be read (here one
+    ' that a reader holds open for reading only) crashed the round or was not loaded.
+    <Fact>
+    Sub KatalogeDieNurGelesenWerdenDuerfen()
+        Dim f = NeuesSpiel()
+        Using leser As New FileStream("begriffe_1.beg", FileMode.Open, FileAccess.Read, FileShare.Read)
+            f.CmdBegriff.PerformClick()
+        End Using
+        Assert.Contains(f.TxtBegriff.Text, File.ReadAllLines("begriffe_1.beg"))
+        f = NeuesSpiel()
+        Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "test011.beg")
+        File.WriteAllLines(katalog, {"APFEL"})
+        ' The last OK answers the read error that showed without the mend, so the test ends either way.
+        Dialoge.Antworte(Dialoge.Datei(katalog), Dialoge.Mit(DialogResult.OK), Dialoge.Mit(DialogResult.OK))
+        Using leser As New FileStream(katalog, FileMode.Open, FileAccess.Read, FileShare.Read)
+            f.MnuSpiel_Katalog.PerformClick()
+        End Using
+        Assert.Equal({"APFEL"}, f.LstAlle.Items.Cast(Of String)().ToArray())
+    End Sub
+
     <Fact>
     Sub DreiBuchstabenWerdenEinsortiert()
         Dim f = NeuesSpiel()

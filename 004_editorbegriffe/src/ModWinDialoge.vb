@@ -83,7 +83,7 @@ Module ModWinDialoge
 
         MsgBox("Daten lesen aus Pfad  " & strPfadKatalog)
         Dim txtZeile As String
-        Dim filStream As New FileStream(strPfadKatalog, FileMode.Open)
+        Dim filStream As New FileStream(strPfadKatalog, FileMode.Open, FileAccess.Read)
         Dim reader As New StreamReader(filStream)
 
         With Form1

@@ -22,7 +22,7 @@ Module ModZugriffAufDateien
             Exit Sub
         End If
 
-        Dim fs As New FileStream(strPath, FileMode.Open)
+        Dim fs As New FileStream(strPath, FileMode.Open, FileAccess.Read)
         Dim sr As New StreamReader(fs)
 
         With Form1
@@ -104,7 +104,7 @@ Module ModZugriffAufDateien
     Public Sub LeseDatenAusKatalog(strPfadKatalog As String)
         MsgBox("Daten lesen aus Pfad  " & strPfadKatalog)
         Dim strWort As String
-        Dim fs As New FileStream(strPfadKatalog, FileMode.Open)
+        Dim fs As New FileStream(strPfadKatalog, FileMode.Open, FileAccess.Read)
         Dim sr As New StreamReader(fs)
 
         With Form1
