@@ -26,6 +26,8 @@ Module ModWinDialoge
                         LeseDatenAusKatalog(dlg.FileName)
                     Catch ex As IOException
                         MessageBox.Show("Fehler beim Lesen der Datei")
+                    Catch ex As UnauthorizedAccessException
+                        MessageBox.Show("Zugriff verweigert: " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 ElseIf result = DialogResult.Cancel Then
                     MessageBox.Show("Die Suche wurde abgebrochen!")

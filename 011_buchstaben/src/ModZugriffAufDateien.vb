@@ -93,6 +93,8 @@ Module ModZugriffAufDateien
                     LeseDatenAusKatalog(OpenFile.FileName)
                 Catch ex As IO.IOException
                     MessageBox.Show("Fehler beim Lesen der Datei")
+                Catch ex As UnauthorizedAccessException
+                    MessageBox.Show("Fehler beim Lesen der Datei")
                 End Try
 
             ElseIf Ergebnis = DialogResult.Cancel Then
