@@ -56,15 +56,15 @@ Module ModWinDialoge
                     Try
                         ' FileMode.Create empties an existing file before the lines are written.
                         Dim filStream As New FileStream(dlg.FileName, FileMode.Create)
-                        Dim writer As New StreamWriter(filStream)
+                        Using writer As New StreamWriter(filStream)
 
-                        For i As Integer = 0 To Form1.ListBox1.Items.Count - 1
-                            ' Each entry is written on its own line, which is the format
-                            ' LeseDatenAusKatalog reads back.
-                            writer.WriteLine(Form1.ListBox1.Items.Item(i))
-                        Next
+                            For i As Integer = 0 To Form1.ListBox1.Items.Count - 1
+                                ' Each entry is written on its own line, which is the format
+                                ' LeseDatenAusKatalog reads back.
+                                writer.WriteLine(Form1.ListBox1.Items.Item(i))
+                            Next
 
-                        writer.Close()
+                        End Using
 
                     Catch ex As IOException
                         MessageBox.Show("Fehler beim Speichern der Datei")
@@ -101,6 +101,7 @@ Module ModWinDialoge
 
                 reader.Close()
             Catch ex As Exception
+                reader.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End With

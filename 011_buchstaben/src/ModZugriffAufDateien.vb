@@ -35,6 +35,7 @@ Module ModZugriffAufDateien
                 sr.Close()
 
             Catch ex As Exception
+                sr.Close()
                 DateiNichtGefunden()
             End Try
 
@@ -122,6 +123,7 @@ Module ModZugriffAufDateien
                 sr.Close()
 
             Catch ex As Exception
+                sr.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End With
