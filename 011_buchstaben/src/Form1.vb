@@ -312,15 +312,16 @@ Public Class Form1
     End Sub
 
     Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
-        SoundEinstellungen()
+        If MnuSound_Aus.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
-        SoundEinstellungen()
+        If MnuSound_An.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub SoundEinstellungen()
-        ' Keeps exactly one of the two sound items checked. Both menu items call this same toggle.
+        ' Keeps exactly one of the two sound items checked. Each menu item calls this toggle only
+        ' while the other one is checked.
         If MnuSound_An.Checked Then
             MnuSound_An.Checked = False
             MnuSound_Aus.Checked = True

@@ -388,12 +388,13 @@ Public Class Form1
 
     Private Sub MnuSound_an_Click(sender As Object, e As EventArgs) _
         Handles MnuSound_an.Click
-        SoundEinstellungen()
+        If MnuSound_aus.Checked Then SoundEinstellungen()
     End Sub
 
     ''' <summary>
-    ''' Both menu items call this method. Every click flips both check marks, so exactly one of them
-    ''' stays checked. Sound starts as on, because the designer checks MnuSound_an.
+    ''' Each menu item calls this method only while the other one is checked. Every call flips both
+    ''' check marks, so exactly one of them stays checked. Sound starts as on, because the designer
+    ''' checks MnuSound_an.
     ''' </summary>
     Private Sub SoundEinstellungen()
         If MnuSound_an.Checked Then
@@ -407,7 +408,7 @@ Public Class Form1
 
     Private Sub MnuSound_aus_Click(sender As Object, e As EventArgs) _
         Handles MnuSound_aus.Click
-        SoundEinstellungen()
+        If MnuSound_an.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuSpiel_neu_Click(sender As Object, e As EventArgs) _
