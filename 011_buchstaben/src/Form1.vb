@@ -479,10 +479,10 @@ Public Class Form1
             Dim intLoop As Integer
 
             ' TestBox geht in Textbox (Heikle Sache!)
-            For intLoop = intPosition To TxtBegriff.Text.Length - 1
+            For intLoop = intPosition To TxtBegriff.Text.Length - 2
 
                 ' The position is raised before each test, so filled fields are skipped and the
-                ' next empty one gets focus.
+                ' next empty one gets focus, up to the term's last field.
                 intPosition += 1
                 If AlleEingabeFelder(intPosition).Text = "" Then
 
@@ -494,7 +494,6 @@ Public Class Form1
             Next
 
         Catch ex As Exception
-            'Keine Ahnung warum das mal immer knallt.
         End Try
 
     End Sub
