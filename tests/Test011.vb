@@ -91,6 +91,26 @@ Public Class Test011
         Assert.Equal({"APFEL", "BIRNE"}, f.LstAlle.Items.Cast(Of String)().ToArray())
     End Sub
 
+    ' Slip: both catalogues were opened for writing too, so a file that may only be read (here one
+    ' that a reader holds open for reading only) crashed the round or was not loaded.
+    <Fact>
+    Sub KatalogeDieNurGelesenWerdenDuerfen()
+        Dim f = NeuesSpiel()
+        Using leser As New FileStream("begriffe_1.beg", FileMode.Open, FileAccess.Read, FileShare.Read)
+            f.CmdBegriff.PerformClick()
+        End Using
+        Assert.Contains(f.TxtBegriff.Text, File.ReadAllLines("begriffe_1.beg"))
+        f = NeuesSpiel()
+        Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "test011.beg")
+        File.WriteAllLines(katalog, {"APFEL"})
+        ' The last OK answers the read error that showed without the mend, so the test ends either way.
+        Dialoge.Antworte(Dialoge.Datei(katalog), Dialoge.Mit(DialogResult.OK), Dialoge.Mit(DialogResult.OK))
+        Using leser As New FileStream(katalog, FileMode.Open, FileAccess.Read, FileShare.Read)
+            f.MnuSpiel_Katalog.PerformClick()
+        End Using
+        Assert.Equal({"APFEL"}, f.LstAlle.Items.Cast(Of String)().ToArray())
+    End Sub
+
     <Fact>
     Sub DreiBuchstabenWerdenEinsortiert()
         Dim f = NeuesSpiel()
@@ -101,6 +121,19 @@ Public Class Test011
         Assert.Equal(3, gesetzt.Count)
         Assert.All(gesetzt, Sub(i) Assert.Equal(wort(i).ToString(), Feld(f, i).Text))
         Assert.Equal(wort.Length - 3, f.LstBuch.Items.Count)
+    End Sub
+
+    ' Slip: the three-letter button still read a letter once none was left, and crashed.
+    <Fact>
+    Sub DreiBuchstabenBeiEinemKurzenBegriff()
+        Dim f = NeuesSpiel()
+        f.LstAlle.Items.Add("JA")
+        Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))      ' "Alle Buchstaben wurden über Schaltflächen eingesetzt."
+        f.CmdBegriff.PerformClick()
+        f.CmdBuch3.PerformClick()
+        f.CmdBuch3.PerformClick()
+        Assert.Equal("JA", Feld(f, 0).Text & Feld(f, 1).Text)
+        Assert.Empty(f.LstBuch.Items)
     End Sub
 
     <Fact>
@@ -148,6 +181,20 @@ Public Class Test011
                          End Sub)
         f.MnuInfo_Beste.PerformClick()
         Assert.Equal("Mira 900 False False", gesehen)
+    End Sub
+
+    ' Slip: a list file of fewer than six lines left the lists short, and reading them crashed.
+    <Fact>
+    Sub KurzeBesteListeHatLeerePlaetze()
+        Dim f = NeuesSpiel({"A", "B", "C"})
+        Dim gesehen As String = ""
+        Dialoge.Antworte(Sub(d)
+                             Dim b = CType(d, FrmBeste)
+                             gesehen = b.TxtSpieler0.Text & "|" & b.TxtSpieler4.Text & "|" & b.Lbl4.Text
+                             b.CmdOk.PerformClick()
+                         End Sub)
+        f.MnuInfo_Beste.PerformClick()
+        Assert.Equal("A||0", gesehen)
     End Sub
 
     <Fact>

@@ -26,6 +26,8 @@ Module ModWinDialoge
                         LeseDatenAusKatalog(dlg.FileName)
                     Catch ex As IOException
                         MessageBox.Show("Fehler beim Lesen der Datei")
+                    Catch ex As UnauthorizedAccessException
+                        MessageBox.Show("Zugriff verweigert: " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 ElseIf result = DialogResult.Cancel Then
                     MessageBox.Show("Die Suche wurde abgebrochen!")
@@ -54,15 +56,15 @@ Module ModWinDialoge
                     Try
                         ' FileMode.Create empties an existing file before the lines are written.
                         Dim filStream As New FileStream(dlg.FileName, FileMode.Create)
-                        Dim writer As New StreamWriter(filStream)
+                        Using writer As New StreamWriter(filStream)
 
-                        For i As Integer = 0 To Form1.ListBox1.Items.Count - 1
-                            ' Each entry is written on its own line, which is the format
-                            ' LeseDatenAusKatalog reads back.
-                            writer.WriteLine(Form1.ListBox1.Items.Item(i))
-                        Next
+                            For i As Integer = 0 To Form1.ListBox1.Items.Count - 1
+                                ' Each entry is written on its own line, which is the format
+                                ' LeseDatenAusKatalog reads back.
+                                writer.WriteLine(Form1.ListBox1.Items.Item(i))
+                            Next
 
-                        writer.Close()
+                        End Using
 
                     Catch ex As IOException
                         MessageBox.Show("Fehler beim Speichern der Datei")
@@ -83,7 +85,7 @@ Module ModWinDialoge
 
         MsgBox("Daten lesen aus Pfad  " & strPfadKatalog)
         Dim txtZeile As String
-        Dim filStream As New FileStream(strPfadKatalog, FileMode.Open)
+        Dim filStream As New FileStream(strPfadKatalog, FileMode.Open, FileAccess.Read)
         Dim reader As New StreamReader(filStream)
 
         With Form1
@@ -99,6 +101,7 @@ Module ModWinDialoge
 
                 reader.Close()
             Catch ex As Exception
+                reader.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End With

@@ -212,8 +212,9 @@ Public Class Form1
 
 
         Dim charZufallsbuchstabe As Char
-        ' The upper bound of Next is exclusive, so any remaining letter can be picked. The list
-        ' must not be empty here.
+        ' A button that places more letters than remain stops when none is left. The upper bound
+        ' of Next is exclusive, so any remaining letter can be picked.
+        If LstBuch.Items.Count = 0 Then Exit Sub
         intZahl = zufall.Next(0, LstBuch.Items.Count)
         charZufallsbuchstabe = LstBuch.Items(intZahl)
 
@@ -311,15 +312,16 @@ Public Class Form1
     End Sub
 
     Private Sub MnuSound_An_Click(sender As Object, e As EventArgs) Handles MnuSound_An.Click
-        SoundEinstellungen()
+        If MnuSound_Aus.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub MnuSound_Aus_Click(sender As Object, e As EventArgs) Handles MnuSound_Aus.Click
-        SoundEinstellungen()
+        If MnuSound_An.Checked Then SoundEinstellungen()
     End Sub
 
     Private Sub SoundEinstellungen()
-        ' Keeps exactly one of the two sound items checked. Both menu items call this same toggle.
+        ' Keeps exactly one of the two sound items checked. Each menu item calls this toggle only
+        ' while the other one is checked.
         If MnuSound_An.Checked Then
             MnuSound_An.Checked = False
             MnuSound_Aus.Checked = True
@@ -477,10 +479,10 @@ Public Class Form1
             Dim intLoop As Integer
 
             ' TestBox geht in Textbox (Heikle Sache!)
-            For intLoop = intPosition To TxtBegriff.Text.Length - 1
+            For intLoop = intPosition To TxtBegriff.Text.Length - 2
 
                 ' The position is raised before each test, so filled fields are skipped and the
-                ' next empty one gets focus.
+                ' next empty one gets focus, up to the term's last field.
                 intPosition += 1
                 If AlleEingabeFelder(intPosition).Text = "" Then
 
@@ -492,7 +494,6 @@ Public Class Form1
             Next
 
         Catch ex As Exception
-            'Keine Ahnung warum das mal immer knallt.
         End Try
 
     End Sub

@@ -22,7 +22,7 @@ Module ModZugriffAufDateien
             Exit Sub
         End If
 
-        Dim fs As New FileStream(strPath, FileMode.Open)
+        Dim fs As New FileStream(strPath, FileMode.Open, FileAccess.Read)
         Dim sr As New StreamReader(fs)
 
         With Form1
@@ -35,6 +35,7 @@ Module ModZugriffAufDateien
                 sr.Close()
 
             Catch ex As Exception
+                sr.Close()
                 DateiNichtGefunden()
             End Try
 
@@ -93,6 +94,8 @@ Module ModZugriffAufDateien
                     LeseDatenAusKatalog(OpenFile.FileName)
                 Catch ex As IO.IOException
                     MessageBox.Show("Fehler beim Lesen der Datei")
+                Catch ex As UnauthorizedAccessException
+                    MessageBox.Show("Fehler beim Lesen der Datei")
                 End Try
 
             ElseIf Ergebnis = DialogResult.Cancel Then
@@ -104,7 +107,7 @@ Module ModZugriffAufDateien
     Public Sub LeseDatenAusKatalog(strPfadKatalog As String)
         MsgBox("Daten lesen aus Pfad  " & strPfadKatalog)
         Dim strWort As String
-        Dim fs As New FileStream(strPfadKatalog, FileMode.Open)
+        Dim fs As New FileStream(strPfadKatalog, FileMode.Open, FileAccess.Read)
         Dim sr As New StreamReader(fs)
 
         With Form1
@@ -120,6 +123,7 @@ Module ModZugriffAufDateien
                 sr.Close()
 
             Catch ex As Exception
+                sr.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End With
