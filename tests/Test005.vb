@@ -165,6 +165,20 @@ Public Class Test005
         Assert.False(aendern)
     End Sub
 
+    ' A best list cut short after the names: the list shows them, with empty places below.
+    <Fact>
+    Sub KurzeBesteListeHatLeerePlaetze()
+        Dim f = Fenster("A B C")
+        Dim gesehen As String = ""
+        Dialoge.Antworte(Sub(d)
+                             Dim b = CType(d, FrmBeste)
+                             gesehen = b.TxtSpieler0.Text & "|" & b.TxtSpieler4.Text & "|" & b.Lbl4.Text
+                             b.CmdOK.PerformClick()
+                         End Sub)
+        f.MnuInfo_Beste.PerformClick()
+        Assert.Equal("A|Spieler|0", gesehen)
+    End Sub
+
     <Fact>
     Sub BesteListeZuruecksetzen()
         Dim f = Fenster("A B C D E 900 800 700 600 500")

@@ -194,7 +194,7 @@ Public Class Test011
                              b.CmdOk.PerformClick()
                          End Sub)
         f.MnuInfo_Beste.PerformClick()
-        Assert.Equal("A||0", gesehen)
+        Assert.Equal("A|Spieler|0", gesehen)
     End Sub
 
     <Fact>

@@ -123,7 +123,7 @@ Module ModBesteSpieler
                                 "Rechenkünstler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
-            ' A file that is cut short or could not be read gets empty rows, so all five are there.
+            ' A file that is cut short or could not be read gets empty places, so all five are there.
             While .LstNamen.Items.Count < 5
                 .LstNamen.Items.Add("Spieler")
             End While

@@ -84,6 +84,13 @@ Module ModBesteSpieler
                 MessageBox.Show(exp.Message)
             End Try
 
+            ' A file that is cut short or could not be read gets empty places, so all five are there.
+            While .LstNamen.Items.Count < 5
+                .LstNamen.Items.Add("Spieler")
+            End While
+            While .LstPunkte.Items.Count < 5
+                .LstPunkte.Items.Add("0")
+            End While
             'Punktezahl von Platz 5 auslesen. 
             'Die Daten in der Listbox stehen absteigend, der letzte Eintrag hat die wenigsten Punkte 
             intKeinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(.LstPunkte.Items.Count - 1))

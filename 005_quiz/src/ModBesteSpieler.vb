@@ -63,6 +63,13 @@ Module ModBesteSpieler
             Catch exp As Exception
                 MessageBox.Show(exp.Message)
             End Try
+            ' A file that is cut short or could not be read gets empty places, so all five are there.
+            While .LstName.Items.Count < 5
+                .LstName.Items.Add("Spieler")
+            End While
+            While .LstPunkte.Items.Count < 5
+                .LstPunkte.Items.Add("0")
+            End While
             'Den geringsten Punktewert fürs Eintragesverfahren merken
             intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With

@@ -86,7 +86,14 @@ Module ModBesteSpieler
                 MessageBox.Show(ex.Message, "Diamantensuche")
             End Try
 
-            ' The last score is fifth place; this throws if no score line was read.
+            ' A file that is cut short or could not be read gets empty places, so all five are there.
+            While .LstName.Items.Count < 5
+                .LstName.Items.Add("Spieler")
+            End While
+            While .LstPunkte.Items.Count < 5
+                .LstPunkte.Items.Add("0")
+            End While
+            ' The last score is fifth place.
             intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
 
         End With

@@ -125,9 +125,9 @@ Module ModBesteSpieler
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
-            ' Places that the file did not hold stay empty with 0 points, so there are always five.
+            ' A file that is cut short or could not be read gets empty places, so all five are there.
             While .LstNamen.Items.Count < 5
-                .LstNamen.Items.Add("")
+                .LstNamen.Items.Add("Spieler")
             End While
             While .LstPunkte.Items.Count < 5
                 .LstPunkte.Items.Add("0")
