@@ -84,13 +84,6 @@ Public Module Dialoge
         Return CStr(m.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m))
     End Function
 
-    ''' <summary>Makes a file read-only (an) or writable again; chattr's immutable flag holds for root, too.</summary>
-    Public Sub Schreibschutz(pfad As String, an As Boolean)
-        If an Then File.SetAttributes(pfad, FileAttributes.ReadOnly)
-        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("chattr", If(an, "+i ", "-i ") & pfad) With {.UseShellExecute = False}).WaitForExit()
-        If Not an Then File.SetAttributes(pfad, FileAttributes.Normal)
-    End Sub
-
     Public Function Alle(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
     End Function

@@ -46,20 +46,14 @@ Public Class Test005
         Assert.NotNull(f.PictureBox1.Image)
     End Sub
 
-    ' Slip: the catalogue was opened for writing, too, so a read-only one counted as missing.
+    ' Slip: the catalogue was opened for writing, too, so one that may only be read (here: one
+    ' that another reader shares for reading only) counted as missing.
     <Fact>
     Sub SchreibgeschuetzterKatalogWirdGelesen()
-        Dim pfad = Path.GetFullPath("schutz/fragen.qui")
-        Directory.CreateDirectory("schutz")
-        If Not File.Exists(pfad) Then File.WriteAllLines(pfad, {"Eins?;a;b;c;d;1", "Zwei?;a;b;c;d;2"})
-        Directory.SetCurrentDirectory("schutz")
-        Dialoge.Schreibschutz(pfad, True)
-        Try
+        Using leser As New FileStream("fragen.qui", FileMode.Open, FileAccess.Read, FileShare.Read)
             Dialoge.Antworte()
-            Assert.Equal(2, Fenster().LstAlleFragen.Items.Count)
-        Finally
-            Dialoge.Schreibschutz(pfad, False)
-        End Try
+            Assert.Equal(File.ReadAllLines("fragen.qui").Length, Fenster().LstAlleFragen.Items.Count)
+        End Using
     End Sub
 
     <Fact>

@@ -54,25 +54,20 @@ Public Class Test010
         Assert.Equal("Die List enthält 2 Einträge.", f.LblList.Text)
     End Sub
 
-    ' Slip: opening asked for write access, too, so a read-only catalogue was not read, and the
-    ' search crashed.
+    ' Slip: opening asked for write access, too, so a catalogue that may only be read (here: one
+    ' that another reader shares for reading only) was not read, and the search crashed.
     <Fact>
     Sub SchreibgeschuetzterKatalogWirdGelesen()
-        Dim pfad = Path.GetFullPath("schutz/fragen.qui")
-        Directory.CreateDirectory("schutz")
-        If Not File.Exists(pfad) Then File.WriteAllLines(pfad, {"Eins?;a;b;c;d;1", "Zwei?;a;b;c;d;2"})
-        ModDialogeQuiz.strApplicatonPath = Path.GetDirectoryName(pfad)
-        Dialoge.Schreibschutz(pfad, True)
-        Try
+        Dim pfad = Path.GetFullPath("fragen.qui")
+        Dim zeilen = File.ReadAllLines(pfad)
+        Using leser As New FileStream(pfad, FileMode.Open, FileAccess.Read, FileShare.Read)
             Dialoge.Antworte()
             f.CmdAlt.PerformClick()
-            Assert.Equal("Die List enthält 2 Einträge.", f.LblList.Text)
+            Assert.Equal(zeilen.Length, f.LstAlleFragen.Items.Count)
             Dialoge.Antworte(Dialoge.Mit(DialogResult.Yes), Dialoge.Datei(pfad), Dialoge.Mit(DialogResult.OK))
             f.CmdSuchen.PerformClick()
-            Assert.Equal({"Eins?;a;b;c;d;1", "Zwei?;a;b;c;d;2"}, f.LstAlleFragen.Items.Cast(Of String)())
-        Finally
-            Dialoge.Schreibschutz(pfad, False)
-        End Try
+            Assert.Equal(zeilen, f.LstAlleFragen.Items.Cast(Of String)())
+        End Using
     End Sub
 
     <Fact>
