@@ -98,11 +98,10 @@ Module ModWinDialoge
                     txtZeile = reader.ReadLine()
                     .ListBox1.Items.Add(txtZeile)
                 End While
-
-                reader.Close()
             Catch ex As Exception
-                reader.Close()
                 MessageBox.Show(ex.Message)
+            Finally
+                reader.Close()
             End Try
         End With
 

@@ -32,11 +32,10 @@ Module ModZugriffAufDateien
                     .LstAlle.Items.Add(strWort)
                 End While
 
-                sr.Close()
-
             Catch ex As Exception
-                sr.Close()
                 DateiNichtGefunden()
+            Finally
+                sr.Close()
             End Try
 
         End With
@@ -120,11 +119,10 @@ Module ModZugriffAufDateien
                     .LstAlle.Items.Add(strWort)
                 End While
 
-                sr.Close()
-
             Catch ex As Exception
-                sr.Close()
                 MessageBox.Show(ex.Message)
+            Finally
+                sr.Close()
             End Try
         End With
     End Sub 'LeseDatenAusKatalog
