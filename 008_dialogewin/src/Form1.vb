@@ -32,45 +32,45 @@ Public Class Form1
     End Sub
     Private Sub CmdDrucker_Click(sender As Object, e As EventArgs) Handles CmdDrucker.Click
 
-        ModDialodeWindows.ZeigeDruckerDialog()
+        ModDialogeWindows.ZeigeDruckerDialog()
 
     End Sub
     Private Sub CmdFarbe_Click(sender As Object, e As EventArgs) Handles CmdFarbe.Click
 
-        ModDialodeWindows.ZeigeFarbdialog()
+        ModDialogeWindows.ZeigeFarbdialog()
 
     End Sub
     Private Sub CmdSchrift_Click(sender As Object, e As EventArgs) Handles CmdSchrift.Click
 
-        ModDialodeWindows.ZeigeSchriftDialog()
+        ModDialogeWindows.ZeigeSchriftDialog()
 
     End Sub
     Private Sub CmdHintergrund_Click(sender As Object, e As EventArgs) Handles CmdHintergrund.Click
-        ModDialodeWindows.HintergrundFarbe()
+        ModDialogeWindows.HintergrundFarbe()
     End Sub
     Private Sub CmdVorschau_Click(sender As Object, e As EventArgs) Handles CmdVorschau.Click
 
-        ModDialodeWindows.DruckerVorSchau()
+        ModDialogeWindows.DruckerVorSchau()
 
     End Sub
     Private Sub CmdSeite_Click(sender As Object, e As EventArgs) Handles CmdSeite.Click
-        ModDialodeWindows.Seiteneinrichtung()
+        ModDialogeWindows.Seiteneinrichtung()
     End Sub
     Private Sub CmdExplorer_Click(sender As Object, e As EventArgs) Handles CmdExplorer.Click
-        ModDialodeWindows.Explorer()
+        ModDialogeWindows.Explorer()
     End Sub
     Private Sub CmdOpen1_Click(sender As Object, e As EventArgs) Handles CmdOpen1.Click
-        ModDialodeWindows.Oeffnen_1()
+        ModDialogeWindows.Oeffnen_1()
     End Sub
     Private Sub CmdOpen2_Click(sender As Object, e As EventArgs) Handles CmdOpen2.Click
-        ModDialodeWindows.Oeffnen_2()
+        ModDialogeWindows.Oeffnen_2()
     End Sub
     Private Sub CmdOpen3_Click(sender As Object, e As EventArgs) Handles CmdOpen3.Click
-        ModDialodeWindows.Oeffnen_3()
+        ModDialogeWindows.Oeffnen_3()
 
     End Sub
     Private Sub CmdBild_Click(sender As Object, e As EventArgs) Handles CmdBild.Click
-        ModDialodeWindows.OpenBild()
+        ModDialogeWindows.OpenBild()
 
     End Sub
     Private Sub CmdEditor_Click(sender As Object, e As EventArgs) Handles CmdEditor.Click
@@ -78,11 +78,11 @@ Public Class Form1
         Process.Start("notepad")
     End Sub
     Private Sub CmdPpeichern1_Click(sender As Object, e As EventArgs) Handles CmdPpeichern1.Click
-        ModDialodeWindows.Speichern_1()
+        ModDialogeWindows.Speichern_1()
     End Sub
     Private Sub CmdSpeichern2_Click(sender As Object, e As EventArgs) Handles CmdSpeichern2.Click
 
-        ModDialodeWindows.Speichern_2()
+        ModDialogeWindows.Speichern_2()
     End Sub
     Private Sub CmdEnde_Click(sender As Object, e As EventArgs) Handles CmdEnde.Click
         Me.Close()

@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic.ApplicationServices
 
-Module ModDialodeWindows
+Module ModDialogeWindows
     ''' <summary>
     ''' Read once when the module is first used; it serves as the start folder for the picture
     ''' dialog.
