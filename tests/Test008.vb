@@ -94,7 +94,7 @@ Public Class Test008
         Dim pfad = Path.GetFullPath("speichern1.txt")
         File.Delete(pfad)
         Dialoge.Antworte(Dialoge.Datei(pfad), Meldung())
-        f.CmdPpeichern1.PerformClick()
+        f.CmdSpeichern1.PerformClick()
         Assert.Equal(pfad, f.LblName.Text)
         Assert.Equal({"Datei erfolgreich gespeichert."}, Meldungen)
     End Sub

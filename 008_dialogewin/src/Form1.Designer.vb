@@ -26,7 +26,7 @@ Partial Class Form1
         GroupBox1 = New GroupBox()
         CmdOpen3 = New Button()
         CmdSpeichern2 = New Button()
-        CmdPpeichern1 = New Button()
+        CmdSpeichern1 = New Button()
         CmdOpen2 = New Button()
         CmdOpen1 = New Button()
         CmdFarbe = New Button()
@@ -60,7 +60,7 @@ Partial Class Form1
         ' 
         GroupBox1.Controls.Add(CmdOpen3)
         GroupBox1.Controls.Add(CmdSpeichern2)
-        GroupBox1.Controls.Add(CmdPpeichern1)
+        GroupBox1.Controls.Add(CmdSpeichern1)
         GroupBox1.Controls.Add(CmdOpen2)
         GroupBox1.Controls.Add(CmdOpen1)
         GroupBox1.Location = New Point(26, 27)
@@ -90,15 +90,15 @@ Partial Class Form1
         CmdSpeichern2.Text = "S&peichern 2"
         CmdSpeichern2.UseVisualStyleBackColor = True
         ' 
-        ' CmdPpeichern1
+        ' CmdSpeichern1
         ' 
-        CmdPpeichern1.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        CmdPpeichern1.Location = New Point(17, 199)
-        CmdPpeichern1.Name = "CmdPpeichern1"
-        CmdPpeichern1.Size = New Size(159, 44)
-        CmdPpeichern1.TabIndex = 2
-        CmdPpeichern1.Text = "&Speichern 1"
-        CmdPpeichern1.UseVisualStyleBackColor = True
+        CmdSpeichern1.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        CmdSpeichern1.Location = New Point(17, 199)
+        CmdSpeichern1.Name = "CmdSpeichern1"
+        CmdSpeichern1.Size = New Size(159, 44)
+        CmdSpeichern1.TabIndex = 2
+        CmdSpeichern1.Text = "&Speichern 1"
+        CmdSpeichern1.UseVisualStyleBackColor = True
         ' 
         ' CmdOpen2
         ' 
@@ -348,7 +348,7 @@ Partial Class Form1
         PerformLayout()
     End Sub
     Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents CmdPpeichern1 As Button
+    Friend WithEvents CmdSpeichern1 As Button
     Friend WithEvents CmdOpen2 As Button
     Friend WithEvents CmdOpen1 As Button
     Friend WithEvents CmdSpeichern2 As Button

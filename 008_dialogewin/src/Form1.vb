@@ -77,7 +77,7 @@ Public Class Form1
 
         Process.Start("notepad")
     End Sub
-    Private Sub CmdPpeichern1_Click(sender As Object, e As EventArgs) Handles CmdPpeichern1.Click
+    Private Sub CmdSpeichern1_Click(sender As Object, e As EventArgs) Handles CmdSpeichern1.Click
         ModDialogeWindows.Speichern_1()
     End Sub
     Private Sub CmdSpeichern2_Click(sender As Object, e As EventArgs) Handles CmdSpeichern2.Click
