@@ -108,9 +108,7 @@ Module ModDialogeWindows
         printDoc.DefaultPageSettings.Landscape = False
         pageSetupDlg.Document = printDoc
         Try
-            Dim result As DialogResult = pageSetupDlg.ShowDialog()
-
-            If result = DialogResult.OK Then
+            If pageSetupDlg.ShowDialog() = DialogResult.OK Then
                 MessageBox.Show("Seiteneinrichtung war erfolgreich.", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Else
@@ -150,8 +148,7 @@ Module ModDialogeWindows
             Try
                 ' Every file is read as text, including images and Word files. When the file
                 ' cannot be read, the text box and label keep their old values.
-                Dim fileContent As String = System.IO.File.ReadAllText(openFile.FileName)
-                Form1.TxtInhalt.Text = fileContent
+                Form1.TxtInhalt.Text = System.IO.File.ReadAllText(openFile.FileName)
                 Form1.LblName.Text = openFile.FileName
             Catch ex As Exception
                 MessageBox.Show("Fehler beim Lesen der Datei")
@@ -258,10 +255,9 @@ Module ModDialogeWindows
 
         If saveFileDialog.ShowDialog() = DialogResult.OK Then
             Try
-                Dim content As String = "Test des Datei Speichern Dialog."
                 ' Creates the file or overwrites an existing one with this text, whatever filter
                 ' was chosen.
-                System.IO.File.WriteAllText(saveFileDialog.FileName, content)
+                System.IO.File.WriteAllText(saveFileDialog.FileName, "Test des Datei Speichern Dialog.")
                 MessageBox.Show("Datei gespeichert!", "Erfolg", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Form1.LblName.Text = saveFileDialog.FileName
             Catch ex As Exception
