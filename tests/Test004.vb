@@ -44,7 +44,7 @@ Public Class Test004
         f.CmdNeu.PerformClick()
         Uebernimm("LEUCHTTURM")
         Assert.Equal({"LEUCHTTURM"}, f.ListBox1.Items.Cast(Of String)())
-        Assert.True(f.CmdSpiechern.Enabled)
+        Assert.True(f.CmdSpeichern.Enabled)
         Uebernimm("LEUCHTTURM")
         Assert.Equal(1, f.ListBox1.Items.Count)
         Assert.Contains("existiert bereits", f.LblInfo.Text)
@@ -133,7 +133,7 @@ Public Class Test004
         Uebernimm("SCHNEEMANN")
         Uebernimm("LEUCHTTURM")
         Dialoge.Antworte(Dialoge.Datei(pfad))
-        f.CmdSpiechern.PerformClick()
+        f.CmdSpeichern.PerformClick()
         Assert.Equal({"LEUCHTTURM", "SCHNEEMANN"}, File.ReadAllLines(pfad))
     End Sub
 

@@ -46,7 +46,7 @@ Partial Class Form1
         MnuInfo_Anleitung = New ToolStripMenuItem()
         CmdNeu = New Button()
         CmdAlt = New Button()
-        CmdSpiechern = New Button()
+        CmdSpeichern = New Button()
         CmdSuchen = New Button()
         CmdEnde = New Button()
         LblPfad = New Label()
@@ -248,15 +248,15 @@ Partial Class Form1
         CmdAlt.Text = "CmdAlt"
         CmdAlt.UseVisualStyleBackColor = True
         ' 
-        ' CmdSpiechern
+        ' CmdSpeichern
         ' 
-        CmdSpiechern.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        CmdSpiechern.Location = New Point(222, 337)
-        CmdSpiechern.Name = "CmdSpiechern"
-        CmdSpiechern.Size = New Size(171, 53)
-        CmdSpiechern.TabIndex = 2
-        CmdSpiechern.Text = "CmdSpiechern"
-        CmdSpiechern.UseVisualStyleBackColor = True
+        CmdSpeichern.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        CmdSpeichern.Location = New Point(222, 337)
+        CmdSpeichern.Name = "CmdSpeichern"
+        CmdSpeichern.Size = New Size(171, 53)
+        CmdSpeichern.TabIndex = 2
+        CmdSpeichern.Text = "CmdSpeichern"
+        CmdSpeichern.UseVisualStyleBackColor = True
         ' 
         ' CmdSuchen
         ' 
@@ -340,7 +340,7 @@ Partial Class Form1
         Controls.Add(LblPfad)
         Controls.Add(CmdEnde)
         Controls.Add(CmdSuchen)
-        Controls.Add(CmdSpiechern)
+        Controls.Add(CmdSpeichern)
         Controls.Add(CmdAlt)
         Controls.Add(CmdNeu)
         Controls.Add(GroupBox2)
@@ -378,7 +378,7 @@ Partial Class Form1
     Friend WithEvents CmdOk As Button
     Friend WithEvents CmdLoeschen As Button
     Friend WithEvents CmdAlt As Button
-    Friend WithEvents CmdSpiechern As Button
+    Friend WithEvents CmdSpeichern As Button
     Friend WithEvents LblListe As Label
     Friend WithEvents ListBox1 As ListBox
     Friend WithEvents CmdBearbeiten As Button

@@ -20,8 +20,8 @@ Public Class Form1
         CmdNeu.Text = "&Neuer Katalog"
         CmdNext.Text = "Nächster >"
         CmdSuchen.Text = "Suchen"
-        CmdSpiechern.Text = "&Katalog speichern"
-        CmdSpiechern.Enabled = False
+        CmdSpeichern.Text = "&Katalog speichern"
+        CmdSpeichern.Enabled = False
         CmdLoeschen.Text = "Eintra&g löschen"
         CmdBearbeiten.Text = "Eintrag be&arbeiten"
         TxtEingabe.Text = ""
@@ -84,7 +84,7 @@ Public Class Form1
             BearbeitenAktivieren()
             CmdOk.Enabled = False
             ' Saving is possible only once at least one entry has been added.
-            CmdSpiechern.Enabled = True
+            CmdSpeichern.Enabled = True
             ' Text in die Text-Box löschen:
             TxtEingabe.Text = ""
             ' Info-Texte ausgeben:
@@ -222,7 +222,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub CmdSpiechern_Click(sender As Object, e As EventArgs) Handles CmdSpiechern.Click
+    Private Sub CmdSpiechern_Click(sender As Object, e As EventArgs) Handles CmdSpeichern.Click
 
         Call SpeichereBegriffeKatalog()
     End Sub
