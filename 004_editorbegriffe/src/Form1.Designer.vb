@@ -42,7 +42,7 @@ Partial Class Form1
         MnuDatei_Speichern = New ToolStripMenuItem()
         ToolStripSeparator2 = New ToolStripSeparator()
         MnuDatei_Ende = New ToolStripMenuItem()
-        MnuInf0 = New ToolStripMenuItem()
+        MnuInfo = New ToolStripMenuItem()
         MnuInfo_Anleitung = New ToolStripMenuItem()
         CmdNeu = New Button()
         CmdAlt = New Button()
@@ -161,7 +161,7 @@ Partial Class Form1
         ' MenuStrip1
         ' 
         MenuStrip1.Font = New Font("Arial", 12F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuDatei, MnuInf0})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuDatei, MnuInfo})
         MenuStrip1.Location = New Point(0, 0)
         MenuStrip1.Name = "MenuStrip1"
         MenuStrip1.Size = New Size(735, 26)
@@ -215,12 +215,12 @@ Partial Class Form1
         MnuDatei_Ende.Size = New Size(251, 22)
         MnuDatei_Ende.Text = "B&eenden"
         ' 
-        ' MnuInf0
+        ' MnuInfo
         ' 
-        MnuInf0.DropDownItems.AddRange(New ToolStripItem() {MnuInfo_Anleitung})
-        MnuInf0.Name = "MnuInf0"
-        MnuInf0.Size = New Size(96, 22)
-        MnuInf0.Text = "&Information"
+        MnuInfo.DropDownItems.AddRange(New ToolStripItem() {MnuInfo_Anleitung})
+        MnuInfo.Name = "MnuInfo"
+        MnuInfo.Size = New Size(96, 22)
+        MnuInfo.Text = "&Information"
         ' 
         ' MnuInfo_Anleitung
         ' 
@@ -372,7 +372,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents MnuDatei As ToolStripMenuItem
     Friend WithEvents TxtEingabe As TextBox
-    Friend WithEvents MnuInf0 As ToolStripMenuItem
+    Friend WithEvents MnuInfo As ToolStripMenuItem
     Friend WithEvents CmdNeu As Button
     Friend WithEvents CmdAbbruch As Button
     Friend WithEvents CmdOk As Button
