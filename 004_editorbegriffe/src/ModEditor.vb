@@ -11,9 +11,8 @@ Module ModEditor
     ''' </summary>
     Public Sub ProbeExistiertOrdner()
         'Pfad bereitstellen mit Ordnernamen
-        Dim strZeichenkette As String = strApplicatonPath
         ' Only the first character is taken as the drive letter.
-        Dim strLaufwerk As String = Left(strZeichenkette, 1) & ":\"
+        Dim strLaufwerk As String = Left(strApplicatonPath, 1) & ":\"
         strPfadMitOrdner = strLaufwerk & "cylafen"
 
         'Prüfen, ob Ordner vorhanden ist: Wenn False(Ordner ist nicht vorhanden), dann Ordner erstellen
