@@ -310,7 +310,7 @@ Public Class Form1
         ' ----------------------------------------
 
         ' Warnung nur, wenn in der Liste Text vorhanden
-        Dim tmp As String = "Die Liste hat bereits Einträge." & vbCrLf &
+        Dim strMsg As String = "Die Liste hat bereits Einträge." & vbCrLf &
         "Wenn Sie einen Katalog öffnen" & vbCrLf &
             "wird der Inhalt der Liste gelöscht!" & vbCrLf &
             vbCrLf &
@@ -320,7 +320,7 @@ Public Class Form1
         Dim drück2 As MessageBoxDefaultButton = MessageBoxDefaultButton.Button2
         Dim ikon As MessageBoxIcon = MessageBoxIcon.Exclamation
 
-        Dim drück As DialogResult = MessageBox.Show(tmp, stitel, smode, ikon, drück2)
+        Dim drück As DialogResult = MessageBox.Show(strMsg, stitel, smode, ikon, drück2)
 
         If (drück = Windows.Forms.DialogResult.Yes) Then
             ' Keine Rückgabe, nur löschen und weiter
