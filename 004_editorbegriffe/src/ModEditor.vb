@@ -52,10 +52,10 @@ Module ModEditor
 
         Dim strButtons As MessageBoxButtons = MessageBoxButtons.YesNo
         ' Button2 is the default, so pressing Enter answers No.
-        Dim strYes As MessageBoxDefaultButton = MessageBoxDefaultButton.Button2
+        Dim strDefault As MessageBoxDefaultButton = MessageBoxDefaultButton.Button2
         Dim strIcon As MessageBoxIcon = MessageBoxIcon.Question
 
-        Dim strResult As DialogResult = MessageBox.Show(strMsg, strTitel, strButtons, strIcon, strYes)
+        Dim strResult As DialogResult = MessageBox.Show(strMsg, strTitel, strButtons, strIcon, strDefault)
 
         If strResult = DialogResult.Yes Then
             lngKatalog = 1
