@@ -33,19 +33,19 @@ Public Class Form1
 
     Private Sub CmdAlt_Click(sender As Object, e As EventArgs) Handles CmdAlt.Click
         'Warnung verbunden mit der Möglichkeit das Öffnen zu verhindern, da die Liste Einträge hat.
-        EinenKatagogOeffnen(0)
+        EinenKatalogOeffnen(0)
     End Sub
 
     Private Sub CmdSuchen_Click(sender As Object, e As EventArgs) Handles CmdSuchen.Click
         'Warnung verbunden mit der Möglichkeit das Öffnen zu verhindern, da die Liste Einträge hat.
-        EinenKatagogOeffnen(1)
+        EinenKatalogOeffnen(1)
     End Sub
 
     ''' <summary>
     ''' intAuswahl 0 opens from the data folder; any other value browses. The warning appears only
     ''' when the list already has entries.
     ''' </summary>
-    Private Sub EinenKatagogOeffnen(intAuswahl As Integer)
+    Private Sub EinenKatalogOeffnen(intAuswahl As Integer)
         If LstAlleFragen.Items.Count <> 0 Then
             If Warnung() = 0 Then
                 Exit Sub
@@ -85,11 +85,11 @@ Public Class Form1
 
     Private Sub MnuDatei_Suchen_Click(sender As Object, e As EventArgs) Handles MnuDatei_Suchen.Click
         'Warnung verbunden mit der Möglichkeit das Öffnen zu verhindern, da die Liste Einträge hat.
-        EinenKatagogOeffnen(1)
+        EinenKatalogOeffnen(1)
     End Sub
 
     Private Sub MnuDatei_Open_Click(sender As Object, e As EventArgs) Handles MnuDatei_Open.Click
-        EinenKatagogOeffnen(0)
+        EinenKatalogOeffnen(0)
     End Sub
 
     Private Sub CmdEnde_Click(sender As Object, e As EventArgs) Handles CmdEnde.Click, MnuDatei_Beenden.Click
