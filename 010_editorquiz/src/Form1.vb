@@ -58,7 +58,7 @@ Public Class Form1
             LeseDatenAusDatei()
         Else
             'Einen durch Durchsuchen des PC.
-            OeffneKatalogBegriffe()
+            OeffneFragenKatalog()
         End If
 
         BearbeitenAktivieren()

@@ -31,7 +31,7 @@ Module ModDialogeQuiz
         End With
     End Sub
 
-    Public Sub OeffneKatalogBegriffe()
+    Public Sub OeffneFragenKatalog()
         Using QuizKatalogDialoge As New OpenFileDialog
             QuizKatalogDialoge.Title = "Datei auswählen"
             QuizKatalogDialoge.Filter = "Begriffe-Katalog (*.qui)|*.qui"
