@@ -107,10 +107,10 @@ Public Class Form1
                        "Möchten Sie einen Katalog öffnen?"
         Dim strTitel = "Inhalt der Liste löschen"
         Dim eSchaltflaechen = MessageBoxButtons.YesNo
-        Dim eDeffaultknopf = MessageBoxDefaultButton.Button2
+        Dim eDefaultknopf = MessageBoxDefaultButton.Button2
         Dim eSymbol = MessageBoxIcon.Exclamation
 
-        Dim eAntwort = MessageBox.Show(strFrage, strTitel, eSchaltflaechen, eSymbol, eDeffaultknopf)
+        Dim eAntwort = MessageBox.Show(strFrage, strTitel, eSchaltflaechen, eSymbol, eDefaultknopf)
         If eAntwort = DialogResult.Yes Then
             intAntwort = 1
         End If
