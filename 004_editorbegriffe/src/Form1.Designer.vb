@@ -42,11 +42,11 @@ Partial Class Form1
         MnuDatei_Speichern = New ToolStripMenuItem()
         ToolStripSeparator2 = New ToolStripSeparator()
         MnuDatei_Ende = New ToolStripMenuItem()
-        MnuInf0 = New ToolStripMenuItem()
+        MnuInfo = New ToolStripMenuItem()
         MnuInfo_Anleitung = New ToolStripMenuItem()
         CmdNeu = New Button()
         CmdAlt = New Button()
-        CmdSpiechern = New Button()
+        CmdSpeichern = New Button()
         CmdSuchen = New Button()
         CmdEnde = New Button()
         LblPfad = New Label()
@@ -161,7 +161,7 @@ Partial Class Form1
         ' MenuStrip1
         ' 
         MenuStrip1.Font = New Font("Arial", 12F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuDatei, MnuInf0})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuDatei, MnuInfo})
         MenuStrip1.Location = New Point(0, 0)
         MenuStrip1.Name = "MenuStrip1"
         MenuStrip1.Size = New Size(735, 26)
@@ -215,12 +215,12 @@ Partial Class Form1
         MnuDatei_Ende.Size = New Size(251, 22)
         MnuDatei_Ende.Text = "B&eenden"
         ' 
-        ' MnuInf0
+        ' MnuInfo
         ' 
-        MnuInf0.DropDownItems.AddRange(New ToolStripItem() {MnuInfo_Anleitung})
-        MnuInf0.Name = "MnuInf0"
-        MnuInf0.Size = New Size(96, 22)
-        MnuInf0.Text = "&Information"
+        MnuInfo.DropDownItems.AddRange(New ToolStripItem() {MnuInfo_Anleitung})
+        MnuInfo.Name = "MnuInfo"
+        MnuInfo.Size = New Size(96, 22)
+        MnuInfo.Text = "&Information"
         ' 
         ' MnuInfo_Anleitung
         ' 
@@ -248,15 +248,15 @@ Partial Class Form1
         CmdAlt.Text = "CmdAlt"
         CmdAlt.UseVisualStyleBackColor = True
         ' 
-        ' CmdSpiechern
+        ' CmdSpeichern
         ' 
-        CmdSpiechern.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        CmdSpiechern.Location = New Point(222, 337)
-        CmdSpiechern.Name = "CmdSpiechern"
-        CmdSpiechern.Size = New Size(171, 53)
-        CmdSpiechern.TabIndex = 2
-        CmdSpiechern.Text = "CmdSpiechern"
-        CmdSpiechern.UseVisualStyleBackColor = True
+        CmdSpeichern.Font = New Font("Arial", 12F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        CmdSpeichern.Location = New Point(222, 337)
+        CmdSpeichern.Name = "CmdSpeichern"
+        CmdSpeichern.Size = New Size(171, 53)
+        CmdSpeichern.TabIndex = 2
+        CmdSpeichern.Text = "CmdSpeichern"
+        CmdSpeichern.UseVisualStyleBackColor = True
         ' 
         ' CmdSuchen
         ' 
@@ -340,7 +340,7 @@ Partial Class Form1
         Controls.Add(LblPfad)
         Controls.Add(CmdEnde)
         Controls.Add(CmdSuchen)
-        Controls.Add(CmdSpiechern)
+        Controls.Add(CmdSpeichern)
         Controls.Add(CmdAlt)
         Controls.Add(CmdNeu)
         Controls.Add(GroupBox2)
@@ -372,13 +372,13 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents MnuDatei As ToolStripMenuItem
     Friend WithEvents TxtEingabe As TextBox
-    Friend WithEvents MnuInf0 As ToolStripMenuItem
+    Friend WithEvents MnuInfo As ToolStripMenuItem
     Friend WithEvents CmdNeu As Button
     Friend WithEvents CmdAbbruch As Button
     Friend WithEvents CmdOk As Button
     Friend WithEvents CmdLoeschen As Button
     Friend WithEvents CmdAlt As Button
-    Friend WithEvents CmdSpiechern As Button
+    Friend WithEvents CmdSpeichern As Button
     Friend WithEvents LblListe As Label
     Friend WithEvents ListBox1 As ListBox
     Friend WithEvents CmdBearbeiten As Button

@@ -11,9 +11,8 @@ Module ModEditor
     ''' </summary>
     Public Sub ProbeExistiertOrdner()
         'Pfad bereitstellen mit Ordnernamen
-        Dim strZeichenkette As String = strApplicatonPath
         ' Only the first character is taken as the drive letter.
-        Dim strLaufwerk As String = Left(strZeichenkette, 1) & ":\"
+        Dim strLaufwerk As String = Left(strApplicatonPath, 1) & ":\"
         strPfadMitOrdner = strLaufwerk & "cylafen"
 
         'Prüfen, ob Ordner vorhanden ist: Wenn False(Ordner ist nicht vorhanden), dann Ordner erstellen
@@ -53,10 +52,10 @@ Module ModEditor
 
         Dim strButtons As MessageBoxButtons = MessageBoxButtons.YesNo
         ' Button2 is the default, so pressing Enter answers No.
-        Dim strYes As MessageBoxDefaultButton = MessageBoxDefaultButton.Button2
+        Dim strDefault As MessageBoxDefaultButton = MessageBoxDefaultButton.Button2
         Dim strIcon As MessageBoxIcon = MessageBoxIcon.Question
 
-        Dim strResult As DialogResult = MessageBox.Show(strMsg, strTitel, strButtons, strIcon, strYes)
+        Dim strResult As DialogResult = MessageBox.Show(strMsg, strTitel, strButtons, strIcon, strDefault)
 
         If strResult = DialogResult.Yes Then
             lngKatalog = 1
