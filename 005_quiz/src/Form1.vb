@@ -162,7 +162,7 @@ Public Class Form1
 
     Private Sub BeendeDasSpiel()
 
-        FrmSound.SpieleSound_Frage()
+        ModSound.SpieleSound_Frage()
 
 
         Dim message As String = "Sind Sie sicher," & vbNewLine &

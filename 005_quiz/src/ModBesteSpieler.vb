@@ -1,5 +1,5 @@
 Imports System.IO
-Imports quiz.FrmSound
+Imports quiz.ModSound
 
 Module ModBesteSpieler
 
@@ -8,7 +8,7 @@ Module ModBesteSpieler
     Dim strOrdner As String
     Dim strDateiBeste As String
     Dim strApplicatonPath As String = Application.StartupPath
-    Public intKeinsterWert As Integer = 0
+    Public intKleinsterWert As Integer = 0
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
 
@@ -71,7 +71,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             'Den geringsten Punktewert fürs Eintragesverfahren merken
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With
     End Sub
 
@@ -114,7 +114,7 @@ Module ModBesteSpieler
             frm.LstName.Items.Add(NameSpieler(i).Text)
         Next
         'Den geringsten Punktewert der neuen Liste fürs Eintragesverfahren merken
-        intKeinsterWert = Convert.ToInt32(frm.LstPunkte.Items(4))
+        intKleinsterWert = Convert.ToInt32(frm.LstPunkte.Items(4))
         Try
             Dim fstr As New System.IO.FileStream(strDateiBeste, FileMode.Create)
             Dim strw As New System.IO.StreamWriter(fstr)
@@ -148,7 +148,7 @@ Module ModBesteSpieler
         Catch ex As Exception
         End Try
         ' The total must be strictly higher than the lowest entry, so a tie does not earn a place.
-        If intGesamtergebnis > intKeinsterWert Then
+        If intGesamtergebnis > intKleinsterWert Then
             SpieleSound_Tada()
             Dim dr As DialogResult
             dr = MessageBox.Show("20 Fragen wurden gestellt." & vbNewLine &

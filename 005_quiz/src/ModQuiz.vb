@@ -1,4 +1,4 @@
-Imports quiz.FrmSound
+Imports quiz.ModSound
 
 Module ModQuiz
     Public Const intMAXFRAGEN As Integer = 20

@@ -1,4 +1,4 @@
-Module FrmSound
+Module ModSound
 
     ''' <summary>
     ''' Plays only while the sound menu item is checked. Background mode returns at once, and a
