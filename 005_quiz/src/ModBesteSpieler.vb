@@ -7,7 +7,7 @@ Module ModBesteSpieler
     Public BesteWerte As New ArrayList
     Dim strOrdner As String
     Dim strDateiBeste As String
-    Dim strApplicatonPath As String = Application.StartupPath
+    Dim strApplicationPath As String = Application.StartupPath
     Public intKleinsterWert As Integer = 0
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
@@ -29,7 +29,7 @@ Module ModBesteSpieler
     '---------------------------------------------------------
     'Liest  Name und erreichte Punkte  der fünf Besten Spieler
     Public Sub LeseDatenBesterSpieler()
-        Dim strDateiPfad As String = strApplicatonPath
+        Dim strDateiPfad As String = strApplicationPath
         ' The first character of the startup path is taken as the drive letter, e.g.
         ' "C:\Spiele\quiz" gives "C:\klausspiele\quiz.bst".
         Dim Laufwerk As String = Left(strDateiPfad, 1) + ":\"
