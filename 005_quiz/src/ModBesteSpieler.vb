@@ -168,13 +168,13 @@ Module ModBesteSpieler
     End Sub
 
     Private Sub BestenSpielerEinsortieren()
-        Dim intLeg As Integer
+        Dim intListenWert As Integer
         Dim frm = FrmBeste
         Dim i As Integer
         Dim intNeuerRangplatz As Integer = 0
         Dim booNeuerEintragEinfuegen As Boolean = False
         For i = 0 To 4
-            intLeg = Convert.ToInt32(frm.LstPunkte.Items(i))
+            intListenWert = Convert.ToInt32(frm.LstPunkte.Items(i))
             NameSpieler(i).Text = frm.LstName.Items(i)
             BesteWerte(i).Text = frm.LstPunkte.Items(i)
             ' Once the new entry is placed, every lower rank takes the entry from one rank above,
@@ -184,7 +184,7 @@ Module ModBesteSpieler
                 NameSpieler(i).Text = frm.LstName.Items(i - 1)
                 BesteWerte(i).Text = frm.LstPunkte.Items(i - 1)
             End If
-            If intGesamtergebnis > intLeg And booNeuerEintragEinfuegen = False Then
+            If intGesamtergebnis > intListenWert And booNeuerEintragEinfuegen = False Then
                 NameSpieler(i).Text = "Spieler"
                 BesteWerte(i).Text = intGesamtergebnis.ToString
                 intNeuerRangplatz = i
