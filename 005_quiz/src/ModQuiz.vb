@@ -33,13 +33,11 @@ Module ModQuiz
     Private Sub FrageAntwortenSplitten()
         '-------------------------------------------
         Dim i As Integer
-        Dim istring As String
         Dim intGesuchteAnzahlListinhalte As Integer
         With Form1
-            istring = .TxtAktuell.Text
             ' Each part goes in order into Antworten. Part 5 is read later as the index of the
             ' right answer.
-            Dim [string]() As String = istring.Split(";")
+            Dim [string]() As String = .TxtAktuell.Text.Split(";")
             intGesuchteAnzahlListinhalte = [string].Count - 1
             For i = 0 To intGesuchteAnzahlListinhalte
                 Antworten(i).Text = [string](i)
