@@ -106,7 +106,7 @@ Module ModFlaggen
         ' Repeats until an undrawn field turns up; a seventeenth call without clearing booGezogen
         ' never ends.
         Do
-            x = intRandom.Next(0, 16)
+            x = intRandom.Next(intTief, intHoch)
             If booGezogen(x) = False Then
                 booGezogen(x) = True
                 Exit Do
