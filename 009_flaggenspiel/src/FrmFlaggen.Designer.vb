@@ -29,7 +29,7 @@ Partial Class FrmFlaggen
         Me.PicFlagge4 = New System.Windows.Forms.PictureBox()
         Me.PicFlagge5 = New System.Windows.Forms.PictureBox()
         Me.PicFlagge6 = New System.Windows.Forms.PictureBox()
-        Me.PicFlaggen7 = New System.Windows.Forms.PictureBox()
+        Me.PicFlagge7 = New System.Windows.Forms.PictureBox()
         Me.PicFlagge8 = New System.Windows.Forms.PictureBox()
         CType(Me.PicFlagge0, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicFlagge1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -38,7 +38,7 @@ Partial Class FrmFlaggen
         CType(Me.PicFlagge4, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicFlagge5, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicFlagge6, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PicFlaggen7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicFlagge7, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicFlagge8, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -112,15 +112,15 @@ Partial Class FrmFlaggen
         Me.PicFlagge6.TabIndex = 6
         Me.PicFlagge6.TabStop = False
         '
-        'PicFlaggen7
+        'PicFlagge7
         '
-        Me.PicFlaggen7.Image = My.Resources.Resources.Flagge7
-        Me.PicFlaggen7.Location = New System.Drawing.Point(112, 153)
-        Me.PicFlaggen7.Name = "PicFlaggen7"
-        Me.PicFlaggen7.Size = New System.Drawing.Size(90, 60)
-        Me.PicFlaggen7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PicFlaggen7.TabIndex = 7
-        Me.PicFlaggen7.TabStop = False
+        Me.PicFlagge7.Image = My.Resources.Resources.Flagge7
+        Me.PicFlagge7.Location = New System.Drawing.Point(112, 153)
+        Me.PicFlagge7.Name = "PicFlagge7"
+        Me.PicFlagge7.Size = New System.Drawing.Size(90, 60)
+        Me.PicFlagge7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PicFlagge7.TabIndex = 7
+        Me.PicFlagge7.TabStop = False
         '
         'PicFlagge8
         '
@@ -138,7 +138,7 @@ Partial Class FrmFlaggen
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(332, 240)
         Me.Controls.Add(Me.PicFlagge8)
-        Me.Controls.Add(Me.PicFlaggen7)
+        Me.Controls.Add(Me.PicFlagge7)
         Me.Controls.Add(Me.PicFlagge6)
         Me.Controls.Add(Me.PicFlagge5)
         Me.Controls.Add(Me.PicFlagge4)
@@ -157,7 +157,7 @@ Partial Class FrmFlaggen
         CType(Me.PicFlagge4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicFlagge5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicFlagge6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PicFlaggen7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicFlagge7, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicFlagge8, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -170,6 +170,6 @@ Partial Class FrmFlaggen
     Friend WithEvents PicFlagge4 As PictureBox
     Friend WithEvents PicFlagge5 As PictureBox
     Friend WithEvents PicFlagge6 As PictureBox
-    Friend WithEvents PicFlaggen7 As PictureBox
+    Friend WithEvents PicFlagge7 As PictureBox
     Friend WithEvents PicFlagge8 As PictureBox
 End Class

@@ -61,7 +61,7 @@ Module ModFlaggen
         BildNr.Add(MyForm2.PicFlagge4)
         BildNr.Add(MyForm2.PicFlagge5)
         BildNr.Add(MyForm2.PicFlagge6)
-        BildNr.Add(MyForm2.PicFlaggen7)
+        BildNr.Add(MyForm2.PicFlagge7)
         BildNr.Add(MyForm2.PicFlagge8)
 
 
