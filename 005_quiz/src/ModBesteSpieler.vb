@@ -1,5 +1,5 @@
 Imports System.IO
-Imports quiz.FrmSound
+Imports quiz.ModSound
 
 Module ModBesteSpieler
 
@@ -7,8 +7,8 @@ Module ModBesteSpieler
     Public BesteWerte As New ArrayList
     Dim strOrdner As String
     Dim strDateiBeste As String
-    Dim strApplicatonPath As String = Application.StartupPath
-    Public intKeinsterWert As Integer = 0
+    Dim strApplicationPath As String = Application.StartupPath
+    Public intKleinsterWert As Integer = 0
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
 
@@ -29,7 +29,7 @@ Module ModBesteSpieler
     '---------------------------------------------------------
     'Liest  Name und erreichte Punkte  der fünf Besten Spieler
     Public Sub LeseDatenBesterSpieler()
-        Dim strDateiPfad As String = strApplicatonPath
+        Dim strDateiPfad As String = strApplicationPath
         ' The first character of the startup path is taken as the drive letter, e.g.
         ' "C:\Spiele\quiz" gives "C:\klausspiele\quiz.bst".
         Dim Laufwerk As String = Left(strDateiPfad, 1) + ":\"
@@ -71,7 +71,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             'Den geringsten Punktewert fürs Eintragesverfahren merken
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With
     End Sub
 
@@ -114,7 +114,7 @@ Module ModBesteSpieler
             frm.LstName.Items.Add(NameSpieler(i).Text)
         Next
         'Den geringsten Punktewert der neuen Liste fürs Eintragesverfahren merken
-        intKeinsterWert = Convert.ToInt32(frm.LstPunkte.Items(4))
+        intKleinsterWert = Convert.ToInt32(frm.LstPunkte.Items(4))
         Try
             Dim fstr As New System.IO.FileStream(strDateiBeste, FileMode.Create)
             Dim strw As New System.IO.StreamWriter(fstr)
@@ -148,7 +148,7 @@ Module ModBesteSpieler
         Catch ex As Exception
         End Try
         ' The total must be strictly higher than the lowest entry, so a tie does not earn a place.
-        If intGesamtergebnis > intKeinsterWert Then
+        If intGesamtergebnis > intKleinsterWert Then
             SpieleSound_Tada()
             Dim dr As DialogResult
             dr = MessageBox.Show("20 Fragen wurden gestellt." & vbNewLine &
@@ -168,13 +168,13 @@ Module ModBesteSpieler
     End Sub
 
     Private Sub BestenSpielerEinsortieren()
-        Dim intLeg As Integer
+        Dim intListenWert As Integer
         Dim frm = FrmBeste
         Dim i As Integer
         Dim intNeuerRangplatz As Integer = 0
         Dim booNeuerEintragEinfuegen As Boolean = False
         For i = 0 To 4
-            intLeg = Convert.ToInt32(frm.LstPunkte.Items(i))
+            intListenWert = Convert.ToInt32(frm.LstPunkte.Items(i))
             NameSpieler(i).Text = frm.LstName.Items(i)
             BesteWerte(i).Text = frm.LstPunkte.Items(i)
             ' Once the new entry is placed, every lower rank takes the entry from one rank above,
@@ -184,7 +184,7 @@ Module ModBesteSpieler
                 NameSpieler(i).Text = frm.LstName.Items(i - 1)
                 BesteWerte(i).Text = frm.LstPunkte.Items(i - 1)
             End If
-            If intGesamtergebnis > intLeg And booNeuerEintragEinfuegen = False Then
+            If intGesamtergebnis > intListenWert And booNeuerEintragEinfuegen = False Then
                 NameSpieler(i).Text = "Spieler"
                 BesteWerte(i).Text = intGesamtergebnis.ToString
                 intNeuerRangplatz = i
