@@ -212,7 +212,7 @@ Public Class Form1
         End If
         LstAblegen.Items.Clear()
         ' Karten ohne Ersatz hinterlassen Lücken: Spielfeld neu zeichnen.
-        If LstOffen.Items.Count < 10 Then SpielfeldNeueZeichung()
+        If LstOffen.Items.Count < 10 Then SpielfeldNeueZeichnung()
         SpieleSound_Blip()
 
         ' TALON
@@ -249,7 +249,7 @@ Public Class Form1
         ' Lösche die Liste der Ablagemarkierungen
         LstAblegen.Items.Clear()
         ' Spielfeld neu zeichnen
-        SpielfeldNeueZeichung()
+        SpielfeldNeueZeichnung()
         SpieleSound_Blip()
     End Sub
     Private Sub CmdNeu_Click(sender As Object, e As EventArgs) Handles CmdNeu.Click

@@ -204,7 +204,7 @@ Module Mod13
     ''' Packs the cards still in LstOffen into positions 0 to Count-1 and hides the rest, so
     ''' FreiKarten then equals LstOffen.Count.
     ''' </summary>
-    Public Sub SpielfeldNeueZeichung()
+    Public Sub SpielfeldNeueZeichnung()
         'Die Procedur zeichnet das Spielfeld ohne Markierungen neu.
 
         Dim i As Integer
@@ -270,7 +270,7 @@ Module Mod13
                         .LstOffen.Refresh()
                         .LblInfo.Text = "Ein König wurde abgelegt."
                         ' Der verschachtelte Aufruf prüft die übrigen Karten und das Ende.
-                        SpielfeldNeueZeichung()
+                        SpielfeldNeueZeichnung()
                         Exit Sub
                     End If
                 Next i
@@ -317,7 +317,7 @@ Module Mod13
 
     End Sub
     ''' <summary>
-    ''' Counts visible boxes 0 to 9, not LstOffen. The two agree only after SpielfeldNeueZeichung.
+    ''' Counts visible boxes 0 to 9, not LstOffen. The two agree only after SpielfeldNeueZeichnung.
     ''' </summary>
     Public Function FreiKarten() As Integer
         'Diese Procedure ermittelt die Karten, die noch auf dem Spielfeld sind.
