@@ -223,7 +223,7 @@ Module Mod13
             Next i
 
             'Die Karten, die noch in der ListBox Offen sind, kommen Schritt für Schritt
-            'auf das SpielfeldOA.
+            'auf das Spielfeld.
             For i = intZwischen - 1 To 0 Step -1
                 intPos = Convert.ToInt32(.LstOffen.Items.Item(i))
                 ZeichneKarte(i).Image = KartenNr.Item(intPos).Image
