@@ -70,7 +70,7 @@ Public Class Form1
         ' what goes to the second.
         If intPosNr(1, 1) - 6 = intPosNr(0, 0) Then
             ZeichneBilder(intPosNr(0, 0)).Image = BildNr(intPosNr(1, 1) - 6).Image
-            ZeichneBilder(intPosNr(0, 0)).tag = intPosNr(1, 1) - 6
+            ZeichneBilder(intPosNr(0, 0)).Tag = intPosNr(1, 1) - 6
             Label1.Text = "Das zweite Bildsegment ist in Farbe."
         Else
             ZeichneBilder(intPosNr(0, 0)).Image = BildNr(intPosNr(1, 1)).Image
