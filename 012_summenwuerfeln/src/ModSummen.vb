@@ -76,16 +76,16 @@ Module ModSummen
             End If
         Next
 
-        Dim booGulliver As Boolean = True
+        Dim booFuenfGleiche As Boolean = True
         Dim intBoni As Integer = 20
         ' Five of a kind means dice 2 to 5 all match die 1.
         For i = 2 To 5
             If (intAugenZahlen(1) <> intAugenZahlen(i)) Then
-                booGulliver = False
+                booFuenfGleiche = False
             End If
         Next
 
-        If booGulliver Then
+        If booFuenfGleiche Then
             SummenAnzeigen(7).Text = (Convert.ToInt32(SummenAnzeigen(7).Text) + intBoni).ToString()
             If (Form1.MnuSound_An.Checked) Then
                 ' A failed sound play is ignored, so the overlay still follows.
