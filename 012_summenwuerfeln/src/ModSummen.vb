@@ -40,7 +40,7 @@ Module ModSummen
 
     Public Sub ErgebnisAuswerten()
         Dim i As Integer
-        Dim intENSumme(6) As Integer
+        Dim intAugenSumme(6) As Integer
 
         ' Unfilled categories are zeroed first, so a face missing from this roll shows 0 instead
         ' of an older offer.
@@ -55,23 +55,23 @@ Module ModSummen
             ' twos, 5 for fives and 6 for sixes.
             Select Case intAugenZahlen(i)
                 Case 1
-                    intENSumme(1) += 1
+                    intAugenSumme(1) += 1
                 Case 2
-                    intENSumme(2) += 2
+                    intAugenSumme(2) += 2
                 Case 3
-                    intENSumme(3) += 3
+                    intAugenSumme(3) += 3
                 Case 4
-                    intENSumme(4) += 4
+                    intAugenSumme(4) += 4
                 Case 5
-                    intENSumme(5) += 5
+                    intAugenSumme(5) += 5
                 Case 6
-                    intENSumme(6) += 6
+                    intAugenSumme(6) += 6
             End Select
         Next
 
         For i = 1 To 6
             If (Not booAusgewaehlteSumme(i)) Then
-                SummenAnzeigen(i).Text = intENSumme(i).ToString()
+                SummenAnzeigen(i).Text = intAugenSumme(i).ToString()
                 Ausgewaehlt(i).Enabled = True
             End If
         Next
