@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         components = New ComponentModel.Container()
         MenuStrip1 = New MenuStrip()
-        MnuSoiel = New ToolStripMenuItem()
+        MnuSpiel = New ToolStripMenuItem()
         MnuSpiel_neu = New ToolStripMenuItem()
         MnuSpiel_Ende = New ToolStripMenuItem()
         MnuSound = New ToolStripMenuItem()
@@ -119,7 +119,7 @@ Partial Class Form1
         ' MenuStrip1
         ' 
         MenuStrip1.Font = New Font("Arial", 12F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuSoiel, MnuSound, MnuInfo})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuSpiel, MnuSound, MnuInfo})
         MenuStrip1.Location = New Point(0, 0)
         MenuStrip1.Name = "MenuStrip1"
         MenuStrip1.Padding = New Padding(7, 2, 0, 2)
@@ -127,12 +127,12 @@ Partial Class Form1
         MenuStrip1.TabIndex = 0
         MenuStrip1.Text = "MenuStrip1"
         ' 
-        ' MnuSoiel
+        ' MnuSpiel
         ' 
-        MnuSoiel.DropDownItems.AddRange(New ToolStripItem() {MnuSpiel_neu, MnuSpiel_Ende})
-        MnuSoiel.Name = "MnuSoiel"
-        MnuSoiel.Size = New Size(56, 22)
-        MnuSoiel.Text = "&Spiel"
+        MnuSpiel.DropDownItems.AddRange(New ToolStripItem() {MnuSpiel_neu, MnuSpiel_Ende})
+        MnuSpiel.Name = "MnuSpiel"
+        MnuSpiel.Size = New Size(56, 22)
+        MnuSpiel.Text = "&Spiel"
         ' 
         ' MnuSpiel_neu
         ' 
@@ -712,7 +712,7 @@ Partial Class Form1
     End Sub
 
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents MnuSoiel As ToolStripMenuItem
+    Friend WithEvents MnuSpiel As ToolStripMenuItem
     Friend WithEvents MnuSound As ToolStripMenuItem
     Friend WithEvents MnuInfo As ToolStripMenuItem
     Friend WithEvents Pic0 As PictureBox
