@@ -75,7 +75,7 @@ Partial Class Form1
         CmdEnde = New Button()
         Timer1 = New Timer(components)
         LstLeer = New ListBox()
-        LstPrung = New ListBox()
+        LstSprung = New ListBox()
         LstStern = New ListBox()
         Label1 = New Label()
         MenuStrip1.SuspendLayout()
@@ -586,13 +586,13 @@ Partial Class Form1
         LstLeer.Size = New Size(63, 61)
         LstLeer.TabIndex = 37
         ' 
-        ' LstPrung
+        ' LstSprung
         ' 
-        LstPrung.FormattingEnabled = True
-        LstPrung.Location = New Point(881, 342)
-        LstPrung.Name = "LstPrung"
-        LstPrung.Size = New Size(39, 61)
-        LstPrung.TabIndex = 38
+        LstSprung.FormattingEnabled = True
+        LstSprung.Location = New Point(881, 342)
+        LstSprung.Name = "LstSprung"
+        LstSprung.Size = New Size(39, 61)
+        LstSprung.TabIndex = 38
         ' 
         ' LstStern
         ' 
@@ -618,7 +618,7 @@ Partial Class Form1
         ClientSize = New Size(411, 512)
         Controls.Add(Label1)
         Controls.Add(LstStern)
-        Controls.Add(LstPrung)
+        Controls.Add(LstSprung)
         Controls.Add(LstLeer)
         Controls.Add(CmdEnde)
         Controls.Add(CmdAnleitung)
@@ -763,7 +763,7 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents MnuInfo_Anleitung As ToolStripMenuItem
     Friend WithEvents LstLeer As ListBox
-    Friend WithEvents LstPrung As ListBox
+    Friend WithEvents LstSprung As ListBox
     Friend WithEvents LstStern As ListBox
     Friend WithEvents Label1 As Label
 
