@@ -124,13 +124,11 @@ Module ModEinsiedler
     ''' board.
     ''' </summary>
     Private Sub StartPunkt()
-        Dim intZahl As Integer
         Dim intPosition As Integer
         Dim s As New Random
 
         ' The upper bound of Next is exclusive, so this gives a hole from 1 to 33.
-        intZahl = s.Next(1, 34)
-        intPosition = intZahl
+        intPosition = s.Next(1, 34)
         booBelegt(intPosition) = False
         ZeichneBilder(intPosition).Image = BildNr(2).Image
 
