@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         components = New ComponentModel.Container()
         MenuStrip1 = New MenuStrip()
-        MnuSoiel = New ToolStripMenuItem()
+        MnuSpiel = New ToolStripMenuItem()
         MnuSpiel_neu = New ToolStripMenuItem()
         MnuSpiel_Ende = New ToolStripMenuItem()
         MnuSound = New ToolStripMenuItem()
@@ -75,7 +75,7 @@ Partial Class Form1
         CmdEnde = New Button()
         Timer1 = New Timer(components)
         LstLeer = New ListBox()
-        LstPrung = New ListBox()
+        LstSprung = New ListBox()
         LstStern = New ListBox()
         Label1 = New Label()
         MenuStrip1.SuspendLayout()
@@ -119,7 +119,7 @@ Partial Class Form1
         ' MenuStrip1
         ' 
         MenuStrip1.Font = New Font("Arial", 12F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
-        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuSoiel, MnuSound, MnuInfo})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {MnuSpiel, MnuSound, MnuInfo})
         MenuStrip1.Location = New Point(0, 0)
         MenuStrip1.Name = "MenuStrip1"
         MenuStrip1.Padding = New Padding(7, 2, 0, 2)
@@ -127,12 +127,12 @@ Partial Class Form1
         MenuStrip1.TabIndex = 0
         MenuStrip1.Text = "MenuStrip1"
         ' 
-        ' MnuSoiel
+        ' MnuSpiel
         ' 
-        MnuSoiel.DropDownItems.AddRange(New ToolStripItem() {MnuSpiel_neu, MnuSpiel_Ende})
-        MnuSoiel.Name = "MnuSoiel"
-        MnuSoiel.Size = New Size(56, 22)
-        MnuSoiel.Text = "&Spiel"
+        MnuSpiel.DropDownItems.AddRange(New ToolStripItem() {MnuSpiel_neu, MnuSpiel_Ende})
+        MnuSpiel.Name = "MnuSpiel"
+        MnuSpiel.Size = New Size(56, 22)
+        MnuSpiel.Text = "&Spiel"
         ' 
         ' MnuSpiel_neu
         ' 
@@ -586,13 +586,13 @@ Partial Class Form1
         LstLeer.Size = New Size(63, 61)
         LstLeer.TabIndex = 37
         ' 
-        ' LstPrung
+        ' LstSprung
         ' 
-        LstPrung.FormattingEnabled = True
-        LstPrung.Location = New Point(881, 342)
-        LstPrung.Name = "LstPrung"
-        LstPrung.Size = New Size(39, 61)
-        LstPrung.TabIndex = 38
+        LstSprung.FormattingEnabled = True
+        LstSprung.Location = New Point(881, 342)
+        LstSprung.Name = "LstSprung"
+        LstSprung.Size = New Size(39, 61)
+        LstSprung.TabIndex = 38
         ' 
         ' LstStern
         ' 
@@ -618,7 +618,7 @@ Partial Class Form1
         ClientSize = New Size(411, 512)
         Controls.Add(Label1)
         Controls.Add(LstStern)
-        Controls.Add(LstPrung)
+        Controls.Add(LstSprung)
         Controls.Add(LstLeer)
         Controls.Add(CmdEnde)
         Controls.Add(CmdAnleitung)
@@ -712,7 +712,7 @@ Partial Class Form1
     End Sub
 
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents MnuSoiel As ToolStripMenuItem
+    Friend WithEvents MnuSpiel As ToolStripMenuItem
     Friend WithEvents MnuSound As ToolStripMenuItem
     Friend WithEvents MnuInfo As ToolStripMenuItem
     Friend WithEvents Pic0 As PictureBox
@@ -763,7 +763,7 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents MnuInfo_Anleitung As ToolStripMenuItem
     Friend WithEvents LstLeer As ListBox
-    Friend WithEvents LstPrung As ListBox
+    Friend WithEvents LstSprung As ListBox
     Friend WithEvents LstStern As ListBox
     Friend WithEvents Label1 As Label
 
