@@ -98,7 +98,7 @@ Module ModDateiZugriff
     End Sub
 
     ''' <summary>
-    ''' Clears LstSpiel and refills it with one item per file line. GelandnerSpielstand is called
+    ''' Clears LstSpiel and refills it with one item per file line. GeladenerSpielstand is called
     ''' even if reading stopped with an error, so a partly read list still goes through the header
     ''' check.
     ''' </summary>
@@ -127,14 +127,14 @@ Module ModDateiZugriff
             End Try
         End With
         'Spielstand laden
-        Call GelandnerSpielstand()
+        Call GeladenerSpielstand()
     End Sub
 
     ''' <summary>
     ''' Checks the list read from the file, then applies round and total to the form and rebuilds
     ''' the number board.
     ''' </summary>
-    Private Sub GelandnerSpielstand()
+    Private Sub GeladenerSpielstand()
         With Form1
             'Wenn der Header nicht verändert wurde, dann kann es ein gültiger Spielstand sein
             'Laden des alten Spielstandes
