@@ -11,7 +11,7 @@ Module ModBesteSpieler
     ''' Lowest score in the list, set by LeseDatenBesterSpieler; a result must exceed it to be
     ''' entered.
     ''' </summary>
-    Public intKeinsterWert As Integer = 0 'als Daten könnten Spieler eingetragem werden?
+    Public intKleinsterWert As Integer = 0 'als Daten könnten Spieler eingetragen werden?
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
     Public NameSpieler As New ArrayList
@@ -131,7 +131,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             ' The last entry is the smallest because the list is descending.
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With
 
     End Sub
@@ -167,7 +167,7 @@ Module ModBesteSpieler
                 Next
                 ndatStreamWriter.Close()
                 ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
-                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
+                intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
 
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.",
@@ -248,7 +248,7 @@ Module ModBesteSpieler
         End Try
 
         ' Strictly greater, so equalling the lowest score is not enough.
-        If intGesamtergebnis > intKeinsterWert Then     'Punktzahl in die Liste eintragen?
+        If intGesamtergebnis > intKleinsterWert Then     'Punktzahl in die Liste eintragen?
 
             Dim meldung As DialogResult
             meldung = MessageBox.Show("Möchtest Du Dich in die Liste der Besten Spieler eintragen?",
