@@ -1,7 +1,7 @@
 Imports System.IO
 Module ModBesteSpieler
 
-    Private strApplicatonPath As String = Application.StartupPath      'Anwendungsordner
+    Private strApplicationPath As String = Application.StartupPath      'Anwendungsordner
 
     Public strPfadSpeicherOrt As String        'Laufwerk bis cylafen
 
@@ -77,7 +77,7 @@ Module ModBesteSpieler
     ''' </summary>
     Public Sub LeseDatenBesterSpieler()
 
-        Dim strDir As String = strApplicatonPath 'Startpfad Anwendung
+        Dim strDir As String = strApplicationPath 'Startpfad Anwendung
         Dim LW As String = Left(strDir, 1) & ":\"      'ermitteln des Laufwerkes
         strOrdner = LW & "cylafen"      'Pfad bis Ordner, hier für Daten
 
