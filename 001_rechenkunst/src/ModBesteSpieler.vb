@@ -77,8 +77,7 @@ Module ModBesteSpieler
     ''' </summary>
     Public Sub LeseDatenBesterSpieler()
 
-        Dim strDir As String = strApplicationPath 'Startpfad Anwendung
-        Dim LW As String = Left(strDir, 1) & ":\"      'ermitteln des Laufwerkes
+        Dim LW As String = Left(strApplicationPath, 1) & ":\"      'ermitteln des Laufwerkes
         strOrdner = LW & "cylafen"      'Pfad bis Ordner, hier für Daten
 
         strPfadSpeicherOrt = strOrdner      'Pfad bis Laufwerk, wird gebraucht
