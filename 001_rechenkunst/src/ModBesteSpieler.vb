@@ -142,12 +142,12 @@ Module ModBesteSpieler
         With FrmBeste
             .LstPunkte.Items.Clear()
             .LstNamen.Items.Clear()
-            For winkel As Integer = 0 To 4
-                .LstPunkte.Items.Add(BesteWerte(winkel).Text)
-                If NameSpieler(winkel).Text = "" Then
-                    NameSpieler(winkel).Text = "Spieler"
+            For zaehl As Integer = 0 To 4
+                .LstPunkte.Items.Add(BesteWerte(zaehl).Text)
+                If NameSpieler(zaehl).Text = "" Then
+                    NameSpieler(zaehl).Text = "Spieler"
                 End If
-                .LstNamen.Items.Add(NameSpieler(winkel).Text)
+                .LstNamen.Items.Add(NameSpieler(zaehl).Text)
             Next
 
             Try
