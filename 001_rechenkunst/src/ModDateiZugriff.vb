@@ -106,18 +106,18 @@ Module ModDateiZugriff
         'Erzeugen eines Filestreams
         Dim LeseStrom As FileStream = New FileStream(strPfadMitDatei, FileMode.Open)
         'Erzeugen eines StreamReaders
-        Dim SchreibStrom As StreamReader = New StreamReader(LeseStrom)
+        Dim StromLeser As StreamReader = New StreamReader(LeseStrom)
         With Form1
             'Lokale ListBox leeren
             .LstSpiel.Items.Clear()
             Try
                 ' Peek returns -1 at end of stream, so an empty file leaves the list empty.
-                Do While SchreibStrom.Peek() <> -1
-                    Dim strZeile As String = SchreibStrom.ReadLine()
+                Do While StromLeser.Peek() <> -1
+                    Dim strZeile As String = StromLeser.ReadLine()
                     .LstSpiel.Items.Add(strZeile)
                 Loop
                 'Stream schließen
-                SchreibStrom.Close()
+                StromLeser.Close()
             Catch Ex As Exception
                 MessageBox.Show("Fehler:" & vbCrLf & _
                                 Ex.Message, _
