@@ -27,8 +27,8 @@ Module ModFunktionen
                 ByVal intHoch As Integer) As Integer
 
         ' The upper bound is exclusive: Augenzahl(1, 7) gives 1 to 6.
-        Augenzahl = CInt(intRandom.Next(intTief, intHoch))
-        Return CInt(Augenzahl)
+        Augenzahl = intRandom.Next(intTief, intHoch)
+        Return Augenzahl
     End Function
 
     '----------------------------------------------------
@@ -55,7 +55,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Ergebnis  
         '---------------------------                                   
-        Return CInt(Ergebnis)
+        Return Ergebnis
     End Function
     '-----------------------------------------------
     'Neues Ergebnis Suchen und auf Gleichheit prüfen
@@ -118,7 +118,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Index  
         '---------------------------
-        Return CInt(EntferneBeliebigeZahl)
+        Return EntferneBeliebigeZahl
     End Function
     '------------------------------------------------------
     'Die Bestimmte Zahl aus .lstZahlen entfernen
@@ -144,7 +144,7 @@ Module ModFunktionen
                 ' matching index. With no match the result is 0, the same as a match at index 0.
                 If strWert = strErgebnis Then
                     '-------(wird ja zum Entfernen benötigt).----
-                    EntferneZahl = CInt(intKey)
+                    EntferneZahl = intKey
                     Exit For
                 End If
             Next
