@@ -113,8 +113,7 @@ Module ModDateiZugriff
             Try
                 ' Peek returns -1 at end of stream, so an empty file leaves the list empty.
                 Do While StromLeser.Peek() <> -1
-                    Dim strZeile As String = StromLeser.ReadLine()
-                    .LstSpiel.Items.Add(strZeile)
+                    .LstSpiel.Items.Add(StromLeser.ReadLine())
                 Loop
                 'Stream schließen
                 StromLeser.Close()

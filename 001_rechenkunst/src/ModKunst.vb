@@ -334,14 +334,11 @@ Module ModKunst
     '---------------------------------------------------------------------------
 
     Public Sub BerechneZwischenergebnis(ByVal intRechenModus As Integer)
-        Dim intZwischenErgebnis1 As Integer
 
         With Form1
 
             .LblInfo.ForeColor = Drawing.Color.DarkGreen
-            intZwischenErgebnis1 = Ergebnis(intRechenModus)
-
-            .LblZ.Text = intZwischenErgebnis1
+            .LblZ.Text = Ergebnis(intRechenModus)
 
             ' This needs at least two operators, so at least three dice. Once enabled, CmdOK stays
             ' enabled until a second die is picked again.
@@ -370,14 +367,12 @@ Module ModKunst
 
     Public Sub ProbeIstZahlVorhanden()
         Dim strZahl As String
-        Dim booIstBonusZahl As Boolean
 
         With Form1
 
             strZahl = .LblZ.Text
             If FindeZahl(strZahl, 0) Then
-                booIstBonusZahl = FindeZahl(strZahl, 1)
-                BerechneErgebnisSpielrunde(booIstBonusZahl)
+                BerechneErgebnisSpielrunde(FindeZahl(strZahl, 1))
             Else
                 .LblInfo.ForeColor = Drawing.Color.DarkRed
                 .LblInfo.Text = strZahl & " ist als Zahl nicht vorhanden." & vbCrLf & "Du bekommst keine Punkte." & vbCrLf & "Klicke auf > Würfeln <."
