@@ -65,9 +65,9 @@ Module ModFunktionen
                         ByVal intBonus As Integer) As Boolean
 
         ' The result is True if any entry matches. The loops do not stop at the first hit.
-        Dim booAktiv As Boolean = False
+        Dim booGefunden As Boolean = False
         Dim intIndex As Integer
-        Dim strAnzahl As String
+        Dim strWert As String
         With Form1
             '----------------------------
             '.LblZahlen - Variante------
@@ -76,7 +76,7 @@ Module ModFunktionen
                 ' Bonus 0 compares against the text of every LstZahlen entry.
                 For intIndex = .LstZahlen.Items.Count - 1 To 0 Step -1
                     If strErgebnis = .LstZahlen.Items(intIndex) Then
-                        booAktiv = True
+                        booGefunden = True
                     End If
                 Next
             Else
@@ -86,10 +86,10 @@ Module ModFunktionen
                 For intIndex = .LstBonus.Items.Count - 1 To 0 Step -1
                     ' Each LstBonus item is used as an index into LstZahlen, so it must be a valid
                     ' index there.
-                    strAnzahl = _
+                    strWert = _
                     .LstZahlen.Items(.LstBonus.Items(intIndex))
-                    If strErgebnis = strAnzahl Then
-                        booAktiv = True
+                    If strErgebnis = strWert Then
+                        booGefunden = True
                     End If
                 Next
             End If
@@ -97,7 +97,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Ausgabe  
         '---------------------------
-        Return booAktiv
+        Return booGefunden
     End Function
     '------------------------------------------------------
     'Beliebigen Eintrag aus der ListBox .lstZahlen entfernen
