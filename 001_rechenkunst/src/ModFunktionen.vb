@@ -70,7 +70,7 @@ Module ModFunktionen
         Dim strWert As String
         With Form1
             '----------------------------
-            '.LblZahlen - Variante------
+            '.LstZahlen - Variante------
             '----------------------------
             If intBonus = 0 Then
                 ' Bonus 0 compares against the text of every LstZahlen entry.
@@ -81,7 +81,7 @@ Module ModFunktionen
                 Next
             Else
                 '----------------------------
-                '.LblBonus-Varinate---------
+                '.LstBonus-Variante---------
                 '----------------------------
                 For intIndex = .LstBonus.Items.Count - 1 To 0 Step -1
                     ' Each LstBonus item is used as an index into LstZahlen, so it must be a valid

@@ -391,7 +391,7 @@ Module ModKunst
         Dim intPunkte As Integer
         Dim intRechenZeichen As Integer = 0
 
-        ' Bestimme die Anzahl der Rechenzelchen:
+        ' Bestimme die Anzahl der Rechenzeichen:
         For i = 6 To 11
             ' Counts chained dice, one per occupied slot.
             If booGewaehlt(i) Then
