@@ -7,15 +7,15 @@ Public Class FrmTransparent
     ''' remains visible.
     ''' </summary>
     Private Sub SetzeAufTransparent()
-        Me.BackColor() = Color.Aqua
-        Me.TransparencyKey() = Me.BackColor
+        Me.BackColor = Color.Aqua
+        Me.TransparencyKey = Me.BackColor
     End Sub
     ''' <summary>
     ''' Timer1_Tick closes the form after 1500 ms, so the notice appears only briefly.
     ''' </summary>
     Private Sub FensterSchliessen()
         Timer1.Enabled = True
-        Timer1.Interval() = 1500
+        Timer1.Interval = 1500
     End Sub
     Private Sub FrmTransparent_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetzeAufTransparent()
