@@ -1,7 +1,7 @@
 Imports System.IO
 Module ModBesteSpieler
 
-    Private strApplicatonPath As String = Application.StartupPath      'Anwendungsordner
+    Private strApplicationPath As String = Application.StartupPath      'Anwendungsordner
 
     Public strPfadSpeicherOrt As String        'Laufwerk bis cylafen
 
@@ -11,7 +11,7 @@ Module ModBesteSpieler
     ''' Lowest score in the list, set by LeseDatenBesterSpieler; a result must exceed it to be
     ''' entered.
     ''' </summary>
-    Public intKeinsterWert As Integer = 0 'als Daten könnten Spieler eingetragem werden?
+    Public intKleinsterWert As Integer = 0 'als Daten könnten Spieler eingetragen werden?
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
     Public NameSpieler As New ArrayList
@@ -77,8 +77,7 @@ Module ModBesteSpieler
     ''' </summary>
     Public Sub LeseDatenBesterSpieler()
 
-        Dim strDir As String = strApplicatonPath 'Startpfad Anwendung
-        Dim LW As String = Left(strDir, 1) & ":\"      'ermitteln des Laufwerkes
+        Dim LW As String = Left(strApplicationPath, 1) & ":\"      'ermitteln des Laufwerkes
         strOrdner = LW & "cylafen"      'Pfad bis Ordner, hier für Daten
 
         strPfadSpeicherOrt = strOrdner      'Pfad bis Laufwerk, wird gebraucht
@@ -131,7 +130,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             ' The last entry is the smallest because the list is descending.
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
         End With
 
     End Sub
@@ -143,12 +142,12 @@ Module ModBesteSpieler
         With FrmBeste
             .LstPunkte.Items.Clear()
             .LstNamen.Items.Clear()
-            For winkel As Integer = 0 To 4
-                .LstPunkte.Items.Add(BesteWerte(winkel).Text)
-                If NameSpieler(winkel).Text = "" Then
-                    NameSpieler(winkel).Text = "Spieler"
+            For zaehl As Integer = 0 To 4
+                .LstPunkte.Items.Add(BesteWerte(zaehl).Text)
+                If NameSpieler(zaehl).Text = "" Then
+                    NameSpieler(zaehl).Text = "Spieler"
                 End If
-                .LstNamen.Items.Add(NameSpieler(winkel).Text)
+                .LstNamen.Items.Add(NameSpieler(zaehl).Text)
             Next
 
             Try
@@ -167,7 +166,7 @@ Module ModBesteSpieler
                 Next
                 ndatStreamWriter.Close()
                 ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
-                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
+                intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
 
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.",
@@ -248,7 +247,7 @@ Module ModBesteSpieler
         End Try
 
         ' Strictly greater, so equalling the lowest score is not enough.
-        If intGesamtergebnis > intKeinsterWert Then     'Punktzahl in die Liste eintragen?
+        If intGesamtergebnis > intKleinsterWert Then     'Punktzahl in die Liste eintragen?
 
             Dim meldung As DialogResult
             meldung = MessageBox.Show("Möchtest Du Dich in die Liste der Besten Spieler eintragen?",

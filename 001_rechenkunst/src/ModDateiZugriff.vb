@@ -98,7 +98,7 @@ Module ModDateiZugriff
     End Sub
 
     ''' <summary>
-    ''' Clears LstSpiel and refills it with one item per file line. GelandnerSpielstand is called
+    ''' Clears LstSpiel and refills it with one item per file line. GeladenerSpielstand is called
     ''' even if reading stopped with an error, so a partly read list still goes through the header
     ''' check.
     ''' </summary>
@@ -106,18 +106,17 @@ Module ModDateiZugriff
         'Erzeugen eines Filestreams
         Dim LeseStrom As FileStream = New FileStream(strPfadMitDatei, FileMode.Open)
         'Erzeugen eines StreamReaders
-        Dim SchreibStrom As StreamReader = New StreamReader(LeseStrom)
+        Dim StromLeser As StreamReader = New StreamReader(LeseStrom)
         With Form1
             'Lokale ListBox leeren
             .LstSpiel.Items.Clear()
             Try
                 ' Peek returns -1 at end of stream, so an empty file leaves the list empty.
-                Do While SchreibStrom.Peek() <> -1
-                    Dim strZeile As String = SchreibStrom.ReadLine()
-                    .LstSpiel.Items.Add(strZeile)
+                Do While StromLeser.Peek() <> -1
+                    .LstSpiel.Items.Add(StromLeser.ReadLine())
                 Loop
                 'Stream schließen
-                SchreibStrom.Close()
+                StromLeser.Close()
             Catch Ex As Exception
                 MessageBox.Show("Fehler:" & vbCrLf & _
                                 Ex.Message, _
@@ -127,14 +126,14 @@ Module ModDateiZugriff
             End Try
         End With
         'Spielstand laden
-        Call GelandnerSpielstand()
+        Call GeladenerSpielstand()
     End Sub
 
     ''' <summary>
     ''' Checks the list read from the file, then applies round and total to the form and rebuilds
     ''' the number board.
     ''' </summary>
-    Private Sub GelandnerSpielstand()
+    Private Sub GeladenerSpielstand()
         With Form1
             'Wenn der Header nicht verändert wurde, dann kann es ein gültiger Spielstand sein
             'Laden des alten Spielstandes

@@ -27,8 +27,8 @@ Module ModFunktionen
                 ByVal intHoch As Integer) As Integer
 
         ' The upper bound is exclusive: Augenzahl(1, 7) gives 1 to 6.
-        Augenzahl = CInt(intRandom.Next(intTief, intHoch))
-        Return CInt(Augenzahl)
+        Augenzahl = intRandom.Next(intTief, intHoch)
+        Return Augenzahl
     End Function
 
     '----------------------------------------------------
@@ -55,7 +55,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Ergebnis  
         '---------------------------                                   
-        Return CInt(Ergebnis)
+        Return Ergebnis
     End Function
     '-----------------------------------------------
     'Neues Ergebnis Suchen und auf Gleichheit prüfen
@@ -65,31 +65,31 @@ Module ModFunktionen
                         ByVal intBonus As Integer) As Boolean
 
         ' The result is True if any entry matches. The loops do not stop at the first hit.
-        Dim booAktiv As Boolean = False
+        Dim booGefunden As Boolean = False
         Dim intIndex As Integer
-        Dim strAnzahl As String
+        Dim strWert As String
         With Form1
             '----------------------------
-            '.LblZahlen - Variante------
+            '.LstZahlen - Variante------
             '----------------------------
             If intBonus = 0 Then
                 ' Bonus 0 compares against the text of every LstZahlen entry.
                 For intIndex = .LstZahlen.Items.Count - 1 To 0 Step -1
                     If strErgebnis = .LstZahlen.Items(intIndex) Then
-                        booAktiv = True
+                        booGefunden = True
                     End If
                 Next
             Else
                 '----------------------------
-                '.LblBonus-Varinate---------
+                '.LstBonus-Variante---------
                 '----------------------------
                 For intIndex = .LstBonus.Items.Count - 1 To 0 Step -1
                     ' Each LstBonus item is used as an index into LstZahlen, so it must be a valid
                     ' index there.
-                    strAnzahl = _
+                    strWert = _
                     .LstZahlen.Items(.LstBonus.Items(intIndex))
-                    If strErgebnis = strAnzahl Then
-                        booAktiv = True
+                    If strErgebnis = strWert Then
+                        booGefunden = True
                     End If
                 Next
             End If
@@ -97,7 +97,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Ausgabe  
         '---------------------------
-        Return booAktiv
+        Return booGefunden
     End Function
     '------------------------------------------------------
     'Beliebigen Eintrag aus der ListBox .lstZahlen entfernen
@@ -118,7 +118,7 @@ Module ModFunktionen
         '---------------------------
         'OUT---->Index  
         '---------------------------
-        Return CInt(EntferneBeliebigeZahl)
+        Return EntferneBeliebigeZahl
     End Function
     '------------------------------------------------------
     'Die Bestimmte Zahl aus .lstZahlen entfernen
@@ -144,7 +144,7 @@ Module ModFunktionen
                 ' matching index. With no match the result is 0, the same as a match at index 0.
                 If strWert = strErgebnis Then
                     '-------(wird ja zum Entfernen benötigt).----
-                    EntferneZahl = CInt(intKey)
+                    EntferneZahl = intKey
                     Exit For
                 End If
             Next
