@@ -35,7 +35,7 @@ Partial Public Class Form1
         MnuSpiel_Weiter.Enabled = False ' Weiter
         ' These calls stay ahead of the loop below, which indexes Anzahl and booGefunden from 0 to
         ' 63.
-        IniArrys()
+        IniArrays()
 
         iniArraysSpieler()
         LeseDatenBesterSpieler()           ' Daten holen

@@ -31,7 +31,7 @@ Module ModDiamanten
     'zuletzt gespeicherter Spielstand (für PicSave)
     Private strSpielstandDatei As String = ""
 
-    Sub IniArrys()
+    Sub IniArrays()
         With Form1
             For i As Integer = 0 To 63
                 Anzahl(i) = .Controls("L" & i)
