@@ -248,12 +248,12 @@ Partial Public Class Form1
         SpieleSound_Frage()
         ' The next entry is allowed from the current round plus 3. For example, LblRu showing 7
         ' gives 10.
-        Dim intFuenf As Integer = CInt(LblRu.Text) + 3
+        Dim intNaechsteEintragsrunde As Integer = CInt(LblRu.Text) + 3
         ' This is stored before the question, so it is set even when the player answers No.
-        intSpeichernWiederholen = intFuenf
+        intSpeichernWiederholen = intNaechsteEintragsrunde
 
         strText = "Bist du sicher," & vbNewLine & "dass du dich in die Liste der besten Spieler eintragen möchtest?" & vbNewLine & vbNewLine &
-                  "Hinweis:" & vbNewLine & "Der nächste Eintrag ist erst wieder nach der " & vbNewLine & intFuenf & "'ten Spielrunde möglich?"
+                  "Hinweis:" & vbNewLine & "Der nächste Eintrag ist erst wieder nach der " & vbNewLine & intNaechsteEintragsrunde & "'ten Spielrunde möglich?"
         strTitel = "Eintrag möglich"
         inButtons = MessageBoxButtons.YesNo
         inDefaultButton = MessageBoxDefaultButton.Button2
