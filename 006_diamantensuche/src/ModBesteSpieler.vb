@@ -174,7 +174,7 @@ Module ModBesteSpieler
     ''' </summary>
     Public Sub BestenSpielerEinsortieren()
         Dim intWert As Integer
-        Dim intProtokollierenWelcherWert As Integer = 0
+        Dim intListenPlatz As Integer = 0
         Dim booZugewiesen As Boolean = False
 
         With FrmBeste
@@ -192,7 +192,7 @@ Module ModBesteSpieler
                 If intGesamtergebnis > intWert And booZugewiesen = False Then
                     NameSpieler(intLfdNummer).Text = "Spieler"
                     BesteWerte(intLfdNummer).Text = intGesamtergebnis.ToString
-                    intProtokollierenWelcherWert = intLfdNummer
+                    intListenPlatz = intLfdNummer
                     booZugewiesen = True
                 End If
             Next intLfdNummer
@@ -206,8 +206,8 @@ Module ModBesteSpieler
                             "Klicke danach auf >OK<."
 
             ' Only the new entry's field stays editable; with no insertion the index stays 0.
-            NameSpieler(intProtokollierenWelcherWert).Enabled = True
-            NameSpieler(intProtokollierenWelcherWert).Select()
+            NameSpieler(intListenPlatz).Enabled = True
+            NameSpieler(intListenPlatz).Select()
 
             .ShowDialog()
         End With
