@@ -39,7 +39,7 @@ Module ModBesteSpieler
     Public Sub LeseDatenBesterSpieler()
         Dim fs As IO.FileStream
         Dim flRead As IO.StreamReader
-        Dim strZeilenUmgesetzt As String
+        Dim strZeile As String
         Dim intLfdNummer As Integer
         'Ordner erstellen
         'Laufwerk Variable herausfinden
@@ -67,15 +67,15 @@ Module ModBesteSpieler
                 fs = New IO.FileStream(strDateiBeste, IO.FileMode.Open, IO.FileAccess.Read)
                 flRead = New IO.StreamReader(fs)
                 While flRead.Peek <> -1
-                    strZeilenUmgesetzt = flRead.ReadLine()
+                    strZeile = flRead.ReadLine()
 
                     ' The file holds five names, then five scores.
                     If intLfdNummer <= 4 Then
                         'Inhalt für Namen
-                        .LstName.Items.Add(strZeilenUmgesetzt)
+                        .LstName.Items.Add(strZeile)
                     Else
                         'Inhalt für Punkte
-                        .LstPunkte.Items.Add(strZeilenUmgesetzt)
+                        .LstPunkte.Items.Add(strZeile)
                     End If
                     intLfdNummer += 1
                 End While
