@@ -42,7 +42,7 @@ Partial Public Class Form1
 
         ' Empties the per-field labels, which are indexed the same way as the board fields.
         For i As Integer = 0 To 63 ' 0-63 = 64 Eintraege
-            Anzahl(i).text = ""
+            Anzahl(i).Text = ""
             ' At load every field counts as found, so the guards in ClickLinks and ClickRechts
             ' ignore every click on the board until these flags are cleared.
             booGefunden(i) = True
