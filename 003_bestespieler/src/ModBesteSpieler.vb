@@ -160,7 +160,7 @@ Module ModBesteSpieler
     Private Sub BestenSpielerEinsortieren()
 
         ' intListenPlatz stays 0 if no slot is found.
-        Dim intBesterAktuell As Integer : Dim intListenPlatz As Integer = 0 : Dim booRahmenUnterOberRand As Boolean = False
+        Dim intBesterAktuell As Integer : Dim intListenPlatz As Integer = 0 : Dim booZugewiesen As Boolean = False
 
         With FrmBeste
             Dim intZaehler As Integer
@@ -171,7 +171,7 @@ Module ModBesteSpieler
                 BesteWerte(intZaehler).Text = .LstPunkte.Items.Item(intZaehler)
 
                 'wenn schon gefunden, die nächsten adaptieren
-                If booRahmenUnterOberRand Then
+                If booZugewiesen Then
                     ' Once the new score is placed, each later slot takes the entry one position
                     ' above it, so the old list shifts down by one and the last entry drops out.
                     NameSpieler(intZaehler).Text = .LstNamen.Items.Item(intZaehler - 1)
@@ -179,11 +179,11 @@ Module ModBesteSpieler
                 End If
 
                 'wenn gefunden, Daten einsortieren
-                If intGesamtergebnis > intBesterAktuell And Not booRahmenUnterOberRand Then
+                If intGesamtergebnis > intBesterAktuell And Not booZugewiesen Then
                     NameSpieler(intZaehler).Text = "Spieler"
                     BesteWerte(intZaehler).Text = intGesamtergebnis.ToString
                     intListenPlatz = intZaehler
-                    booRahmenUnterOberRand = True
+                    booZugewiesen = True
                 End If
             Next
 
