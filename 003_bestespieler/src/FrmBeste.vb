@@ -24,7 +24,7 @@ Public Class FrmBeste
 
     Private Sub CmdLoeschen_Click(sender As System.Object, e As System.EventArgs) Handles CmdLoeschen.Click
         Dim strText, strUeberschrift As String
-        Dim booLoeschen As DialogResult
+        Dim dlgLoeschen As DialogResult
 
         strText = "Bist Du sicher," & vbCrLf &
             "dass Du alle Einträge löschen möchtest?" & vbCrLf & vbCrLf &
@@ -33,8 +33,8 @@ Public Class FrmBeste
             "Dein Eintrag in die Liste ist danach nicht mehr möglich!"
         strUeberschrift = "Listeneinträge löschen"
         ' No is the default button, so pressing Enter does not reset the list.
-        booLoeschen = MessageBox.Show(strText, strUeberschrift, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-        If (booLoeschen = DialogResult.Yes) Then
+        dlgLoeschen = MessageBox.Show(strText, strUeberschrift, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+        If (dlgLoeschen = DialogResult.Yes) Then
             ErzeugeNeueDateiBesteSpieler()
             ' Reload after writing the default file so the in-memory list matches the reset
             ' entries.
