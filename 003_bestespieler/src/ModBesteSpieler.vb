@@ -218,7 +218,7 @@ Module ModBesteSpieler
             For intZaehler = 0 To 4
                 .LstPunkte.Items.Add(BesteWerte(intZaehler).Text)
 
-                'map: wenn der Name leer sein sollte in die Liste übertragen ist "Spieler"
+                'wenn der Name leer sein sollte in die Liste übertragen ist "Spieler"
                 If NameSpieler(intZaehler).Text = "" Then
                     NameSpieler(intZaehler).Text = "Spieler"
                 End If
