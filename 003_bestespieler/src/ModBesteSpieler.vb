@@ -32,10 +32,9 @@ Module ModBesteSpieler
         Dim strWindowsOrdner As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
         Dim LW As String = Left(strWindowsOrdner, 1) + ":\"
 
-        Dim strProgrammOrdner As String = strApplicatonPath
         ' The data folder sits at the root of the drive the program was started from, so the drive
         ' letter comes from the program folder.
-        LW = Left(strProgrammOrdner, 1) + ":\"
+        LW = Left(strApplicatonPath, 1) + ":\"
 
         strOrdner = LW + "klausspiele"
 
