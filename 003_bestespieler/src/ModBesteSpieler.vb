@@ -32,10 +32,9 @@ Module ModBesteSpieler
         Dim strWindowsOrdner As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
         Dim LW As String = Left(strWindowsOrdner, 1) + ":\"
 
-        Dim strProgrammOrdner As String = strApplicatonPath
         ' The data folder sits at the root of the drive the program was started from, so the drive
         ' letter comes from the program folder.
-        LW = Left(strProgrammOrdner, 1) + ":\"
+        LW = Left(strApplicatonPath, 1) + ":\"
 
         strOrdner = LW + "klausspiele"
 
@@ -160,7 +159,7 @@ Module ModBesteSpieler
     Private Sub BestenSpielerEinsortieren()
 
         ' intListenPlatz stays 0 if no slot is found.
-        Dim intBesterAktuell As Integer : Dim intListenPlatz As Integer = 0 : Dim booRahmenUnterOberRand As Boolean = False
+        Dim intBesterAktuell As Integer : Dim intListenPlatz As Integer = 0 : Dim booZugewiesen As Boolean = False
 
         With FrmBeste
             Dim intZaehler As Integer
@@ -171,7 +170,7 @@ Module ModBesteSpieler
                 BesteWerte(intZaehler).Text = .LstPunkte.Items.Item(intZaehler)
 
                 'wenn schon gefunden, die nächsten adaptieren
-                If booRahmenUnterOberRand Then
+                If booZugewiesen Then
                     ' Once the new score is placed, each later slot takes the entry one position
                     ' above it, so the old list shifts down by one and the last entry drops out.
                     NameSpieler(intZaehler).Text = .LstNamen.Items.Item(intZaehler - 1)
@@ -179,11 +178,11 @@ Module ModBesteSpieler
                 End If
 
                 'wenn gefunden, Daten einsortieren
-                If intGesamtergebnis > intBesterAktuell And Not booRahmenUnterOberRand Then
+                If intGesamtergebnis > intBesterAktuell And Not booZugewiesen Then
                     NameSpieler(intZaehler).Text = "Spieler"
                     BesteWerte(intZaehler).Text = intGesamtergebnis.ToString
                     intListenPlatz = intZaehler
-                    booRahmenUnterOberRand = True
+                    booZugewiesen = True
                 End If
             Next
 
@@ -218,7 +217,7 @@ Module ModBesteSpieler
             For intZaehler = 0 To 4
                 .LstPunkte.Items.Add(BesteWerte(intZaehler).Text)
 
-                'map: wenn der Name leer sein sollte in die Liste übertragen ist "Spieler"
+                'wenn der Name leer sein sollte in die Liste übertragen ist "Spieler"
                 If NameSpieler(intZaehler).Text = "" Then
                     NameSpieler(intZaehler).Text = "Spieler"
                 End If

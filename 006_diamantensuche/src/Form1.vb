@@ -35,14 +35,14 @@ Partial Public Class Form1
         MnuSpiel_Weiter.Enabled = False ' Weiter
         ' These calls stay ahead of the loop below, which indexes Anzahl and booGefunden from 0 to
         ' 63.
-        IniArrys()
+        IniArrays()
 
         iniArraysSpieler()
         LeseDatenBesterSpieler()           ' Daten holen
 
         ' Empties the per-field labels, which are indexed the same way as the board fields.
         For i As Integer = 0 To 63 ' 0-63 = 64 Eintraege
-            Anzahl(i).text = ""
+            Anzahl(i).Text = ""
             ' At load every field counts as found, so the guards in ClickLinks and ClickRechts
             ' ignore every click on the board until these flags are cleared.
             booGefunden(i) = True

@@ -39,7 +39,7 @@ Module ModBesteSpieler
     Public Sub LeseDatenBesterSpieler()
         Dim fs As IO.FileStream
         Dim flRead As IO.StreamReader
-        Dim strZeilenUmgesetzt As String
+        Dim strZeile As String
         Dim intLfdNummer As Integer
         'Ordner erstellen
         'Laufwerk Variable herausfinden
@@ -67,15 +67,15 @@ Module ModBesteSpieler
                 fs = New IO.FileStream(strDateiBeste, IO.FileMode.Open, IO.FileAccess.Read)
                 flRead = New IO.StreamReader(fs)
                 While flRead.Peek <> -1
-                    strZeilenUmgesetzt = flRead.ReadLine()
+                    strZeile = flRead.ReadLine()
 
                     ' The file holds five names, then five scores.
                     If intLfdNummer <= 4 Then
                         'Inhalt für Namen
-                        .LstName.Items.Add(strZeilenUmgesetzt)
+                        .LstName.Items.Add(strZeile)
                     Else
                         'Inhalt für Punkte
-                        .LstPunkte.Items.Add(strZeilenUmgesetzt)
+                        .LstPunkte.Items.Add(strZeile)
                     End If
                     intLfdNummer += 1
                 End While
@@ -174,7 +174,7 @@ Module ModBesteSpieler
     ''' </summary>
     Public Sub BestenSpielerEinsortieren()
         Dim intWert As Integer
-        Dim intProtokollierenWelcherWert As Integer = 0
+        Dim intListenPlatz As Integer = 0
         Dim booZugewiesen As Boolean = False
 
         With FrmBeste
@@ -192,7 +192,7 @@ Module ModBesteSpieler
                 If intGesamtergebnis > intWert And booZugewiesen = False Then
                     NameSpieler(intLfdNummer).Text = "Spieler"
                     BesteWerte(intLfdNummer).Text = intGesamtergebnis.ToString
-                    intProtokollierenWelcherWert = intLfdNummer
+                    intListenPlatz = intLfdNummer
                     booZugewiesen = True
                 End If
             Next intLfdNummer
@@ -206,8 +206,8 @@ Module ModBesteSpieler
                             "Klicke danach auf >OK<."
 
             ' Only the new entry's field stays editable; with no insertion the index stays 0.
-            NameSpieler(intProtokollierenWelcherWert).Enabled = True
-            NameSpieler(intProtokollierenWelcherWert).Select()
+            NameSpieler(intListenPlatz).Enabled = True
+            NameSpieler(intListenPlatz).Select()
 
             .ShowDialog()
         End With
