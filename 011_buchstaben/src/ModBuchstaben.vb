@@ -83,7 +83,7 @@ Module ModBuchstaben
 
 
     Public Sub BuchstabenEingeben()
-        Dim intGroLabel As Integer = 0
+        Dim intFeld As Integer = 0
 
         With Form1
 
@@ -93,17 +93,17 @@ Module ModBuchstaben
             .CmdEingabe.Enabled = False
 
             ' alle Textboxen Hellgelb versehen
-            For intGroLabel = 0 To .TxtBegriff.Text.Length - 1
-                If AlleEingabeFelder(intGroLabel).Text = "" Then
-                    AlleEingabeFelder(intGroLabel).Enabled = True
-                    AlleEingabeFelder(intGroLabel).BackColor = Color.Yellow
+            For intFeld = 0 To .TxtBegriff.Text.Length - 1
+                If AlleEingabeFelder(intFeld).Text = "" Then
+                    AlleEingabeFelder(intFeld).Enabled = True
+                    AlleEingabeFelder(intFeld).BackColor = Color.Yellow
                 End If
 
             Next
             ' und den Fokus in das erste Eingabefeld setzen
-            For intGroLabel = 0 To .TxtBegriff.Text.Length - 1
-                If AlleEingabeFelder(intGroLabel).Text = "" Then
-                    AlleEingabeFelder(intGroLabel).Select()
+            For intFeld = 0 To .TxtBegriff.Text.Length - 1
+                If AlleEingabeFelder(intFeld).Text = "" Then
+                    AlleEingabeFelder(intFeld).Select()
                     Exit For
                 End If
             Next
@@ -122,13 +122,13 @@ Module ModBuchstaben
     ''' compares the result with the term. Points are only given for an exact match.
     ''' </summary>
     Public Sub ProbeBegriffErraten()
-        Dim intGroLabel As Integer = 0
+        Dim intFeld As Integer = 0
         Dim intNichtAusgefüllt As Integer = 0
         Dim strAusgabe As String
         With Form1
             ' Prüfen der Eingaben: sind alle Felder ausgefüllt ?
-            For intGroLabel = 0 To .TxtBegriff.Text.Length - 1
-                If AlleEingabeFelder(intGroLabel).Text = "" Then
+            For intFeld = 0 To .TxtBegriff.Text.Length - 1
+                If AlleEingabeFelder(intFeld).Text = "" Then
 
                     intNichtAusgefüllt = intNichtAusgefüllt + 1
                 End If
@@ -143,8 +143,8 @@ Module ModBuchstaben
 
             ' Prüfen ob der Begriff dem eingegebenen entspricht
             strAusgabe = ""               ' zuerst leere Variable ausgebenn
-            For intGroLabel = 0 To .TxtBegriff.Text.Length - 1
-                strAusgabe = strAusgabe & AlleEingabeFelder(intGroLabel).Text     ' dann die Ausgabe addieren
+            For intFeld = 0 To .TxtBegriff.Text.Length - 1
+                strAusgabe = strAusgabe & AlleEingabeFelder(intFeld).Text     ' dann die Ausgabe addieren
             Next
 
             ' prüfen, ob u.U. ein Begriff eingegeben wird, der länger ist als der gesuchte
@@ -176,7 +176,7 @@ Module ModBuchstaben
     ''' bonus of 50, so 120 is added to the total.
     ''' </summary>
     Public Sub PunkteZuweisen()
-        Dim intGroLabel As Integer
+        Dim intFeld As Integer
         Dim intPunktestand As Integer
         Dim intBonus As Integer
         Dim intRunde As Integer
@@ -188,8 +188,8 @@ Module ModBuchstaben
 
             ' FARBE der Textfelder prüfen
             intPunktestand = 0
-            For intGroLabel = 0 To .TxtBegriff.Text.Length - 1
-                Select Case CType(AlleEingabeFelder(intGroLabel).BackColor, Color)
+            For intFeld = 0 To .TxtBegriff.Text.Length - 1
+                Select Case CType(AlleEingabeFelder(intFeld).BackColor, Color)
                     Case Color.Yellow
                         ' gelbe Felder zählen
                         intPunktestand = intPunktestand + 1
