@@ -239,13 +239,13 @@ Module ModBesteSpieler
     ''' </summary>
     Private Sub BestenSpielerEinsortieren()
         ' einsortieren in die vorhandenen Werte
-        Dim Point As Integer
+        Dim intWert As Integer
         Dim intPlatzFrei As Integer = 0
         Dim booGefunden As Boolean = False
 
         With FrmBeste
             For n As Integer = 0 To 4
-                Point = Convert.ToInt32(.LstPunkte.Items(n))
+                intWert = Convert.ToInt32(.LstPunkte.Items(n))
                 NameSpieler(n).Text = .LstNamen.Items(n)
                 BesteWerte(n).Text = .LstPunkte.Items(n)
 
@@ -256,7 +256,7 @@ Module ModBesteSpieler
                     BesteWerte(n).Text = .LstPunkte.Items(n - 1)
                 End If
 
-                If intGesamtergebnis > Point And booGefunden = False Then
+                If intGesamtergebnis > intWert And booGefunden = False Then
                     NameSpieler(n).Text = "Spieler"
                     BesteWerte(n).Text = intGesamtergebnis.ToString
                     intPlatzFrei = n
