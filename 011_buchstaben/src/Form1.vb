@@ -351,14 +351,14 @@ Public Class Form1
 
     Private Sub ZeigeSpielAnleitung()
 
-        Dim filePDF As String
+        Dim strAnleitung As String
 
-        filePDF = "buchstaben_2026.xps"
+        strAnleitung = "buchstaben_2026.xps"
 
         Try
             ' UseShellExecute is False by default on .NET, and without it a document file cannot
             ' be opened by its associated program. The path is relative to the working directory.
-            Process.Start(New ProcessStartInfo(filePDF) With {.UseShellExecute = True})
+            Process.Start(New ProcessStartInfo(strAnleitung) With {.UseShellExecute = True})
         Catch ex As Exception
             MessageBox.Show("Fehler:" & vbCrLf & ex.Message, "Buchstabensuppe", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
