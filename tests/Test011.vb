@@ -91,8 +91,8 @@ Public Class Test011
         Assert.Equal({"APFEL", "BIRNE"}, f.LstAlle.Items.Cast(Of String)().ToArray())
     End Sub
 
-    ' Slip: both catalogues were opened for writing too, so a file that may only be read (here one
-    ' that a reader holds open for reading only) crashed the round or was not loaded.
+    ' Both catalogues are opened for reading only, so a file that may only be read (here one
+    ' that a reader holds open for reading only) is loaded for the round and from the menu.
     <Fact>
     Sub KatalogeDieNurGelesenWerdenDuerfen()
         Dim f = NeuesSpiel()
@@ -103,7 +103,7 @@ Public Class Test011
         f = NeuesSpiel()
         Dim katalog = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "test011.beg")
         File.WriteAllLines(katalog, {"APFEL"})
-        ' The last OK answers the read error that showed without the mend, so the test ends either way.
+        ' The last OK would answer a read error, so the test ends either way.
         Dialoge.Antworte(Dialoge.Datei(katalog), Dialoge.Mit(DialogResult.OK), Dialoge.Mit(DialogResult.OK))
         Using leser As New FileStream(katalog, FileMode.Open, FileAccess.Read, FileShare.Read)
             f.MnuSpiel_Katalog.PerformClick()
@@ -123,7 +123,7 @@ Public Class Test011
         Assert.Equal(wort.Length - 3, f.LstBuch.Items.Count)
     End Sub
 
-    ' Slip: the three-letter button still read a letter once none was left, and crashed.
+    ' The three-letter button stops when no letter is left.
     <Fact>
     Sub DreiBuchstabenBeiEinemKurzenBegriff()
         Dim f = NeuesSpiel()
@@ -160,7 +160,7 @@ Public Class Test011
         Assert.Equal((n * 10 + 100).ToString(), f.LblPu.Text)
     End Sub
 
-    ' Also the slip: booNurAnsehen stayed True, so the first entry of a session was not saved.
+    ' booNurAnsehen starts True; the entry clears it, so the first entry after the start is saved.
     <Fact>
     Sub NachDemZwanzigstenBegriffWirdDerEintragGespeichert()
         Dim f = NeuesSpiel()
@@ -183,7 +183,7 @@ Public Class Test011
         Assert.Equal("Mira 900 False False", gesehen)
     End Sub
 
-    ' Slip: a list file of fewer than six lines left the lists short, and reading them crashed.
+    ' A list file of fewer than six lines gets empty places, so the lists can be read.
     <Fact>
     Sub KurzeBesteListeHatLeerePlaetze()
         Dim f = NeuesSpiel({"A", "B", "C"})
@@ -239,7 +239,7 @@ Public Class Test011
         Assert.False(f.MnuSound_Aus.Checked)
     End Sub
 
-    ' Also the slip: StarteNeuesSpiel kept intSpielRunde, so the second game counted 21, 22, ...
+    ' StarteNeuesSpiel resets intSpielRunde, so the second game counts from 1 again.
     <Fact>
     Sub NachZwanzigBegriffenBeginntEinNeuesSpiel()
         Dim f = NeuesSpiel()
@@ -257,7 +257,7 @@ Public Class Test011
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' Slip: the fifth place's score was taken only when the list was read, not after a save.
+    ' The fifth place's score is taken again after a save, not only when the list is read.
     <Fact>
     Sub NachEinemEintragGiltDerNeueFuenftePlatz()
         Dim f = NeuesSpiel()
