@@ -18,7 +18,7 @@ Module ModCodeKnacker
     ''' Indices 1 to 6 flag digits already in the secret code; index 0 is never drawn.
     ''' </summary>
     Private booGezogen(6) As Boolean
-    Private intRandom As New Random
+    Private rndZufall As New Random
 
     ''' <summary>
     ''' List position must equal the number in each control name, because Startwert and the round
@@ -178,7 +178,7 @@ Module ModCodeKnacker
         Dim ProbeWert As Object
         With Form1
             Do
-                ProbeWert = intRandom.Next(intTief, intHoch)
+                ProbeWert = rndZufall.Next(intTief, intHoch)
                 If booGezogen(ProbeWert) = False Then
                     .LstCode.Items.Add(ProbeWert.ToString)
                     ' im geheimen Fach die Ergebnisliste mitlaufend füllen
