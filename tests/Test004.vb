@@ -7,7 +7,7 @@ Public Class Test004
     ' The program opens its catalogue from its own folder; in the test that is the test's folder.
     Public Sub New()
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        ModWinDialoge.strApplicatonPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        ModWinDialoge.strApplicationPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
         editor_begriffe.My.MyProject.Forms.Form1 = Nothing
         f = editor_begriffe.My.MyProject.Forms.Form1
         f.Show()
@@ -117,7 +117,7 @@ Public Class Test004
 
     <Fact>
     Sub OhneKatalogLaesstNeinDenEditorLaufen()
-        ModWinDialoge.strApplicatonPath = Directory.CreateDirectory("ohne").FullName
+        ModWinDialoge.strApplicationPath = Directory.CreateDirectory("ohne").FullName
         ' The OK answers the read that used to follow the No, so the test ends without the mend too.
         Dialoge.Antworte(Dialoge.Mit(DialogResult.No), Dialoge.Mit(DialogResult.OK))
         f.CmdAlt.PerformClick()

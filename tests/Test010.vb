@@ -8,7 +8,7 @@ Public Class Test010
     ' IniArray adds the new form's boxes to the module lists on every load, so they start empty.
     Public Sub New()
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        ModDialogeQuiz.strApplicatonPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        ModDialogeQuiz.strApplicationPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
         ModDialogeQuiz.Antworten.Clear()
         ModDialogeQuiz.Auswahl.Clear()
         editor_quiz.My.MyProject.Forms.Form1 = Nothing

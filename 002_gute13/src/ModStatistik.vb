@@ -1,5 +1,5 @@
 Module ModStatistik
-    Private strApplicatonPath As String = Application.StartupPath
+    Private strApplicationPath As String = Application.StartupPath
     Private strOrdner As String
     Private strDateiStatistik As String
 
@@ -12,7 +12,7 @@ Module ModStatistik
     ''' </summary>
     Public Sub LeseDatenStatistik()
         '...Diese Anweisung holt den Laufwerksbuchstaben in einen String mit der Funktion Left():
-        Dim Unit As String = Left(strApplicatonPath, 1) + ":\"
+        Dim Unit As String = Left(strApplicationPath, 1) + ":\"
         strOrdner = Unit + "cylafen"
         ' File format: line one holds wins, line two losses.
         strDateiStatistik = strOrdner & "\gute_13.sta"

@@ -1,7 +1,7 @@
 Module ModBesteSpieler
 
     Dim strOrdner As String
-    Dim strApplicatonPath As String = Application.StartupPath
+    Dim strApplicationPath As String = Application.StartupPath
 
     Public intKeinsterWert As Integer = 0 : Public intGesamtergebnis As Integer = 0 : Public booNurAnsehen As Boolean = True
     Public NameSpieler As New ArrayList : Public BesteWerte As New ArrayList
@@ -34,7 +34,7 @@ Module ModBesteSpieler
 
         ' The data folder sits at the root of the drive the program was started from, so the drive
         ' letter comes from the program folder.
-        LW = Left(strApplicatonPath, 1) + ":\"
+        LW = Left(strApplicationPath, 1) + ":\"
 
         strOrdner = LW + "klausspiele"
 

@@ -50,7 +50,7 @@ Public Class Form1
         LblListe.Text = strInfo(2)
 
         InfoZurListe()
-        LblPfad.Text = strApplicatonPath
+        LblPfad.Text = strApplicationPath
 
         ' Such-Maske noch inaktiv
         CmdSuchen.Enabled = False

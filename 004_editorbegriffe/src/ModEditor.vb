@@ -12,7 +12,7 @@ Module ModEditor
     Public Sub ProbeExistiertOrdner()
         'Pfad bereitstellen mit Ordnernamen
         ' Only the first character is taken as the drive letter.
-        Dim strLaufwerk As String = Left(strApplicatonPath, 1) & ":\"
+        Dim strLaufwerk As String = Left(strApplicationPath, 1) & ":\"
         strPfadMitOrdner = strLaufwerk & "cylafen"
 
         'Prüfen, ob Ordner vorhanden ist: Wenn False(Ordner ist nicht vorhanden), dann Ordner erstellen
@@ -26,7 +26,7 @@ Module ModEditor
     ''' </summary>
     Public Sub DatenLesen()
         'Speicher den Pfad + Dateiname in einer Variablen
-        Dim strPfadDatei As String = strApplicatonPath & "\begriffe_1.beg"
+        Dim strPfadDatei As String = strApplicationPath & "\begriffe_1.beg"
 
         If Not File.Exists(strPfadDatei) Then 'True, wenn Katalog nicht gefunden
             If HinweisListe() = 1 Then

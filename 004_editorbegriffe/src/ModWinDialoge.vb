@@ -6,7 +6,7 @@ Module ModWinDialoge
     ''' <summary>
     ''' The start folder is read once, when the module is first used.
     ''' </summary>
-    Public strApplicatonPath As String = Application.StartupPath
+    Public strApplicationPath As String = Application.StartupPath
 
     Public Sub OeffneKatalogBegriffe()
         Using dlg As New OpenFileDialog

@@ -6,7 +6,7 @@ Module ModBesteSpieler
     Public NameSpieler As New ArrayList
     Public BesteWerte As New ArrayList
 
-    Private strApplicatonPath As String = Application.StartupPath
+    Private strApplicationPath As String = Application.StartupPath
     ''' <summary>
     ''' Fifth-place score from the file; a result must exceed it to qualify.
     ''' </summary>
@@ -44,7 +44,7 @@ Module ModBesteSpieler
         'Ordner erstellen
         'Laufwerk Variable herausfinden
 
-        strOrdner = Microsoft.VisualBasic.Left(strApplicatonPath, 1) & ":\" & "cylafen"
+        strOrdner = Microsoft.VisualBasic.Left(strApplicationPath, 1) & ":\" & "cylafen"
         strPfadSpeicherOrt = strOrdner
 
         'Dateibezeichung erzeugen

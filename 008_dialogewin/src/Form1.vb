@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        LblInstallation.Text = strApplicatonPath
+        LblInstallation.Text = strApplicationPath
         Me.Text = "Dialoge Windows"
 
     End Sub

@@ -5,7 +5,7 @@ Module ModDialogeWindows
     ''' Read once when the module is first used; it serves as the start folder for the picture
     ''' dialog.
     ''' </summary>
-    Public strApplicatonPath As String = Application.StartupPath
+    Public strApplicationPath As String = Application.StartupPath
 
     ''' <summary>
     ''' One PrintDocument is shared by print, preview and page setup, so settings from the page
@@ -274,7 +274,7 @@ Module ModDialogeWindows
 
         openFileDialog.Title = "Bilddatei auswählen"
         openFileDialog.Filter = "Bilddateien (*.jpg;*.png;*.gif)|*.jpg;*.png;*.gif"
-        openFileDialog.InitialDirectory = strApplicatonPath
+        openFileDialog.InitialDirectory = strApplicationPath
         openFileDialog.Multiselect = False
         Dim dialogResult As DialogResult = openFileDialog.ShowDialog()
         If dialogResult = Windows.Forms.DialogResult.OK Then

@@ -25,7 +25,7 @@ Public Class Form1
 
         'Initialisiere und lese alle Fragen des Katalogs in ein Array.
         IniArray()
-        LblPfad.Text = strApplicatonPath
+        LblPfad.Text = strApplicationPath
 
         'Welchen Weg hat die Auswendung zur Verfügung.
         ProbeExistiertOrdner()

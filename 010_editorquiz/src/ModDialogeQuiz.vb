@@ -6,7 +6,7 @@ Module ModDialogeQuiz
     Public Antworten As New ArrayList()
     Public Auswahl As New ArrayList()
 
-    Public strApplicatonPath As String = Application.StartupPath
+    Public strApplicationPath As String = Application.StartupPath
 
     Public Sub IniArray()
         ' Label Elemente hinzufügen

@@ -5,7 +5,7 @@ Module ModQuizEdit
     Public Sub ProbeExistiertOrdner()
         ' Ordner zum Speichern der Frage-Kataloge festlegen
         Dim strPfadEXE As String, strPfadLW As String
-        strPfadEXE = strApplicatonPath
+        strPfadEXE = strApplicationPath
         ' Takes the drive letter of the program path, e.g. "D:\Apps\Quiz" gives "D:\quizkataloge".
         strPfadLW = Left(strPfadEXE, 1) + ":\"
         strPfadMitOrdner = strPfadLW + "quizkataloge"
@@ -19,7 +19,7 @@ Module ModQuizEdit
     Public Sub LeseDatenAusDatei()
         Dim strPfadDateiMitVollemNamen As String, streamReader As IO.StreamReader = Nothing, strLine As String
         ' Reads from the program folder, not the catalogue folder, and replaces the list.
-        strPfadDateiMitVollemNamen = IO.Path.Combine(strApplicatonPath, "fragen.qui")
+        strPfadDateiMitVollemNamen = IO.Path.Combine(strApplicationPath, "fragen.qui")
 
         Try
             Dim stream As New IO.FileStream(strPfadDateiMitVollemNamen, IO.FileMode.Open, IO.FileAccess.Read)

@@ -16,7 +16,7 @@ Module ModBesteSpieler
     Public NameSpieler As New ArrayList            ' Namen der Besten Spieler
     Public BesteWerte As New ArrayList           ' Beste Punkte
 
-    Dim strApplicatonPath As String = Application.StartupPath
+    Dim strApplicationPath As String = Application.StartupPath
     Dim strOrdner As String
     Dim strDateiBeste As String
 
@@ -87,7 +87,7 @@ Module ModBesteSpieler
         Dim strArbeitsDatei As String
         Dim strLaufwerk As String
 
-        strArbeitsDatei = strApplicatonPath
+        strArbeitsDatei = strApplicationPath
         strLaufwerk = Left(strArbeitsDatei, 1) & ":\"
         strOrdner = strLaufwerk + "klausspiele"
         strDateiBeste = strOrdner & "\" & "buchstaben.bst"

@@ -5,7 +5,7 @@ Module ModZugriffAufDateien
 
 
 
-    Public strApplicatonPath As String = Application.StartupPath
+    Public strApplicationPath As String = Application.StartupPath
     Public strPfadMitOrdner As String
 
     ''' <summary>
