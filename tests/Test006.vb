@@ -193,7 +193,7 @@ Public Class Test006
         Klick(f.PicBest)
         Assert.Equal({"Ada", "Mia", "Zenvobex", "Lea", "Jonas"}, File.ReadAllLines(strDateiBeste).Take(5))
         Assert.Equal("2400", File.ReadAllLines(strDateiBeste)(5))
-        Assert.Equal(CInt(File.ReadAllLines(strDateiBeste)(9)), intKeinsterWert)   ' der neue 5. Platz
+        Assert.Equal(CInt(File.ReadAllLines(strDateiBeste)(9)), intKleinsterWert)   ' der neue 5. Platz
     End Sub
 
     <Fact>

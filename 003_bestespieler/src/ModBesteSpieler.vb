@@ -3,7 +3,7 @@ Module ModBesteSpieler
     Dim strOrdner As String
     Dim strApplicationPath As String = Application.StartupPath
 
-    Public intKeinsterWert As Integer = 0 : Public intGesamtergebnis As Integer = 0 : Public booNurAnsehen As Boolean = True
+    Public intKleinsterWert As Integer = 0 : Public intGesamtergebnis As Integer = 0 : Public booNurAnsehen As Boolean = True
     Public NameSpieler As New ArrayList : Public BesteWerte As New ArrayList
 
     ''' <summary>
@@ -92,7 +92,7 @@ Module ModBesteSpieler
             End While
             'Punktezahl von Platz 5 auslesen. 
             'Die Daten in der Listbox stehen absteigend, der letzte Eintrag hat die wenigsten Punkte 
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(.LstPunkte.Items.Count - 1))
         End With
 
     End Sub
@@ -137,7 +137,7 @@ Module ModBesteSpieler
 
         ' The score must be strictly greater than the lowest entry. With a lowest entry of 100, a
         ' score of 100 is not offered a place.
-        If intGesamtergebnis > intKeinsterWert Then
+        If intGesamtergebnis > intKleinsterWert Then
 
             Dim dlgAnfrage As DialogResult
             dlgAnfrage = MessageBox.Show("Möchtest Du Dich in die Liste der Besten Spieler eintragen?", _
@@ -241,7 +241,7 @@ Module ModBesteSpieler
                 Next
                 objTextfileNeu.Close()
                 ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
-                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(4))
+                intKleinsterWert = Convert.ToInt32(.LstPunkte.Items.Item(4))
 
             Catch exp As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.", _
@@ -250,7 +250,7 @@ Module ModBesteSpieler
                 'wenn versage, dann neue Datei erzeugen und Daten laden ...
                 ErzeugeNeueDateiBesteSpieler()
                 ' After the defaults are written, reading again brings the listboxes and
-                ' intKeinsterWert in line with the file. The scores from this save are not kept.
+                ' intKleinsterWert in line with the file. The scores from this save are not kept.
                 LeseDatenBesterSpieler()
 
             End Try

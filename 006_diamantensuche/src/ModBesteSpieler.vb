@@ -10,7 +10,7 @@ Module ModBesteSpieler
     ''' <summary>
     ''' Fifth-place score from the file; a result must exceed it to qualify.
     ''' </summary>
-    Public intKeinsterWert As Integer = 0
+    Public intKleinsterWert As Integer = 0
     Public intGesamtergebnis As Integer = 0
     Private strOrdner As String
     Public booNurAnsehen As Boolean = True
@@ -94,7 +94,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             ' The last score is fifth place.
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
 
         End With
 
@@ -133,7 +133,7 @@ Module ModBesteSpieler
                 'Dateistream schließen
                 flWrite.Close()
                 ' Neuer 5. Platz ist die Schwelle für den nächsten Eintrag.
-                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
+                intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
             Catch ex As Exception
                 MessageBox.Show("Das Speichern der aktuellen Daten ist fehlgeschlagen.", "Beste Spieler",
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -158,7 +158,7 @@ Module ModBesteSpieler
 
         If intSpeichernWiederholen = 0 Then
             'Einmaliger Versuch pro Runde
-            If intGesamtergebnis > intKeinsterWert Then
+            If intGesamtergebnis > intKleinsterWert Then
                 Form1.PicBest.Visible = True
             End If
         Else

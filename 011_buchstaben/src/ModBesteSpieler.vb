@@ -10,7 +10,7 @@ Module ModBesteSpieler
     ''' Score of fifth place, taken from the last score line of the file. A total must be
     ''' strictly greater than this to enter the list.
     ''' </summary>
-    Public intKeinsterWert As Integer = 0
+    Public intKleinsterWert As Integer = 0
     Public intGesamtergebnis As Integer = 0
     Public booNurAnsehen As Boolean = True
     Public NameSpieler As New ArrayList            ' Namen der Besten Spieler
@@ -133,7 +133,7 @@ Module ModBesteSpieler
                 .LstPunkte.Items.Add("0")
             End While
             ' The last score line is the threshold. With the default file this is 600.
-            intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
+            intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(.LstPunkte.Items.Count - 1))
 
         End With
     End Sub 'LeseDatenBesterSpieler
@@ -171,7 +171,7 @@ Module ModBesteSpieler
                 Next
 
                 sw.Close()
-                intKeinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
+                intKleinsterWert = Convert.ToInt32(.LstPunkte.Items(4))
 
 
             Catch ex As Exception
@@ -212,7 +212,7 @@ Module ModBesteSpieler
 
 
         ' Equal to the fifth score is not enough to enter the list.
-        If intGesamtergebnis > intKeinsterWert Then
+        If intGesamtergebnis > intKleinsterWert Then
 
             Dim Ergebnis As DialogResult
             Ergebnis = MessageBox.Show("Möchtest Du Dich in die Liste der Besten Spieler eintragen?", "Eintrag möglich", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
