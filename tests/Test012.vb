@@ -18,7 +18,7 @@ Public Class Test012
 
     Public Sub New()
         Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        GetType(Form1).Assembly.GetType("summen_wuerfeln.ModWuerfeln").GetField("intRandom", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, w)
+        GetType(Form1).Assembly.GetType("summen_wuerfeln.ModWuerfeln").GetField("rndZufall", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, w)
     End Sub
 
     ' A fresh window as at program start (the module lists are filled again by Form1_Load).

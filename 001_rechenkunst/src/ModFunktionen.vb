@@ -5,7 +5,7 @@ Module ModFunktionen
     ''' <summary>
     ''' A single Random instance is shared by every function in this module.
     ''' </summary>
-    Dim intRandom As New Random()
+    Dim rndZufall As New Random()
     '-------------------------------
     'Zufallszahl ermitteln
     '-------------------------------
@@ -15,7 +15,7 @@ Module ModFunktionen
         ' Draws again until it finds an index not marked in booBereitsGezogen. At least one value
         ' in the range must be unmarked, or this loop never ends.
         Do
-            Zufallszahl = intRandom.Next(intTief, intHoch)
+            Zufallszahl = rndZufall.Next(intTief, intHoch)
         Loop While booBereitsGezogen(Zufallszahl) = True
         Return Zufallszahl
     End Function
@@ -27,7 +27,7 @@ Module ModFunktionen
                 ByVal intHoch As Integer) As Integer
 
         ' The upper bound is exclusive: Augenzahl(1, 7) gives 1 to 6.
-        Augenzahl = intRandom.Next(intTief, intHoch)
+        Augenzahl = rndZufall.Next(intTief, intHoch)
         Return Augenzahl
     End Function
 
@@ -111,7 +111,7 @@ Module ModFunktionen
             '---------------------------------
             'hier wird ein beliebiger Index ermittelt
             '---------------------------------
-            EntferneBeliebigeZahl = intRandom.Next(0, .LstZahlen.Items.Count)
+            EntferneBeliebigeZahl = rndZufall.Next(0, .LstZahlen.Items.Count)
             '---------------------------------------
 
         End With

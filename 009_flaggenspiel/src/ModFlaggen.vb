@@ -16,7 +16,7 @@ Module ModFlaggen
     Public intVersuche As Integer = 0
 
     Private booGezogen(15) As Boolean
-    Private intRandom As New Random
+    Private rndZufall As New Random
 
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -106,7 +106,7 @@ Module ModFlaggen
         ' Repeats until an undrawn field turns up; a seventeenth call without clearing booGezogen
         ' never ends.
         Do
-            x = intRandom.Next(intTief, intHoch)
+            x = rndZufall.Next(intTief, intHoch)
             If booGezogen(x) = False Then
                 booGezogen(x) = True
                 Exit Do

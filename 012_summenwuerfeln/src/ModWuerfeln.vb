@@ -3,7 +3,7 @@ Module ModWuerfeln
     Public BildNr As New ArrayList()
     Public ZeichneWuerfel As New ArrayList()
     Public intAugenZahlen(10) As Integer
-    Private intRandom As New Random()
+    Private rndZufall As New Random()
     Public booWuerfelGesperrt As Boolean = True
 
     Public Sub LeereWuerfel()
@@ -20,7 +20,7 @@ Module ModWuerfeln
             If (ZeichneWuerfel(i).Visible) Then
                 ' The upper bound of Next is exclusive, so faces run from 1 to 6. Hidden dice keep
                 ' their face.
-                intAugenZahlen(i) = intRandom.Next(1, 6 + 1)
+                intAugenZahlen(i) = rndZufall.Next(1, 6 + 1)
             End If
         Next i
         WerteInListeSchreiben()
