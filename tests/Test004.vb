@@ -104,8 +104,8 @@ Public Class Test004
         Assert.Equal("Die Listen hat 2 Einträge.", f.LblListe.Text)
     End Sub
 
-    ' Slip: the catalogue was opened for writing too, so a file that may only be read (here one that
-    ' a reader holds open for reading only) stopped the editor.
+    ' The catalogue is opened for reading only, so a file that may only be read (here one that
+    ' a reader holds open for reading only) is loaded into the editor.
     <Fact>
     Sub KatalogDerNurGelesenWerdenDarf()
         Dialoge.Antworte(Dialoge.Mit(DialogResult.OK))      ' the code's "Daten lesen aus Pfad" note
@@ -118,7 +118,7 @@ Public Class Test004
     <Fact>
     Sub OhneKatalogLaesstNeinDenEditorLaufen()
         ModWinDialoge.strApplicationPath = Directory.CreateDirectory("ohne").FullName
-        ' The OK answers the read that used to follow the No, so the test ends without the mend too.
+        ' The OK would answer a read after the No, so the test ends either way.
         Dialoge.Antworte(Dialoge.Mit(DialogResult.No), Dialoge.Mit(DialogResult.OK))
         f.CmdAlt.PerformClick()
         Assert.StartsWith("Katalog nicht gefunden", Dialoge.Gesehen.Last())

@@ -46,8 +46,8 @@ Public Class Test005
         Assert.NotNull(f.PictureBox1.Image)
     End Sub
 
-    ' Slip: the catalogue was opened for writing, too, so one that may only be read (here: one
-    ' that another reader shares for reading only) counted as missing.
+    ' The catalogue is opened for reading only, so one that may only be read (here: one
+    ' that another reader shares for reading only) is read.
     <Fact>
     Sub SchreibgeschuetzterKatalogWirdGelesen()
         Using leser As New FileStream("fragen.qui", FileMode.Open, FileAccess.Read, FileShare.Read)
@@ -128,8 +128,8 @@ Public Class Test005
         Assert.False(f.MnuSpiel_Frage.Enabled)
     End Sub
 
-    ' Slip: the fifth game, which leaves fewer than 20 questions, never came to its end; a sixth
-    ' game from the menu ran out of questions.
+    ' The fifth game, which leaves fewer than 20 questions, comes to its end; a sixth
+    ' game from the menu does not start.
     <Fact>
     Sub KatalogReichtFuerFuenfSpiele()
         Dim f = Fenster()
@@ -230,7 +230,7 @@ Public Class Test005
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' Slip: the fifth place's score was only taken when the list was read, not after a save.
+    ' The fifth place's score is taken again after a save, not only when the list is read.
     <Fact>
     Sub SchwelleFolgtDerGespeichertenListe()
         Dim f = Fenster()   ' 640 500 400 320 280

@@ -54,8 +54,8 @@ Public Class Test010
         Assert.Equal("Die List enthält 2 Einträge.", f.LblList.Text)
     End Sub
 
-    ' Slip: opening asked for write access, too, so a catalogue that may only be read (here: one
-    ' that another reader shares for reading only) was not read, and the search crashed.
+    ' Opening asks for read access only, so a catalogue that may only be read (here: one
+    ' that another reader shares for reading only) is read, and the search finds its entries.
     <Fact>
     Sub SchreibgeschuetzterKatalogWirdGelesen()
         Dim pfad = Path.GetFullPath("fragen.qui")

@@ -130,7 +130,7 @@ Public Class Test014
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' Slip: a new game kept the old targets and text, and a click on an old target jumped.
+    ' A new game forgets the old targets and text, and a click on an old target does not jump.
     <Fact>
     Sub NeuesSpielVergisstDieAlteAuswahl()
         Dim f = NeuesFenster()
