@@ -222,7 +222,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub CmdSpiechern_Click(sender As Object, e As EventArgs) Handles CmdSpeichern.Click
+    Private Sub CmdSpeichern_Click(sender As Object, e As EventArgs) Handles CmdSpeichern.Click
 
         Call SpeichereBegriffeKatalog()
     End Sub
